@@ -1,0 +1,141 @@
+''' <summary>
+''' One device adjustment command: a command byte, a length byte and a fixed buffer of 16 data
+''' bytes.
+''' </summary>
+Public Class ClassAdjustData
+    Private m_Command As Byte
+    Private m_DataLength As Byte
+    Private m_Data(15) As Byte
+
+    Public Property Command() As Byte
+        Set(ByVal Value As Byte)
+            m_Command = Value
+        End Set
+        Get
+            Command = m_Command
+        End Get
+    End Property
+    Public Property DataLength() As Byte
+        Set(ByVal Value As Byte)
+            m_DataLength = Value
+        End Set
+        Get
+            DataLength = m_DataLength
+        End Get
+    End Property
+    Public Property Data(ByVal idx As Integer) As Byte
+        Set(ByVal Value As Byte)
+            ' Indices outside 0 to 15 are ignored on write, and reads there return 0.
+            If idx >= LBound(m_Data) And idx <= UBound(m_Data) Then
+                m_Data(idx) = Value
+            End If
+        End Set
+        Get
+            If idx >= LBound(m_Data) And idx <= UBound(m_Data) Then
+                Data = m_Data(idx)
+            Else
+                Data = Nothing
+            End If
+        End Get
+    End Property
+    Public Sub Clear()
+        Dim i As Integer
+        m_Command = 0
+        m_DataLength = 0
+        For i = LBound(m_Data) To UBound(m_Data)
+            m_Data(i) = 0
+        Next
+    End Sub
+    Public Sub Copy(ByRef from As ClassAdjustData)
+
+        Dim i As Integer
+        With from
+            m_Command = .Command
+            m_DataLength = .DataLength
+            ' All 16 bytes are copied, not only the first DataLength ones.
+            For i = LBound(m_Data) To UBound(m_Data)
+                m_Data(i) = .Data(i)
+            Next
+        End With
+    End Sub
+End Class
+''' <summary>
+''' First-in, first-out queue of adjustment commands. AddData stores the caller's object itself, so
+''' later changes to that object show up in the queue.
+''' </summary>
+Public Class ClassAdjustsData
+    Private m_Data As ArrayList
+
+    Public Sub New()
+        m_Data = New ArrayList
+        m_Data.Clear()
+    End Sub
+    Public ReadOnly Property Count() As Byte
+        Get
+            Count = m_Data.Count
+        End Get
+    End Property
+    Public ReadOnly Property Data(ByVal idx As Integer) As ClassAdjustData
+        Get
+            If idx >= 0 And idx < Count Then
+                Data = m_Data(idx)
+            Else
+                Data = Nothing
+            End If
+        End Get
+    End Property
+    ''' <summary>
+    ''' Reads without removing, unlike GetDataString.
+    ''' </summary>
+    Public ReadOnly Property DataString(ByVal idx As Integer) As String
+        Get
+            If idx >= 0 And idx < Count Then
+                DataString = ConvAdjustDataString(CType(m_Data(idx), ClassAdjustData))
+            Else
+                DataString = Nothing
+            End If
+        End Get
+    End Property
+    Public Sub Clear()
+        m_Data.Clear()
+    End Sub
+    Public Sub AddData(ByRef dat As ClassAdjustData)
+        m_Data.Add(dat)
+    End Sub
+    ''' <summary>
+    ''' Takes the oldest entry off the queue. An empty queue throws, so check Count first.
+    ''' </summary>
+    Public Function GetData() As ClassAdjustData
+        GetData = CType(m_Data(0), ClassAdjustData)
+        m_Data.RemoveAt(0)
+    End Function
+    Public Function GetDataString() As String
+        GetDataString = ConvAdjustDataString(CType(m_Data(0), ClassAdjustData))
+        m_Data.RemoveAt(0)
+    End Function
+    ''' <summary>
+    ''' Each byte becomes two uppercase hex digits, padded because Hex drops the leading zero.
+    ''' Command 5, length 2 and data 10, 255 give "05020AFF". A length above 16 emits "00" pairs for
+    ''' the missing indices.
+    ''' </summary>
+    Private Function ConvAdjustDataString(ByVal dat As ClassAdjustData) As String
+
+        Dim str As String
+        Dim tmp As String
+        Dim i As Integer
+        str = ""
+        tmp = Hex(dat.Command)
+        If tmp.Length < 2 Then tmp = "0" & tmp
+        str = str & tmp
+        tmp = Hex(dat.DataLength)
+        If tmp.Length < 2 Then tmp = "0" & tmp
+        str = str & tmp
+        For i = 0 To dat.DataLength - 1
+            tmp = Hex(dat.Data(i))
+            If tmp.Length < 2 Then tmp = "0" & tmp
+            str = str & tmp
+        Next
+        ConvAdjustDataString = str
+    End Function
+
+End Class

@@ -1,0 +1,89 @@
+''' <summary>
+''' Twelve slots, indices 0 to 11, each with a slot number and a ClassCinData item.
+''' </summary>
+Public Class ClassZmCinsData
+    Private m_SlotNo(11) As Integer
+    Private m_Item(11) As ClassCinData
+
+    ''' <summary>
+    ''' Every item is created here, so Clear, Copy and Equal can call into each index directly.
+    ''' </summary>
+    Public Sub New()
+        Dim i As Integer
+
+        For i = LBound(m_Item) To UBound(m_Item)
+            m_Item(i) = New ClassCinData
+        Next i
+    End Sub
+
+    ''' <summary>
+    ''' An index outside 0 to 11 reads as 0, and a write to it is ignored.
+    ''' </summary>
+    Default Public Property SlotNo(ByVal idx As Integer) As Integer
+        Get
+            If idx >= LBound(m_SlotNo) And idx <= UBound(m_SlotNo) Then
+                Return m_SlotNo(idx)
+            End If
+        End Get
+        Set(ByVal Value As Integer)
+            If idx >= LBound(m_SlotNo) And idx <= UBound(m_SlotNo) Then
+                m_SlotNo(idx) = Value
+            End If
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' An out-of-range index reads as Nothing, and a write to it is ignored.
+    ''' </summary>
+    Public Property Item(ByVal idx As Integer) As ClassCinData
+        Get
+            If idx >= LBound(m_Item) And idx <= UBound(m_Item) Then
+                Return m_Item(idx)
+            End If
+        End Get
+        Set(ByVal Value As ClassCinData)
+            If idx >= LBound(m_Item) And idx <= UBound(m_Item) Then
+                m_Item(idx) = Value
+            End If
+        End Set
+    End Property
+
+
+    ''' <summary>
+    ''' Clear, Copy and Equal act on the items only. Slot numbers keep their values.
+    ''' </summary>
+    Public Sub Clear()
+        Dim i As Integer
+
+        For i = LBound(m_Item) To UBound(m_Item)
+
+            m_Item(i).Clear()
+
+        Next i
+    End Sub
+
+    Public Sub Copy(ByRef from As ClassZmCinsData)
+        Dim i As Integer
+
+        With from
+            For i = LBound(m_Item) To UBound(m_Item)
+                m_Item(i).Copy(.Item(i))
+            Next i
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' Stops at the first item that differs.
+    ''' </summary>
+    Public Function Equal(ByRef op As ClassZmCinsData) As Boolean
+        Dim i As Integer
+
+        With op
+            For i = LBound(m_Item) To UBound(m_Item)
+                If m_Item(i).Equal(.Item(i)) = False Then Return False
+            Next i
+        End With
+
+        Return True
+    End Function
+End Class

@@ -1,0 +1,59 @@
+Partial Class FormCrosspoint
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LabelOutputCh3 As System.Windows.Forms.Label
+    Friend WithEvents LabelOutputCh2 As System.Windows.Forms.Label
+    Friend WithEvents LabelOutputCh1 As System.Windows.Forms.Label
+    Friend WithEvents LabelInput As System.Windows.Forms.Label
+    Friend WithEvents LabelOutput As System.Windows.Forms.Label
+    Friend WithEvents LabelOutCh As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxOutCh As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelCrossPointGain As System.Windows.Forms.Label
+    Friend WithEvents Panel12 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBoxInOut11 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut12 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut13 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut14 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut15 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut16 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut17 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut18 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut28 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut27 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut26 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut25 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut24 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut23 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut22 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut21 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut38 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut37 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut36 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut35 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut34 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut33 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut32 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut31 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut48 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut47 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut46 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut45 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut44 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut43 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut42 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut41 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut58 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut57 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut56 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut55 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut54 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut53 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut52 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut51 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut68 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut67 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut66 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut65 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut64 As System.Windows.Forms.PictureBox
+
+End Class

@@ -1,0 +1,3 @@
+Partial Public Class FormEqOut
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,56 @@
+Partial Class FormEqOut
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ComboBoxFreq11 As System.Windows.Forms.ComboBox
+    Friend WithEvents PanelData10 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBoxType10 As System.Windows.Forms.PictureBox
+    Friend WithEvents CheckBoxEnable10 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBoxQ10 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxGain10 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxFreq10 As System.Windows.Forms.ComboBox
+    Friend WithEvents PanelData9 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBoxType9 As System.Windows.Forms.PictureBox
+    Friend WithEvents CheckBoxEnable9 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBoxQ9 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxGain9 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxFreq9 As System.Windows.Forms.ComboBox
+    Friend WithEvents PanelData8 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBoxType8 As System.Windows.Forms.PictureBox
+    Friend WithEvents CheckBoxEnable8 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBoxQ8 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxGain8 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxFreq8 As System.Windows.Forms.ComboBox
+    Friend WithEvents PanelData7 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBoxType7 As System.Windows.Forms.PictureBox
+    Friend WithEvents CheckBoxEnable7 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBoxQ7 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxGain7 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxFreq7 As System.Windows.Forms.ComboBox
+    Friend WithEvents PanelData6 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBoxType6 As System.Windows.Forms.PictureBox
+    Friend WithEvents CheckBoxEnable6 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBoxQ6 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxGain6 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxFreq6 As System.Windows.Forms.ComboBox
+    Friend WithEvents PanelData5 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBoxType5 As System.Windows.Forms.PictureBox
+    Friend WithEvents CheckBoxEnable5 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBoxQ5 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxGain5 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxFreq5 As System.Windows.Forms.ComboBox
+    Friend WithEvents PanelData4 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBoxType4 As System.Windows.Forms.PictureBox
+    Friend WithEvents CheckBoxEnable4 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBoxQ4 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxGain4 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxFreq4 As System.Windows.Forms.ComboBox
+    Friend WithEvents PanelData3 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBoxType3 As System.Windows.Forms.PictureBox
+    Friend WithEvents CheckBoxEnable3 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBoxQ3 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxGain3 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxFreq3 As System.Windows.Forms.ComboBox
+    Friend WithEvents PanelData2 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBoxType2 As System.Windows.Forms.PictureBox
+    Friend WithEvents CheckBoxEnable2 As System.Windows.Forms.CheckBox
+End Class

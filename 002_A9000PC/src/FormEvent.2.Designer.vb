@@ -1,0 +1,54 @@
+Partial Class FormEvent
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PictureBoxInOut041 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut038 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut037 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut036 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut035 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut034 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut033 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut032 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut031 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut068 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut067 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut066 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut065 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut064 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut063 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut062 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut061 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut058 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut057 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut056 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut055 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut054 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut053 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut052 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut051 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut088 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut087 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut086 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut085 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut084 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut083 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut082 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut081 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut078 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut077 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut076 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut075 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut074 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut073 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut072 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut071 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut168 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut167 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut166 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut165 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut164 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut163 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut162 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut161 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut158 As System.Windows.Forms.PictureBox
+End Class

@@ -1,0 +1,54 @@
+Partial Class FormEvent
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PictureBoxInOut157 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut156 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut155 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut154 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut153 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut152 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut151 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut148 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut147 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut146 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut145 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut144 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut143 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut142 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut141 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut138 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut137 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut136 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut135 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut134 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut133 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut132 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut131 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut128 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut127 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut126 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut125 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut124 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut123 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut122 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut121 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut118 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut117 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut116 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut115 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut114 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut113 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut112 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut111 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut108 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut107 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut106 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut105 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut104 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut103 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut102 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut101 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut098 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut097 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut096 As System.Windows.Forms.PictureBox
+End Class

@@ -1,0 +1,54 @@
+Partial Class FormEvent
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PictureBoxInOut095 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut094 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut093 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut092 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut091 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut198 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut197 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut196 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut195 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut194 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut193 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut192 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut191 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut188 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut187 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut186 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut185 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut184 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut183 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut182 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut181 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut178 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut177 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut176 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut175 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut174 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut173 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut172 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut171 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut248 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut247 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut246 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut245 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut244 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut243 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut242 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut241 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut238 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut237 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut236 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut235 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut234 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut233 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut232 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut231 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut228 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut227 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut226 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut225 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut224 As System.Windows.Forms.PictureBox
+End Class

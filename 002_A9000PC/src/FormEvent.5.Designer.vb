@@ -1,0 +1,54 @@
+Partial Class FormEvent
+	Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PictureBoxInOut223 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut222 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut221 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut218 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut217 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut216 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut215 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut214 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut213 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut212 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut211 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut208 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut207 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut206 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut205 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut204 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut203 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut202 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut201 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut328 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut327 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut326 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut325 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut324 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut323 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut322 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut321 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut318 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut317 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut316 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut315 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut314 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut313 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut312 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut311 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut308 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut307 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut306 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut305 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut304 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut303 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut302 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut301 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut298 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut297 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut296 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut295 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut294 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut293 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut292 As System.Windows.Forms.PictureBox
+End Class

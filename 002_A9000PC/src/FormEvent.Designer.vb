@@ -1,0 +1,50 @@
+Partial Class FormEvent
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ComboBoxTrigger16 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxTrigger15 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxTrigger14 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxTrigger13 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxTrigger12 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxTrigger11 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxTrigger10 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxTrigger9 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxTrigger24 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxTrigger23 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxTrigger22 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxTrigger21 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxTrigger20 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxTrigger19 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxTrigger18 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxTrigger17 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxTrigger32 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxTrigger31 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxTrigger30 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxTrigger29 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxTrigger28 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxTrigger27 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxTrigger26 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxTrigger25 As System.Windows.Forms.ComboBox
+    Friend WithEvents PictureBoxInOut018 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut017 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut016 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut015 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut014 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut013 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut012 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut011 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut028 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut027 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut026 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut025 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut024 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut022 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut021 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut048 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut047 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut046 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut045 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut044 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut043 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut042 As System.Windows.Forms.PictureBox
+End Class

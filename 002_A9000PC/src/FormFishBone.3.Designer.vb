@@ -1,0 +1,55 @@
+Partial Class FormFishBone
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ButtonOutComp8 As System.Windows.Forms.Button
+    Friend WithEvents ButtonOutEq8 As System.Windows.Forms.Button
+    Friend WithEvents LabelOutName8 As System.Windows.Forms.Label
+    Friend WithEvents ButtonOutVol5 As System.Windows.Forms.Button
+    Friend WithEvents ButtonOutVol6 As System.Windows.Forms.Button
+    Friend WithEvents LabelVoxNomDucker As System.Windows.Forms.Label
+    Friend WithEvents LabelOutCh1 As System.Windows.Forms.Label
+    Friend WithEvents LabelOutCh4 As System.Windows.Forms.Label
+    Friend WithEvents ButtonClose As System.Windows.Forms.Button
+    Friend WithEvents ButtonInZp1 As System.Windows.Forms.Button
+    Friend WithEvents ButtonInZp2 As System.Windows.Forms.Button
+    Friend WithEvents ButtonInZp3 As System.Windows.Forms.Button
+    Friend WithEvents ButtonInZp4 As System.Windows.Forms.Button
+    Friend WithEvents ButtonInZp5 As System.Windows.Forms.Button
+    Friend WithEvents ButtonInZp6 As System.Windows.Forms.Button
+    Friend WithEvents ButtonInZp7 As System.Windows.Forms.Button
+    Friend WithEvents ButtonInZp8 As System.Windows.Forms.Button
+    Friend WithEvents ButtonInAn1 As System.Windows.Forms.Button
+    Friend WithEvents ButtonInAn2 As System.Windows.Forms.Button
+    Friend WithEvents ButtonInAn3 As System.Windows.Forms.Button
+    Friend WithEvents ButtonInAn4 As System.Windows.Forms.Button
+    Friend WithEvents ButtonInAn5 As System.Windows.Forms.Button
+    Friend WithEvents ButtonInAn6 As System.Windows.Forms.Button
+    Friend WithEvents ButtonInAn7 As System.Windows.Forms.Button
+    Friend WithEvents ButtonInAn8 As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxVox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxNom1 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxDucker1 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBoxVoxB1 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxVoxA1 As System.Windows.Forms.ComboBox
+    Friend WithEvents CheckBoxDucker2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxDucker3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxDucker4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxDucker5 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxDucker6 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxDucker7 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxDucker8 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxVox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxVox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxVox4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxVox5 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxVox6 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxVox7 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxVox8 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxNom2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxNom3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxNom4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxNom5 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxNom6 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxNom7 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxNom8 As System.Windows.Forms.CheckBox
+End Class

@@ -1,0 +1,56 @@
+Partial Class FormSaveLoad
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBoxSceneName8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxSceneName7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxSceneName16 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxSceneName15 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxSceneName14 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxSceneName13 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxSceneName12 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxSceneName11 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxSceneName10 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxSceneName9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxSceneName32 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxSceneName31 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxSceneName30 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxSceneName29 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxSceneName28 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxSceneName27 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxSceneName26 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxSceneName25 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxSceneName24 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxSceneName23 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxSceneName22 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxSceneName21 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxSceneName20 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxSceneName19 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxSceneName18 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxSceneName17 As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonLoad As System.Windows.Forms.Button
+    Friend WithEvents ButtonSave As System.Windows.Forms.Button
+    Friend WithEvents RadioButtonPowerOnLast As System.Windows.Forms.RadioButton
+    Friend WithEvents CheckBoxDeleteScene1 As System.Windows.Forms.CheckBox
+    Friend WithEvents RadioButtonPowerOnScene1 As System.Windows.Forms.RadioButton
+    Friend WithEvents CheckBoxDeleteScene2 As System.Windows.Forms.CheckBox
+    Friend WithEvents RadioButtonPowerOnScene2 As System.Windows.Forms.RadioButton
+    Friend WithEvents CheckBoxDeleteScene4 As System.Windows.Forms.CheckBox
+    Friend WithEvents RadioButtonPowerOnScene4 As System.Windows.Forms.RadioButton
+    Friend WithEvents CheckBoxDeleteScene3 As System.Windows.Forms.CheckBox
+    Friend WithEvents RadioButtonPowerOnScene3 As System.Windows.Forms.RadioButton
+    Friend WithEvents CheckBoxDeleteScene6 As System.Windows.Forms.CheckBox
+    Friend WithEvents RadioButtonPowerOnScene6 As System.Windows.Forms.RadioButton
+    Friend WithEvents CheckBoxDeleteScene5 As System.Windows.Forms.CheckBox
+    Friend WithEvents RadioButtonPowerOnScene5 As System.Windows.Forms.RadioButton
+    Friend WithEvents CheckBoxDeleteScene8 As System.Windows.Forms.CheckBox
+    Friend WithEvents RadioButtonPowerOnScene8 As System.Windows.Forms.RadioButton
+    Friend WithEvents CheckBoxDeleteScene7 As System.Windows.Forms.CheckBox
+    Friend WithEvents RadioButtonPowerOnScene7 As System.Windows.Forms.RadioButton
+    Friend WithEvents CheckBoxDeleteScene16 As System.Windows.Forms.CheckBox
+    Friend WithEvents RadioButtonPowerOnScene16 As System.Windows.Forms.RadioButton
+    Friend WithEvents CheckBoxDeleteScene15 As System.Windows.Forms.CheckBox
+    Friend WithEvents RadioButtonPowerOnScene15 As System.Windows.Forms.RadioButton
+    Friend WithEvents CheckBoxDeleteScene14 As System.Windows.Forms.CheckBox
+    Friend WithEvents RadioButtonPowerOnScene14 As System.Windows.Forms.RadioButton
+    Friend WithEvents CheckBoxDeleteScene13 As System.Windows.Forms.CheckBox
+End Class
