@@ -142,6 +142,74 @@ namespace AxSerialCommA9KLib
             }
         }
         
+        #region Outside Windows: the stand-in for the ActiveX control
+        /// <summary>
+        /// ProgId of the plain stand-in for the control and the unit behind it (stubs/SerialComm),
+        /// which CreateObject makes from the program's folder.
+        /// </summary>
+        private const string StandInProgId = "SerialCommA9KStub.SerialCommA9KStandIn";
+
+        /// <summary>
+        /// True under Mono on Linux or macOS, where AxHost hosts no ActiveX: its SetVisibleCore
+        /// throws NotImplementedException and its CreateHandle NotSupportedException.
+        /// </summary>
+        private static bool IsOutsideWindows
+        {
+            get
+            {
+                System.PlatformID platform = System.Environment.OSVersion.Platform;
+                return platform == System.PlatformID.Unix || platform == System.PlatformID.MacOSX;
+            }
+        }
+
+        /// <summary>
+        /// Outside Windows no window is made: the stand-in takes the ActiveX control's place, and
+        /// the event multicaster is advised on its connection point as ConnectionPointCookie does
+        /// on Windows. If that fails, ocx stays null as when AttachInterfaces fails.
+        /// </summary>
+        protected override void CreateHandle()
+        {
+            if (!IsOutsideWindows)
+            {
+                base.CreateHandle();
+                return;
+            }
+            if (this.ocx != null)
+            {
+                return;
+            }
+            // Without a window the control must not take the focus.
+            this.SetStyle(System.Windows.Forms.ControlStyles.Selectable, false);
+            try
+            {
+                object standIn = Microsoft.VisualBasic.Interaction.CreateObject(StandInProgId);
+                System.Guid events = typeof(SerialCommA9KLib._DSerialCommA9KEvents).GUID;
+                System.Runtime.InteropServices.ComTypes.IConnectionPoint point;
+                ((System.Runtime.InteropServices.ComTypes.IConnectionPointContainer)standIn).FindConnectionPoint(ref events, out point);
+                this.eventMulticaster = new AxSerialCommA9KEventMulticaster(this);
+                int adviseCookie;
+                point.Advise(this.eventMulticaster, out adviseCookie);
+                this.ocx = (SerialCommA9KLib._DSerialCommA9K)standIn;
+            }
+            catch (System.Exception )
+            {
+            }
+        }
+
+        protected override void SetVisibleCore(bool value)
+        {
+            if (!IsOutsideWindows)
+            {
+                base.SetVisibleCore(value);
+            }
+        }
+
+        protected override bool ProcessMnemonic(char charCode)
+        {
+            return !IsOutsideWindows && base.ProcessMnemonic(charCode);
+        }
+        #endregion
+        
         internal void RaiseOnBackupEnd(object sender, _DSerialCommA9KEvents_BackupEndEvent e)
         {
             // With no handler attached, the notification is dropped.

@@ -5,6 +5,29 @@
 ''' </summary>
 Public Class ClassSetData
 
+   ''' <summary>
+   ''' Values of Mode. Mixer and Mixing are two names of the same value.
+   ''' </summary>
+   Public Enum enumMODE As Integer
+      Matrix = 0
+      Mixer = 1
+      Mixing = 1
+   End Enum
+
+   ''' <summary>
+   ''' Slot module codes by what the slot's button opens: input and output modules open the I/O
+   ''' configuration, the contact expander opens the contact input/output settings. The values
+   ''' are the GeneralConst.Module* codes; 7 is the main body (SlotSetModule(8)).
+   ''' </summary>
+   Public Enum enumSlotModule As Integer
+      sendInput = 0        ' D-001: two inputs on one slot
+      sendInputV = 3       ' 900 module: one input per slot
+      sendExpander = 4     ' C-001
+      sendOutput = 5       ' T-001
+      sendNone = 6
+      sendOutputV = 7      ' Main body outputs
+   End Enum
+
    Private m_Mode As Integer = GeneralConst.ModeDelay
    Private m_SubMode As Integer = GeneralConst.SubModeOrigin
    ''' <summary>
@@ -256,9 +279,9 @@ Public Class ClassSetData
     ''' </param>
     Public ReadOnly Property InputSetModule(ByVal idx As Integer) As Integer
         Get
-            ' The value m_Inputs(idx) yields is passed through SlotSetModule as a slot index. So a
+            ' The value m_Inputs.SlotNo(idx) yields is passed through SlotSetModule as a slot index. So a
             ' value of 8 or 9 resolves to a fixed code, not to an installed slot.
-            Return SlotSetModule(m_Inputs(idx))
+            Return SlotSetModule(m_Inputs.SlotNo(idx))
         End Get
     End Property
 
@@ -270,7 +293,7 @@ Public Class ClassSetData
     ''' </param>
    Public ReadOnly Property OutputSetModule(ByVal idx As Integer) As Integer
        Get
-           Return SlotSetModule(m_Outputs(idx))
+           Return SlotSetModule(m_Outputs.SlotNo(idx))
        End Get
    End Property
 
@@ -282,7 +305,7 @@ Public Class ClassSetData
    ''' </param>
    Public ReadOnly Property CinSetModule(ByVal idx As Integer) As Integer
        Get
-           Return SlotSetModule(m_Cins(idx))
+           Return SlotSetModule(m_Cins.SlotNo(idx))
        End Get
    End Property
 
@@ -294,7 +317,7 @@ Public Class ClassSetData
    ''' </param>
    Public ReadOnly Property CoutSetModule(ByVal idx As Integer) As Integer
        Get
-           Return SlotSetModule(m_Couts(idx))
+           Return SlotSetModule(m_Couts.SlotNo(idx))
        End Get
    End Property
 
@@ -308,7 +331,7 @@ Public Class ClassSetData
        Get
            ' The zmin reference is resolved through RemoteSetModule, not SlotSetModule. Only
            ' values 0–2 give a nonzero code.
-           Return RemoteSetModule(m_Remotes.ZmCins(idx))
+           Return RemoteSetModule(m_Remotes.ZmCins.SlotNo(idx))
        End Get
    End Property
 
@@ -898,6 +921,118 @@ Public Class ClassSetData
 #End Region
 
 
+#Region "Develop set module"
+
+   ''' <summary>
+   ''' Lays the channels out over the slots: the main body's channels come first, then each slot's
+   ''' channels in slot order. Each channel's SlotNo gets the slot index 0-7, 8 for the main body
+   ''' or 9 when no module carries it. An input whose slot changes is reset to the factory values
+   ''' of its new module.
+   ''' </summary>
+   Public Sub DevelopSlotSetModule()
+      Dim i As Integer
+      Dim slot As Integer
+      Dim sno(11) As Integer
+
+      ' Inputs
+      For i = 0 To 7
+         sno(i) = 9
+      Next
+      For i = 0 To GetInputChCount(7) - 1
+         sno(i) = 8
+      Next
+      For slot = 0 To 7
+         For i = SlotSetInputChIndex(slot) To SlotSetInputChIndex(slot) + GetInputChCount(m_SlotModule(slot)) - 1
+            If i <= 7 Then
+               sno(i) = slot
+            End If
+         Next
+      Next
+      For i = 0 To 7
+         If m_Inputs.SlotNo(i) <> sno(i) Then
+            m_Inputs.SlotNo(i) = sno(i)
+            m_Inputs.Clear(i, SlotSetModule(sno(i)))
+         End If
+      Next
+
+      ' Outputs
+      For i = 0 To 7
+         sno(i) = 9
+      Next
+      For i = 0 To GetOutputChCount(7, m_Mode, m_SubMode) - 1
+         sno(i) = 8
+      Next
+      For slot = 0 To 7
+         For i = SlotSetOutputChIndex(slot) To SlotSetOutputChIndex(slot) + GetOutputChCount(m_SlotModule(slot), m_Mode, m_SubMode) - 1
+            If i <= 7 Then
+               sno(i) = slot
+            End If
+         Next
+      Next
+      For i = 0 To 7
+         m_Outputs.SlotNo(i) = sno(i)
+      Next
+
+      ' Cins
+      For i = 0 To 11
+         sno(i) = 9
+      Next
+      For i = 0 To GetCinChCount(7) - 1
+         sno(i) = 8
+      Next
+      For slot = 0 To 7
+         For i = SlotSetCinChIndex(slot) To SlotSetCinChIndex(slot) + GetCinChCount(m_SlotModule(slot)) - 1
+            If i <= 11 Then
+               sno(i) = slot
+            End If
+         Next
+      Next
+      For i = 0 To 11
+         m_Cins.SlotNo(i) = sno(i)
+      Next
+
+      ' Couts
+      For i = 0 To 11
+         sno(i) = 9
+      Next
+      For i = 0 To GetCoutChCount(7) - 1
+         sno(i) = 8
+      Next
+      For slot = 0 To 7
+         For i = SlotSetCoutChIndex(slot) To SlotSetCoutChIndex(slot) + GetCoutChCount(m_SlotModule(slot)) - 1
+            If i <= 11 Then
+               sno(i) = slot
+            End If
+         Next
+      Next
+      For i = 0 To 11
+         m_Couts.SlotNo(i) = sno(i)
+      Next
+   End Sub
+
+   ''' <summary>
+   ''' Lays the zone contact inputs out over the two remotes, remote 0 first. Each zmin's SlotNo
+   ''' gets its remote 0-1, or 2 when no remote carries it.
+   ''' </summary>
+   Public Sub DevelopRemoteSetModule()
+      Dim i As Integer
+      Dim r As Integer
+
+      For i = 0 To 11
+         m_Remotes.ZmCins.SlotNo(i) = 2
+      Next
+      For r = 0 To 1
+         For i = RemoteSetZminChIndex(r) To RemoteSetZminChIndex(r) + GetZmInChCount(m_Remotes(r).Use) - 1
+            If i <= 11 Then
+               m_Remotes.ZmCins.SlotNo(i) = r
+            End If
+         Next
+      Next
+   End Sub
+
+#End Region
+
+
 #Region "Check data"
 
    ''' <summary>
@@ -1201,6 +1336,76 @@ Public Class ClassSetData
    End Sub
 
    ''' <summary>
+   ''' Delete event's out channel, when select output channel on the same output channel value.
+   ''' </summary>
+   ''' <param name="eidx">Selected event number</param>
+   ''' <param name="outidx">Selected output channel number</param>
+   Public Sub ExclusiveControlOutEventOutput(ByVal eidx As Integer, _
+                                             ByVal outidx As Integer)
+      Dim i As Integer
+      Dim objEvent As ClassEventData
+
+      If outidx < 0 Or outidx > 7 Then
+         Exit Sub
+      End If
+
+      ' Events exist only in delay mode with the origin submode.
+      If Not (m_Mode = ModuleCommon.GeneralConst.ModeDelay) Or Not (m_SubMode = ModuleCommon.GeneralConst.SubModeOrigin) Then
+         Exit Sub
+      End If
+
+      For i = 0 To 31
+         If i <> eidx Then
+            objEvent = m_Events(i)
+            With objEvent
+               If .Use <> ModuleCommon.GeneralConst.EventUseNotUse Then
+                  If .Output(outidx) = True Then
+                     .Output(outidx) = False
+                  End If
+               End If
+            End With
+            objEvent = Nothing
+         End If
+      Next
+
+   End Sub
+
+   ''' <summary>
+   ''' Delete paging zone's out channel, when select output channel on the same output channel value.
+   ''' </summary>
+   ''' <param name="zoneidx">Selected paging zone number</param>
+   ''' <param name="outidx">Selected output channel number</param>
+   Public Sub ExclusiveControlOutOutputPagingZone(ByVal zoneidx As Integer, _
+                                                  ByVal outidx As Integer)
+      Dim i As Integer
+      Dim objPaging As ClassPagingData
+
+      If outidx < 0 Or outidx > 7 Then
+         Exit Sub
+      End If
+
+      If m_Mode <> ModuleCommon.GeneralConst.ModePage Then
+         Exit Sub
+      End If
+
+      objPaging = m_Paging
+      With objPaging
+         If .OnOff = True Then
+            ' The caller's own zone is skipped; passing -1 releases the output from every zone.
+            For i = 0 To 3
+               If i <> zoneidx Then
+                  If .PagingZone(i).Item(outidx) = True Then
+                     .PagingZone(i).Item(outidx) = False
+                  End If
+               End If
+            Next
+         End If
+      End With
+      objPaging = Nothing
+
+   End Sub
+
+   ''' <summary>
    ''' Delete input's cin channel, when select cin channel as trigger.
    ''' </summary>
    ''' <param name="inidx">Selected input channel number</param>
@@ -1429,6 +1634,45 @@ Public Class ClassSetData
                End If
             End If
          Next
+      End With
+      objPaging = Nothing
+
+   End Sub
+
+
+   ''' <summary>
+   ''' Delete paging zone's cin channel, when the cin channel is selected for other use.
+   ''' </summary>
+   ''' <param name="zoneidx">Selected paging zone number</param>
+   ''' <param name="cinidx">Selected cin channel number</param>
+   Public Sub ExclusiveControlCinPagingZone(ByVal zoneidx As Integer, _
+                                            ByVal cinidx As Integer)
+      Dim i As Integer
+      Dim objPaging As ClassPagingData
+
+      If cinidx < 0 Or cinidx > 11 Then
+         Exit Sub
+      End If
+
+      If m_Mode <> ModuleCommon.GeneralConst.ModePage Then
+         Exit Sub
+      End If
+
+      ' Zone slots hold a cin only while paging is on with trigger 2, as in
+      ' CheckReservedCinPagingZone.
+      objPaging = m_Paging
+      With objPaging
+         If .OnOff = True And .Trigger = 2 Then
+            For i = 0 To 3
+               ' Zone slots store the cin number plus 1, and 0 means no cin. The caller's own zone
+               ' is skipped.
+               If i <> zoneidx Then
+                  If .Item(i) - 1 = cinidx Then
+                     .Item(i) = 0
+                  End If
+               End If
+            Next
+         End If
       End With
       objPaging = Nothing
 
@@ -1889,6 +2133,40 @@ Public Class ClassSetData
 #End Region
 
 #Region "Check setting slot module"
+
+   ''' <summary>
+   ''' Empties slot idx when the module it holds breaks the placement rules below, and lays the
+   ''' channels out again. An empty slot or an index outside 0-7 is left alone.
+   ''' </summary>
+   Public Sub CheckSlotSetModule(ByVal idx As Integer)
+      Dim bChk As Boolean
+
+      If idx < 0 Or idx > 7 Then
+         Exit Sub
+      End If
+
+      bChk = True
+      Select Case m_SlotModule(idx)
+         Case ModuleCommon.GeneralConst.ModuleD001
+            bChk = CheckSlotSetModuleD001(idx)
+         Case ModuleCommon.GeneralConst.ModuleAn001
+            bChk = CheckSlotSetModuleAn001(idx)
+         Case ModuleCommon.GeneralConst.ModuleZp001
+            bChk = CheckSlotSetModuleZp001(idx)
+         Case ModuleCommon.GeneralConst.ModuleM900
+            bChk = CheckSlotSetModuleM900(idx)
+         Case ModuleCommon.GeneralConst.ModuleC001
+            bChk = CheckSlotSetModuleC001(idx)
+         Case ModuleCommon.GeneralConst.ModuleT001
+            bChk = CheckSlotSetModuleT001(idx)
+      End Select
+
+      If Not bChk Then
+         m_SlotModule(idx) = ModuleCommon.GeneralConst.ModuleNone
+         DevelopSlotSetModule()
+      End If
+
+   End Sub
 
    ''' <summary>
    ''' Check the idx slot's module is valid on D001
@@ -2622,6 +2900,59 @@ Public Class ClassSetData
       End If
 
       objEvent = Nothing
+   End Sub
+
+   ''' <summary>
+   ''' Repairs the paging settings against the current slot layout. Paging exists only in page
+   ''' mode. Paging is switched off when its input is not enabled; zone slots and paging outputs
+   ''' that name a cin that is not enabled are cleared, and so is a sync out to a cout that is
+   ''' not enabled.
+   ''' </summary>
+   Private Sub CheckDataPaging()
+      Dim i As Integer
+      Dim objPaging As ClassPagingData
+
+      If Mode <> ModuleCommon.GeneralConst.ModePage Then
+         Exit Sub
+      End If
+
+      objPaging = Paging
+
+      With objPaging
+         If .OnOff = True Then
+            If Not EnabledInputCh(.Input, True, False, True, True) Then
+               .OnOff = False
+            End If
+         End If
+
+         ' Zone slots and paging outputs store the cin number plus 1, and 0 means no cin.
+         For i = 0 To 3
+            If .Item(i) <> 0 Then
+               If Not EnabledCinCh(.Item(i) - 1, True) Then
+                  .Item(i) = 0
+               End If
+            End If
+         Next
+
+         For i = 0 To 7
+            If .Output(i) <> 0 Then
+               If Not EnabledCinCh(.Output(i) - 1, True) Then
+                  .Output(i) = 0
+               End If
+            End If
+         Next
+
+         Select Case .SyncOut
+            Case ModuleCommon.GeneralConst.CinSyncOutNotUse
+
+            Case ModuleCommon.GeneralConst.CinSyncOut1 To ModuleCommon.GeneralConst.CinSyncOut12
+               If Not EnabledCoutCh(.SyncOut - ModuleCommon.GeneralConst.CoutSyncIndex, True) Then
+                  .SyncOut = ModuleCommon.GeneralConst.CinSyncOutNotUse
+               End If
+         End Select
+      End With
+
+      objPaging = Nothing
    End Sub
 
 #End Region

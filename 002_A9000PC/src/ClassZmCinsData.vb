@@ -19,7 +19,7 @@ Public Class ClassZmCinsData
     ''' <summary>
     ''' An index outside 0 to 11 reads as 0, and a write to it is ignored.
     ''' </summary>
-    Default Public Property SlotNo(ByVal idx As Integer) As Integer
+    Public Property SlotNo(ByVal idx As Integer) As Integer
         Get
             If idx >= LBound(m_SlotNo) And idx <= UBound(m_SlotNo) Then
                 Return m_SlotNo(idx)
@@ -33,9 +33,9 @@ Public Class ClassZmCinsData
     End Property
 
     ''' <summary>
-    ''' An out-of-range index reads as Nothing, and a write to it is ignored.
+    ''' Default property. An out-of-range index reads as Nothing, and a write to it is ignored.
     ''' </summary>
-    Public Property Item(ByVal idx As Integer) As ClassCinData
+    Default Public Property Item(ByVal idx As Integer) As ClassCinData
         Get
             If idx >= LBound(m_Item) And idx <= UBound(m_Item) Then
                 Return m_Item(idx)

@@ -77,7 +77,7 @@ Partial Public Class FormConfig
         '現在値とファイルとの比較
         If Not m_CmpData.Equal(m_SetData) Then
             ' Any answer other than Yes keeps the form open.
-            If ShowWarning(FormWarning.enumWarning.WarningSave, Me) <> DialogResult.Yes Then
+            If ShowWarning(FormWarning.enumWarning.AppClose, Me) <> DialogResult.Yes Then
                 e.Cancel = True
             End If
         End If
@@ -255,7 +255,7 @@ Partial Public Class FormConfig
         txt.SelectionStart = txt.TextLength
 
         '入力部
-        m_SetData.Inputs(index).Name = txt.Text
+        m_SetData.Inputs.Name(index) = txt.Text
 
     End Sub
 
@@ -271,7 +271,7 @@ Partial Public Class FormConfig
         txt.SelectionStart = txt.TextLength
 
         '出力部
-        m_SetData.Outputs(index).Name = txt.Text
+        m_SetData.Outputs.Name(index) = txt.Text
 
     End Sub
 
@@ -283,14 +283,14 @@ Partial Public Class FormConfig
         Dim index As Integer = (GetStringNumber(chk.Name) - 1) * 2
 
         ' The guard skips the work when Checked is set to the value already stored.
-        If m_SetData.Inputs(index).StereoLink <> chk.Checked Then
+        If m_SetData.Inputs.StereoLink(index) <> chk.Checked Then
 
             '入力部のリンク
-            m_SetData.Inputs(index).StereoLink = chk.Checked
-            m_SetData.Inputs(index + 1).StereoLink = chk.Checked
+            m_SetData.Inputs.StereoLink(index) = chk.Checked
+            m_SetData.Inputs.StereoLink(index + 1) = chk.Checked
             SetInputStereoLink(index)
-            UpdateStereoLinkPaint(m_SetData.Inputs(index))
-            UpdateStereoLinkPaint(m_SetData.Inputs(index + 1))
+            UpdateStereoLinkPaint(m_SetData.Inputs.SlotNo(index))
+            UpdateStereoLinkPaint(m_SetData.Inputs.SlotNo(index + 1))
 
         End If
 
@@ -301,14 +301,14 @@ Partial Public Class FormConfig
         Dim chk As CheckBox = CType(sender, CheckBox)
         Dim index As Integer = (GetStringNumber(chk.Name) - 1) * 2
 
-        If m_SetData.Outputs(index).StereoLink <> chk.Checked Then
+        If m_SetData.Outputs.StereoLink(index) <> chk.Checked Then
 
             '出力部のリンク
-            m_SetData.Outputs(index).StereoLink = chk.Checked
-            m_SetData.Outputs(index + 1).StereoLink = chk.Checked
+            m_SetData.Outputs.StereoLink(index) = chk.Checked
+            m_SetData.Outputs.StereoLink(index + 1) = chk.Checked
             SetOutputStereoLink(index)
-            UpdateStereoLinkPaint(m_SetData.Outputs(index))
-            UpdateStereoLinkPaint(m_SetData.Outputs(index + 1))
+            UpdateStereoLinkPaint(m_SetData.Outputs.SlotNo(index))
+            UpdateStereoLinkPaint(m_SetData.Outputs.SlotNo(index + 1))
 
         End If
 
@@ -339,7 +339,7 @@ Partial Public Class FormConfig
 
                 '入力部のリンク
                 index = m_SetData.SlotSetInputChIndex(index)
-                If m_SetData.Inputs(index).StereoLink And m_SetData.Inputs(link_index).StereoLink Then
+                If m_SetData.Inputs.StereoLink(index) And m_SetData.Inputs.StereoLink(link_index) Then
                     g.DrawLine(pen, 355, 12, 600, 12)
                 End If
 
@@ -353,7 +353,7 @@ Partial Public Class FormConfig
                 Else
                     link_index = m_SetData.SlotSetInputChIndex(slot - 1)
                 End If
-                If m_SetData.EnabledInputCh(index, True, False, False, True) And m_SetData.EnabledInputCh(link_index, True, False, False, True) And m_SetData.Inputs(index).StereoLink And m_SetData.Inputs(link_index).StereoLink Then
+                If m_SetData.EnabledInputCh(index, True, False, False, True) And m_SetData.EnabledInputCh(link_index, True, False, False, True) And m_SetData.Inputs.StereoLink(index) And m_SetData.Inputs.StereoLink(link_index) Then
                     g.DrawLine(pen, 355, 12, 402, 12)
                     ' The vertical stroke runs down toward the partner below for an even channel,
                     ' and up toward the partner above for an odd channel.
@@ -370,7 +370,7 @@ Partial Public Class FormConfig
                 index = m_SetData.SlotSetOutputChIndex(index)
                 ' An output channel's link partner is always the following channel.
                 link_index = index + 1
-                If m_SetData.Outputs(index).StereoLink And m_SetData.Outputs(link_index).StereoLink Then
+                If m_SetData.Outputs.StereoLink(index) And m_SetData.Outputs.StereoLink(link_index) Then
                     g.DrawLine(pen, 355, 12, 600, 12)
                 End If
 
@@ -378,7 +378,7 @@ Partial Public Class FormConfig
 
                 index = 0
                 link_index = 1
-                If m_SetData.EnabledOutputCh(index) And m_SetData.EnabledOutputCh(link_index) And m_SetData.Outputs(index).StereoLink And m_SetData.Outputs(link_index).StereoLink Then
+                If m_SetData.EnabledOutputCh(index, True) And m_SetData.EnabledOutputCh(link_index, True) And m_SetData.Outputs.StereoLink(index) And m_SetData.Outputs.StereoLink(link_index) Then
                     g.DrawLine(pen, 355, 12, 600, 12)
                 End If
 
@@ -468,7 +468,7 @@ Partial Public Class FormConfig
 
         'データが変更されている場合、保存する
         If Not m_CmpData.Equal(m_SetData) Then
-            If ShowWarning(FormWarning.enumWarning.WarningOpen, Me) <> DialogResult.Yes Then
+            If ShowWarning(FormWarning.enumWarning.Open, Me) <> DialogResult.Yes Then
                 Exit Sub
             End If
         End If
@@ -616,7 +616,7 @@ Partial Public Class FormConfig
 
         '現在値との比較
         If Not m_CmpData.Equal(m_SetData) Then
-            If ShowWarning(FormWarning.enumWarning.WarningDownload, Me) <> DialogResult.Yes Then
+            If ShowWarning(FormWarning.enumWarning.Download, Me) <> DialogResult.Yes Then
                 Exit Sub
             End If
         End If

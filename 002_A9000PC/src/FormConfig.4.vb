@@ -307,12 +307,12 @@ ErrorHandler:
         'ボタン配列
         Dim BtnSlot() As System.Windows.Forms.Button = New System.Windows.Forms.Button() {ButtonSlot1, ButtonSlot2, ButtonSlot3, ButtonSlot4, ButtonSlot5, ButtonSlot6, ButtonSlot7, ButtonSlot8}
 
-        ' Module values from m_SetData.Modules are used directly as positions in m_ModuleItems, so
+        ' Module values from m_SetData.SlotModule are used directly as positions in m_ModuleItems, so
         ' the two must keep the same order.
-        modname = m_ModuleItems(m_SetData.Modules(idx))
+        modname = m_ModuleItems(m_SetData.SlotModule(idx))
         ' The button shows a different resource string for Mod900 ("900Mod") than the module list
         ' does ("900Module").
-        If m_SetData.Modules(idx) = ModuleIndex.Mod900 Then modname = res.GetString("900Mod")
+        If m_SetData.SlotModule(idx) = ModuleIndex.Mod900 Then modname = res.GetString("900Mod")
 
         ' The button text has two lines, slot number then module name. Slot index 0 reads the key
         ' "ButtonNo1".
@@ -354,12 +354,12 @@ ErrorHandler:
         SetModuleComboBox(idx, ArrayCmbSlotModule(idx))
 
         'スロットのモジュールの選択
-        ArrayCmbSlotModule(idx).SelectedItem = m_ModuleItems(m_SetData.Modules(idx))
+        ArrayCmbSlotModule(idx).SelectedItem = m_ModuleItems(m_SetData.SlotModule(idx))
 
         Exit Sub
 
 ErrorHandler:
-        MsgBox("ERROR:UpdateSlotModule slot index=" & idx.ToString & ", module=" & m_SetData.Modules(idx).ToString)
+        MsgBox("ERROR:UpdateSlotModule slot index=" & idx.ToString & ", module=" & m_SetData.SlotModule(idx).ToString)
     End Sub
 
     '˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗˗
@@ -390,11 +390,11 @@ ErrorHandler:
         'スロットバー配列
         Dim ArrayPanelSlot() As System.Windows.Forms.Panel = New System.Windows.Forms.Panel() {PanelSlot1, PanelSlot2, PanelSlot3, PanelSlot4, PanelSlot5, PanelSlot6, PanelSlot7, PanelSlot8}
 
-        ' Inputs(idx) gives the slot that carries this channel, and SlotSetInputChIndex gives the
+        ' Inputs.SlotNo(idx) gives the slot that carries this channel, and SlotSetInputChIndex gives the
         ' channel index recorded for that slot. A matching channel's name box goes 400 pixels
         ' right of the slot bar and any other goes 600. If a slot records channel 2, channel 2
         ' sits at Left + 400 and channel 3 at Left + 600.
-        cidx = m_SetData.Inputs(idx) 'インデックスに対応するスロットインデックス
+        cidx = m_SetData.Inputs.SlotNo(idx) 'インデックスに対応するスロットインデックス
 
         i = m_SetData.SlotSetInputChIndex(cidx)        'スロットのセット時のチャンネルインデックスを取得
         If m_SetData.EnabledInputCh(idx, True, True, True, True) Then
@@ -432,7 +432,7 @@ ErrorHandler:
 
         ' This panel list has PanelSlot0, the main body bar, at position 8. An output whose slot
         ' index is 8 is placed on the main body row, while the input side has no such entry.
-        cidx = m_SetData.Outputs(idx) 'インデックスに対応するスロットインデックス
+        cidx = m_SetData.Outputs.SlotNo(idx) 'インデックスに対応するスロットインデックス
 
         i = m_SetData.SlotSetOutputChIndex(cidx)        'スロットのセット時のチャンネルインデックスを取得
         If m_SetData.EnabledOutputCh(idx, True) Then
@@ -502,7 +502,7 @@ ErrorHandler:
         cidx1 = idx * 2
         cidx2 = cidx1 + 1
 
-        sidx = m_SetData.Inputs(cidx1)
+        sidx = m_SetData.Inputs.SlotNo(cidx1)
 
         If m_SetData.Mode = MixerModeIndex And m_SetData.EnabledInputCh(cidx1, True, False, False, True) And m_SetData.EnabledInputCh(cidx2, True, False, False, True) Then
             'ミキサーモードでチャンネルステレオリンク有効であれば
@@ -537,7 +537,7 @@ ErrorHandler:
         cidx1 = idx * 2
         cidx2 = cidx1 + 1
 
-        sidx = m_SetData.Outputs(cidx1)
+        sidx = m_SetData.Outputs.SlotNo(cidx1)
 
         If m_SetData.Mode = MixerModeIndex And m_SetData.EnabledOutputCh(cidx1, True) And m_SetData.EnabledOutputCh(cidx2, True) Then
             'ミキサーモードでチャンネルステレオリンク有効であれば

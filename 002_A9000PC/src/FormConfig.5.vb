@@ -325,7 +325,7 @@ Partial Public Class FormConfig
         ' then only if Mode is not 1 and SubMode is not 0.
         If GetModelKind(m_Model) <> GetModelKind(newModel) OrElse newModel = enumMODEL.M9000 Then
             If m_SetData.Mode <> 1 AndAlso m_SetData.SubMode <> 0 Then
-                If ShowWarning(FormWarning.enumWarning.ChangeModel, Me) <> Windows.Forms.DialogResult.Yes Then
+                If ShowWarning(FormWarning.enumWarning.Model, Me) <> Windows.Forms.DialogResult.Yes Then
                     ret = False
                 End If
             End If
@@ -363,7 +363,7 @@ Partial Public Class FormConfig
         Next
         If iRet Then Exit Function
 
-        If ShowWarning(FormWarning.enumWarning.ChangeMode, Me) <> Windows.Forms.DialogResult.Yes Then
+        If ShowWarning(FormWarning.enumWarning.Mode, Me) <> Windows.Forms.DialogResult.Yes Then
             ret = False
         End If
 
@@ -386,7 +386,7 @@ Partial Public Class FormConfig
         Next
         If iRet Then Exit Function
 
-        If ShowWarning(FormWarning.enumWarning.ChangeSubMode, Me) <> Windows.Forms.DialogResult.Yes Then
+        If ShowWarning(FormWarning.enumWarning.SubMode, Me) <> Windows.Forms.DialogResult.Yes Then
             ret = False
         End If
 

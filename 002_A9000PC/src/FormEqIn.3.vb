@@ -50,7 +50,7 @@ Partial Public Class FormEqIn
 
             ' OK saves and lets the form close, No cancels the close and keeps the form open, and
             ' any other result closes without saving.
-            dlg = ShowWarning(FormWarning.enumWarning.UpdateConfirm, Me)
+            dlg = ShowWarning(FormWarning.enumWarning.EQClose, Me)
 
             If dlg = DialogResult.OK Then
                 Me.SetEqData()

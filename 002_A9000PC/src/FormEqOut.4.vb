@@ -74,7 +74,7 @@ Partial Public Class FormEqOut
 		End If
 
 		Dim ret As DialogResult = _
-		ShowWarning(FormWarning.enumWarning.WARNING_EQSAVE_DLG, Me)
+		ShowWarning(FormWarning.enumWarning.EQClose, Me)
 
 		' OK saves and closes, and No keeps the form open. Any other result closes the form and
 		' discards the edits.

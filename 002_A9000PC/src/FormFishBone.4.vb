@@ -33,7 +33,7 @@ Partial Public Class FormFishBone
             ' OK keeps the form open and runs Save/Load instead of closing, so the user has to
             ' close again afterwards. No keeps the form open as it is. Any other result lets the
             ' close go ahead and drops the edits.
-            Dim ret As DialogResult = ShowWarning(FormWarning.enumWarning.Warn607, Me)
+            Dim ret As DialogResult = ShowWarning(FormWarning.enumWarning.IOConfClose, Me)
             If (ret = Windows.Forms.DialogResult.OK) Then
                 e.Cancel = True
                 'Save&Loadボタンを実行

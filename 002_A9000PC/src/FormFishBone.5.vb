@@ -428,7 +428,7 @@ Err_Renamed:
             If m_SetData.SceneIndex >= 0 And m_SetData.SceneIndex <= 31 Then
 
                 LabelSceneNo.Text = (m_SetData.SceneIndex + 1).ToString()
-                LabelSceneName.Text = m_SetData.Scenes(m_SetData.SceneIndex)
+                LabelSceneName.Text = m_SetData.Scenes.Name(m_SetData.SceneIndex)
 
             End If
 
@@ -443,7 +443,7 @@ Err_Renamed:
 
 Err_Renamed:
 
-        MsgBox("ERROR:UpdateSceneName scene index=" & m_SetData.SceneIndex & ", name=" & m_SetData.Scenes(m_SetData.SceneIndex))
+        MsgBox("ERROR:UpdateSceneName scene index=" & m_SetData.SceneIndex & ", name=" & m_SetData.Scenes.Name(m_SetData.SceneIndex))
 
 
     End Sub

@@ -13,12 +13,6 @@ Imports EnumLanguage
 Partial Public Class FormVolumeIn
     Inherits System.Windows.Forms.Form
 
-    Const VOL_Y_MIN As Integer = 467
-    ''' <summary>
-    ''' Screen Y grows downward, so VOL_Y_MAX (224) is the top of travel, at level 161, and
-    ''' VOL_Y_MIN (467) is the bottom.
-    ''' </summary>
-    Const VOL_Y_MAX As Integer = 224
 
     'ドラッグによって取得した座標
 

@@ -251,10 +251,10 @@ Public Class ClassInputsData
     End Sub
 
     ''' <summary>
-    ''' The default property is SlotNo, so inputs(i) returns a slot number, not the channel; use
-    ''' Item(i) to get the ClassInputData. Out-of-range reads give 0.
+    ''' Slot that carries input idx: 0-7 for a slot, 8 for the main body, 9 for none. Out-of-range
+    ''' reads give 0.
     ''' </summary>
-    Default Property SlotNo(ByVal idx As Integer) As Integer
+    Property SlotNo(ByVal idx As Integer) As Integer
         Get
             If (idx >= LBound(m_SlotNo) And idx <= UBound(m_SlotNo)) Then
                 SlotNo = m_SlotNo(idx)
@@ -279,10 +279,11 @@ Public Class ClassInputsData
         End Set
     End Property
     ''' <summary>
-    ''' An out-of-range read gives Nothing. The setter stores the reference, so the slot then shares
-    ''' that object with the caller, and Copy and Equal need it to be non-Nothing.
+    ''' Default property, so inputs(i) returns the ClassInputData of input i. An out-of-range read
+    ''' gives Nothing. The setter stores the reference, so the slot then shares that object with the
+    ''' caller, and Copy and Equal need it to be non-Nothing.
     ''' </summary>
-    Property Item(ByVal idx As Integer) As ClassInputData
+    Default Property Item(ByVal idx As Integer) As ClassInputData
         Get
             If (idx >= LBound(m_Item) And idx <= UBound(m_Item)) Then
                 Item = m_Item(idx)

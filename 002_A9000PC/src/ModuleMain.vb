@@ -9,7 +9,7 @@ Module ModuleMain
         ' ShowDialog blocks until the splash closes, so the config window is created first but
         ' shown only afterwards.
         objSplash.ShowDialog()
-        Application.Run(objMacroEdit)
+        System.Windows.Forms.Application.Run(objMacroEdit)
     End Sub
 
     '

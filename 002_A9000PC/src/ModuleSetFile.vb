@@ -1014,7 +1014,7 @@ Partial Module ModuleSetFile
 	End Sub
 
 	Private Sub ReadMixSceneName(ByRef br As System.IO.BinaryReader, ByRef sdat As String)
-		sdat = New String(br.ReadChars(SCENE_NAME_SIZE))
+		sdat = New String(br.ReadChars(SCENE_NAME_SIZE)).TrimEnd(ControlChars.NullChar)
 	End Sub
 
 	Private Sub ReadMixDucker(ByRef br As System.IO.BinaryReader, ByRef sdat As ClassInputData)
@@ -1123,11 +1123,11 @@ Partial Module ModuleSetFile
 	End Sub
 
 	Private Sub ReadInName(ByRef br As System.IO.BinaryReader, ByRef sdat As String)
-		sdat = New String(br.ReadChars(INPUT_NAME_SIZE))
+		sdat = New String(br.ReadChars(INPUT_NAME_SIZE)).TrimEnd(ControlChars.NullChar)
 	End Sub
 
 	Private Sub ReadOutName(ByRef br As System.IO.BinaryReader, ByRef sdat As String)
-		sdat = New String(br.ReadChars(OUTPUT_NAME_SIZE))
+		sdat = New String(br.ReadChars(OUTPUT_NAME_SIZE)).TrimEnd(ControlChars.NullChar)
 	End Sub
 
 	Private Sub ReadVoxTime(ByRef br As System.IO.BinaryReader, ByRef sdat As ClassInputsData)
@@ -2092,7 +2092,7 @@ Partial Module ModuleSetFile
 			bw.Write(.All)
 			unlock = STS_ON
 			For ch = 0 To INPUT_MAX - 1
-				If (Not .Item(ch)) Then
+				If (Not .Input(ch)) Then
 					' パネルオレンジ
 					unlock = STS_OFF
 					Exit For
@@ -2100,7 +2100,7 @@ Partial Module ModuleSetFile
 			Next ch
 			bw.Write(CByte(unlock))
 			For ch = 0 To INPUT_MAX - 1
-				bw.Write(.Item(ch))
+				bw.Write(.Input(ch))
 			Next ch
 
 			unlock = STS_ON

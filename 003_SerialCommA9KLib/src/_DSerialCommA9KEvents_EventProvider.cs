@@ -188,7 +188,7 @@ namespace SerialCommA9KLib {
         /// does not run a second time.
         /// </summary>
         public void Dispose() {
-            this.Finalize();
+            this.Teardown();
             System.GC.SuppressFinalize(this);
         }
     }
