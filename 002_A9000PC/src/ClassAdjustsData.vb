@@ -3,6 +3,24 @@
 ''' bytes.
 ''' </summary>
 Public Class ClassAdjustData
+    ''' <summary>
+    ''' Command codes, one per setting, built by the dialogs' Adjust... methods. The first data
+    ''' byte is the channel: 0-7 for In1-In8 and 8-15 for Out1-Out8 (GeneralConst.InputChIndex /
+    ''' OutputChIndex plus the index), so an input and an output share a code.
+    ''' </summary>
+    Public Const CMD_PHANTOM_POWER As Byte = &H1        'ch, on(1)/off(0)
+    Public Const CMD_FADER_GAIN As Byte = &H2           'ch, level 0-161
+    Public Const CMD_TONE_BASS As Byte = &H3            'ch, bass 0-24
+    Public Const CMD_TONE_TREBLE As Byte = &H4          'ch, treble 0-24
+    Public Const CMD_LOUDNESS As Byte = &H5             'ch, on(1)/off(0)
+    Public Const CMD_SENSITIVITY As Byte = &H6          'ch, sensitivity 0-8
+    Public Const CMD_EQ As Byte = &H7                   'ch, band 0-9, gain, q, freq
+    Public Const CMD_EQ_OFF As Byte = &H8               'ch, band 0-9, gain, q, freq
+    Public Const CMD_FILTER_HPF As Byte = &H9           'ch, hpf 0(off)-14
+    Public Const CMD_FILTER_LPF As Byte = &HA           'ch, lpf 0-7, 8(off)
+    Public Const CMD_SPEAKER_EQ As Byte = &HB           'ch, speaker eq 0-15
+    Public Const CMD_CROSSPOINT_GAIN As Byte = &HC      'input ch, output ch, level 0-161
+
     Private m_Command As Byte
     Private m_DataLength As Byte
     Private m_Data(15) As Byte

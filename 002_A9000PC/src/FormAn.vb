@@ -32,6 +32,17 @@ Public Class FormAn
     'MONITOR OUT出力チャンネル
     Private m_MonitorOutItems As String()
 
+    ''' <summary>
+    ''' Channel counts and the stored output positions: OutputCh and MonitorOut hold 0 to 7 for
+    ''' Out1 to Out8 (OUTPUT_CH_1 upwards), and MonitorOut 8 (OUTPUT_CH_MAX) is Off.
+    ''' </summary>
+    Private Enum ChConst As Integer
+        MAX_INPUT = 8
+        MAX_OUTPUT = 8
+        OUTPUT_CH_1 = 0
+        OUTPUT_CH_MAX = 8
+    End Enum
+
 #Region " コンストラクタ "
 
     ''' <summary>

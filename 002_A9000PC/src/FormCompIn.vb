@@ -64,7 +64,7 @@ Public Class FormCompIn
             m_SetData.Inputs(LinkIdx).D001.Compressor.Depth = Value
 
             ' ステレオリンク中なら
-            If m_SetData.Mode = A9KMode.StereoMix And m_SetData.Inputs.StereoLink(LinkIdx) Then
+            If m_SetData.Mode = ClassSetData.enumMODE.Mixer And m_SetData.Inputs.StereoLink(LinkIdx) Then
                 ' リンク先も更新する
                 m_SetData.Inputs(LinkIdx + 1).D001.Compressor.Depth = Value
                 ' Refreshes the partner combo, which is disabled while linked, so it shows the
@@ -179,7 +179,7 @@ Err_:
             Visible = True
 
             ' ステレオリンクの場合
-            If m_SetData.Mode = A9KMode.StereoMix And (idx Mod 2 <> 0) And m_SetData.Inputs.StereoLink(idx) Then
+            If m_SetData.Mode = ClassSetData.enumMODE.Mixer And (idx Mod 2 <> 0) And m_SetData.Inputs.StereoLink(idx) Then
                 Enable = False
             End If
         End If

@@ -201,6 +201,25 @@ Partial Public Class FormConfig
 
     End Sub
 
+    Private Sub ComboBoxModule_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBoxModule1.SelectedIndexChanged, ComboBoxModule2.SelectedIndexChanged, ComboBoxModule3.SelectedIndexChanged, ComboBoxModule4.SelectedIndexChanged, ComboBoxModule5.SelectedIndexChanged, ComboBoxModule6.SelectedIndexChanged, ComboBoxModule7.SelectedIndexChanged, ComboBoxModule8.SelectedIndexChanged
+
+        Dim cmb As ComboBox = CType(sender, ComboBox)
+        If cmb.SelectedIndex < 0 Then Exit Sub
+        Dim index As Integer = GetStringNumber(cmb.Name) - 1
+        ' The item's position in m_ModuleItems is the module code, as SetModuleComboBox lists them.
+        Dim sel As Integer = Array.IndexOf(m_ModuleItems, cmb.SelectedItem)
+        If m_SetData.SlotModule(index) <> sel Then
+            'スロットのモジュール
+            m_SetData.SlotModule(index) = sel
+            ' The channels are laid out again, and the display shows the slot button, the module
+            ' lists and the channels of the new layout.
+            m_SetData.DevelopSlotSetModule()
+
+            UpdateDisplay()
+        End If
+
+    End Sub
+
     Private Sub ButtonSlot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSlot7.Click, ButtonSlot6.Click, ButtonSlot5.Click, ButtonSlot4.Click, ButtonSlot3.Click, ButtonSlot2.Click, ButtonSlot1.Click, ButtonSlot8.Click
 
         Dim btn As Button = CType(sender, Button)
@@ -406,6 +425,29 @@ Partial Public Class FormConfig
 
         '下段論理にてスロットを選択する
         UpdatePanelSlot(slot - 1)
+
+    End Sub
+
+    Private Sub CheckBoxKeyAll_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxKeyAll.CheckedChanged
+
+        Dim chk As CheckBox = CType(sender, CheckBox)
+
+        If m_SetData.Keylock.All <> chk.Checked Then
+            m_SetData.Keylock.All = chk.Checked
+            ' The other key boxes can be changed only while All is off.
+            UpdateKeylockAll()
+        End If
+
+    End Sub
+
+    Private Sub CheckBoxKeyIn_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBoxKeyIn1.CheckedChanged, CheckBoxKeyIn2.CheckedChanged, CheckBoxKeyIn3.CheckedChanged, CheckBoxKeyIn4.CheckedChanged, CheckBoxKeyIn5.CheckedChanged, CheckBoxKeyIn6.CheckedChanged, CheckBoxKeyIn7.CheckedChanged, CheckBoxKeyIn8.CheckedChanged
+
+        Dim chk As CheckBox = CType(sender, CheckBox)
+        Dim index As Integer = GetStringNumber(chk.Name) - 1
+
+        If m_SetData.Keylock.Input(index) <> chk.Checked Then
+            m_SetData.Keylock.Input(index) = chk.Checked
+        End If
 
     End Sub
 

@@ -107,8 +107,8 @@ Partial Public Class FormConfig
         'モデルアイテム
         ReDim m_ModelItems(6)
         ' Each model's list position is its m_Model value. UpdateModelSelect sets SelectedIndex =
-        ' m_Model, and SetMatrixSubModeComboBox compares m_Model with ModelIndex, so this order
-        ' must follow ModelIndex. There are seven entries, so a valid m_Model is 0 to 6.
+        ' m_Model, and SetMatrixSubModeComboBox compares m_Model with enumMODEL, so this order
+        ' must follow enumMODEL. There are seven entries, so a valid m_Model is 0 to 6.
         m_ModelItems(0) = res.GetString("M9000")
         m_ModelItems(1) = res.GetString("A9060DH")
         m_ModelItems(2) = res.GetString("A9120DH")
@@ -133,8 +133,8 @@ Partial Public Class FormConfig
 
         'スロットモジュールアイテム
         ReDim m_ModuleItems(6)
-        ' Read through ModuleIndex values and matched by text in the slot combos. The order must
-        ' follow ModuleIndex, with None last at 6.
+        ' Read through the module codes (GeneralConst.Module*) and matched by text in the slot
+        ' combos. The order must follow those codes, with None last at 6.
         m_ModuleItems(0) = res.GetString("D001")
         m_ModuleItems(1) = res.GetString("AN001")
         m_ModuleItems(2) = res.GetString("ZP001")
@@ -310,9 +310,9 @@ ErrorHandler:
         ' Module values from m_SetData.SlotModule are used directly as positions in m_ModuleItems, so
         ' the two must keep the same order.
         modname = m_ModuleItems(m_SetData.SlotModule(idx))
-        ' The button shows a different resource string for Mod900 ("900Mod") than the module list
-        ' does ("900Module").
-        If m_SetData.SlotModule(idx) = ModuleIndex.Mod900 Then modname = res.GetString("900Mod")
+        ' The button shows a different resource string for the 900 module ("900Mod") than the
+        ' module list does ("900Module").
+        If m_SetData.SlotModule(idx) = GeneralConst.ModuleM900 Then modname = res.GetString("900Mod")
 
         ' The button text has two lines, slot number then module name. Slot index 0 reads the key
         ' "ButtonNo1".
@@ -790,7 +790,7 @@ ErrorHandler:
         ' BgmPage needs at least one ZP001 module among the slots. On failure CheckData is not
         ' called and False is returned, but the slots have already been through
         ' CheckSlotSetModule.
-        If m_SetData.SubMode = MatrixSubModeIndex.BgmPage And m_SetData.SlotSetModuleCount(ModuleIndex.Zp001) = 0 Then
+        If m_SetData.SubMode = MatrixSubModeIndex.BgmPage And m_SetData.SlotSetModuleCount(GeneralConst.ModuleZp001) = 0 Then
             'BGMページなのにZP001設定無し
             msg = res.GetString("MessageSetZp001")
             MessageBox.Show(msg, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -853,10 +853,10 @@ ErrorHandler:
                 'マトリクスモードの場合
 
                 Select Case m_Model
-                    Case ModelIndex.A9060DH, ModelIndex.A9120DH, ModelIndex.A9120DL, ModelIndex.M9000
+                    Case enumMODEL.A9060DH, enumMODEL.A9120DH, enumMODEL.A9120DL, enumMODEL.M9000
                         .Items.Add(m_SubModeItems(MatrixSubModeIndex.Normal))
                         .Items.Add(m_SubModeItems(MatrixSubModeIndex.BgmPage))
-                    Case ModelIndex.A9060S, ModelIndex.A9120S, ModelIndex.A9240SH
+                    Case enumMODEL.A9060S, enumMODEL.A9120S, enumMODEL.A9240SH
                         .Items.Add(m_SubModeItems(MatrixSubModeIndex.Normal))
                         .Items.Add(m_SubModeItems(MatrixSubModeIndex.SingleOut))
                 End Select

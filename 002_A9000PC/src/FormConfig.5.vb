@@ -20,6 +20,17 @@ Partial Public Class FormConfig
         A9240SH = 6
     End Enum
 
+    'モード(ClassSetData.Mode)
+    Private Const MatrixModeIndex As Integer = ClassSetData.enumMODE.Matrix
+    Private Const MixerModeIndex As Integer = ClassSetData.enumMODE.Mixer
+
+    'マトリクスサブモード(ClassSetData.SubMode)
+    Private Enum MatrixSubModeIndex
+        Normal = GeneralConst.SubModeOrigin
+        SingleOut = GeneralConst.SubModeNetwork1
+        BgmPage = GeneralConst.SubModeNetwork2
+    End Enum
+
     'Set画面のキー入力用ロジック（スロット）
 
     '通信オープン/クローズ
@@ -63,6 +74,23 @@ Partial Public Class FormConfig
             .EndUpdate()
         End With
     End Sub
+
+    '*******************************************************************************
+    '機能　スロットのモジュールリストに載せるかの判定
+    '引数　idx As Integer : スロットインデックス(0～7), mdl : モジュール
+    '戻値　True : 載せる
+    '備考　作業エリア(m_WrkSetData)のスロットにモジュールを仮に置き、配置規則で残るかを見る
+    '*******************************************************************************
+    Private Function CheckSlotModuleList(ByVal idx As Integer, ByVal mdl As ModuleCommon.enumMODULE) As Boolean
+        Dim old As Integer = m_WrkSetData.SlotModule(idx)
+
+        m_WrkSetData.SlotModule(idx) = mdl
+        ' CheckSlotSetModule empties the slot when the module breaks the placement rules.
+        m_WrkSetData.CheckSlotSetModule(idx)
+        CheckSlotModuleList = (m_WrkSetData.SlotModule(idx) = mdl)
+        ' The slot gets its module back, so the next check sees the slots as they are.
+        m_WrkSetData.SlotModule(idx) = old
+    End Function
 #End Region
 #End Region
 
@@ -393,6 +421,48 @@ Partial Public Class FormConfig
         CheckChangeSubMode = ret
     End Function
 
+    '*******************************************************************************
+    '機能　モード変更でスロットの設定が失われないかの判定
+    '引数　idx As Integer : スロットインデックス(0～7)
+    '戻値　True : 失われない
+    '備考　モード変更は全スロットを空にするので、空きスロットだけが失われない
+    '*******************************************************************************
+    Private Function IsKeep(ByVal idx As Integer) As Boolean
+        IsKeep = (m_SetData.SlotModule(idx) = GeneralConst.ModuleNone)
+    End Function
+
+#End Region
+
+#Region "入力チェック"
+    '*******************************************************************************
+    '機能　名称の禁則文字の削除
+    '引数　name As String : 名称(削除後の名称を返す)
+    '備考　名称はASCIIでファイルに書かれるので、表示可能なASCII文字だけを残す
+    '*******************************************************************************
+    Private Sub CheckName(ByRef name As String)
+        Dim i As Integer
+        Dim s As String = ""
+
+        For i = 0 To name.Length - 1
+            If name.Chars(i) >= " "c And name.Chars(i) <= "~"c Then s = s & name.Chars(i)
+        Next i
+        name = s
+    End Sub
+
+    '*******************************************************************************
+    '機能　パスワードの禁則文字の削除
+    '引数　pwd As String : パスワード(削除後のパスワードを返す)
+    '備考　パスワードは1～8の数字4桁(桁数はTextBoxPasswordのMaxLength)
+    '*******************************************************************************
+    Private Sub CheckPassword(ByRef pwd As String)
+        Dim i As Integer
+        Dim s As String = ""
+
+        For i = 0 To pwd.Length - 1
+            If pwd.Chars(i) >= "1"c And pwd.Chars(i) <= "8"c Then s = s & pwd.Chars(i)
+        Next i
+        pwd = s
+    End Sub
 #End Region
 
 

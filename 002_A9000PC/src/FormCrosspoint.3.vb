@@ -101,6 +101,59 @@ Partial Public Class FormCrosspoint
         End If
     End Sub
 
+    Private Sub PictureBoxInOut_Click(ByVal sender As Object, ByVal e As System.EventArgs) _
+        Handles PictureBoxInOut11.Click, PictureBoxInOut12.Click, PictureBoxInOut13.Click, PictureBoxInOut14.Click, _
+                PictureBoxInOut15.Click, PictureBoxInOut16.Click, PictureBoxInOut17.Click, PictureBoxInOut18.Click, _
+                PictureBoxInOut21.Click, PictureBoxInOut22.Click, PictureBoxInOut23.Click, PictureBoxInOut24.Click, _
+                PictureBoxInOut25.Click, PictureBoxInOut26.Click, PictureBoxInOut27.Click, PictureBoxInOut28.Click, _
+                PictureBoxInOut31.Click, PictureBoxInOut32.Click, PictureBoxInOut33.Click, PictureBoxInOut34.Click, _
+                PictureBoxInOut35.Click, PictureBoxInOut36.Click, PictureBoxInOut37.Click, PictureBoxInOut38.Click, _
+                PictureBoxInOut41.Click, PictureBoxInOut42.Click, PictureBoxInOut43.Click, PictureBoxInOut44.Click, _
+                PictureBoxInOut45.Click, PictureBoxInOut46.Click, PictureBoxInOut47.Click, PictureBoxInOut48.Click, _
+                PictureBoxInOut51.Click, PictureBoxInOut52.Click, PictureBoxInOut53.Click, PictureBoxInOut54.Click, _
+                PictureBoxInOut55.Click, PictureBoxInOut56.Click, PictureBoxInOut57.Click, PictureBoxInOut58.Click, _
+                PictureBoxInOut61.Click, PictureBoxInOut62.Click, PictureBoxInOut63.Click, PictureBoxInOut64.Click, _
+                PictureBoxInOut65.Click, PictureBoxInOut66.Click, PictureBoxInOut67.Click, PictureBoxInOut68.Click, _
+                PictureBoxInOut71.Click, PictureBoxInOut72.Click, PictureBoxInOut73.Click, PictureBoxInOut74.Click, _
+                PictureBoxInOut75.Click, PictureBoxInOut76.Click, PictureBoxInOut77.Click, PictureBoxInOut78.Click, _
+                PictureBoxInOut81.Click, PictureBoxInOut82.Click, PictureBoxInOut83.Click, PictureBoxInOut84.Click, _
+                PictureBoxInOut85.Click, PictureBoxInOut86.Click, PictureBoxInOut87.Click, PictureBoxInOut88.Click
+        If m_SetData Is Nothing Then Return
+
+        Dim no As Integer
+        Dim oldNo As Integer
+
+        ' The name ends in the point's input and output numbers, both 1-based, which is the
+        ' packing of m_SettingNo: PictureBoxInOut35 is input index 2, output index 4.
+        no = GetStringNumber(CType(sender, PictureBox).Name)
+        If no = m_SettingNo Then Return
+
+        oldNo = m_SettingNo
+        m_SettingNo = no
+        ' The point that loses the selection look and the one that takes it are redrawn, and the
+        ' gain fader shows the chosen point's level. UpdateCrossPoint ignores the 0 of no choice.
+        UpdateCrossPoint(CInt(oldNo \ 10) - 1, CInt(oldNo Mod 10) - 1)
+        UpdateCrossPoint(CInt(no \ 10) - 1, CInt(no Mod 10) - 1)
+        UpdateCrossPointGain(m_SettingNo)
+    End Sub
+
+    Private Sub PictureBoxInTick_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBoxSetTick.MouseDown
+        If m_SetData Is Nothing Then Return
+
+        ' A left press on the tick starts the drag. The point is kept in the tick's own
+        ' coordinates; GetDragSetLevelValue moves the tick by the pointer's offset from it.
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            m_MousePoint = New Point(e.X, e.Y)
+            m_IsDragging = True
+        End If
+    End Sub
+
+    Private Sub PanelCrossPointGain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PanelCrossPointGain.MouseDown
+        ' The Click that follows reads this point, in the panel's coordinates, to tell whether the
+        ' press fell above or below the tick.
+        m_MousePoint = New Point(e.X, e.Y)
+    End Sub
+
     Private Sub PictureBoxInTick_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBoxSetTick.MouseMove
         If m_SetData Is Nothing Then Return
 
@@ -489,7 +542,7 @@ ExceptionHandler:
         ' value.
         Const SLOPE As Double = 0.9074074074074074
         fader = 161 - CInt((PictureBoxSetTick.Location.Y + pt.Y - _
-                            m_MousePoint.X - SET_LEVEL_Y_MAX) / SLOPE)
+                            m_MousePoint.Y - SET_LEVEL_Y_MAX) / SLOPE)
 
         ' The result is clamped to the fader range 0 to 161.
         If fader < 0 Then
@@ -581,6 +634,21 @@ ExceptionHandler:
             level = CInt(-70 + (fader - 1) * 0.5)
             labelInDb(idx).Text = level.ToString & objMessage.GetString("Db")
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Queues one ADJUST command on m_AdjustData: the input channel (0-7), the output channel
+    ''' (OutputChIndex 8 plus the output index) and the level 0-161.
+    ''' </summary>
+    Private Sub AdjustCrossPointGain(ByVal inidx As Integer, ByVal outidx As Integer, ByVal level As Integer)
+        Dim dat As New ClassAdjustData
+
+        dat.Command = ClassAdjustData.CMD_CROSSPOINT_GAIN
+        dat.DataLength = 3
+        dat.Data(0) = CByte(GeneralConst.InputChIndex + inidx)
+        dat.Data(1) = CByte(GeneralConst.OutputChIndex + outidx)
+        dat.Data(2) = CByte(level)
+        m_AdjustData.AddData(dat)
     End Sub
 
     Public Property SetData() As ClassSetData

@@ -176,7 +176,7 @@ Public Class FormDelay
 
             ' The odd channel of a stereo-linked pair follows its partner, so its box is shown but
             ' disabled.
-            If m_SetData.Mode = MODE_TYPE.STEREO_LINK And idx Mod 2 <> 0 And m_SetData.Outputs.StereoLink(idx) Then
+            If m_SetData.Mode = ClassSetData.enumMODE.Mixer And idx Mod 2 <> 0 And m_SetData.Outputs.StereoLink(idx) Then
                 _enable = False
             End If
         End If

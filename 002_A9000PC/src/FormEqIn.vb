@@ -5,6 +5,11 @@ Partial Public Class FormEqIn
     Private Const VER_CELL_MAX As Int32 = 5
     Private Const CELL_HEIGHT_SIZE As Int32 = 22
 
+    ''' <summary> Operation mode (m_SetData.Mode) in which inputs can be stereo linked </summary>
+    Private Enum ENUM_OP_MODE As Integer
+        Stereo = ClassSetData.enumMODE.Mixer
+    End Enum
+
     ''' <summary> Receive BUTTON INDEX </summary>
     Private m_Index As Int32
     ''' <summary>

@@ -869,6 +869,9 @@ error_handler:
 				'選択項目と表示項目設定
 				cmb(idx).SelectedItem = _
 				m_FreqItems(m_EqWork.Item(idx).Freq)
+				' A slot just turned into HPF or LPF can keep a frequency outside that filter's
+				' list; it then takes the list's first entry, which the Freq handler stores.
+				If cmb(idx).SelectedIndex < 0 Then cmb(idx).SelectedIndex = 0
 
 				cmb(idx).Visible = True
 
@@ -1459,6 +1462,108 @@ error_handler:
 		GetTypeMax = nm
 
 	End Function
+
+#End Region
+
+#Region "Adjust Procedures"
+
+	''' <summary>
+	''' Each queues one ADJUST command on m_AdjustData. The channel byte of an output is
+	''' OutputChIndex (8) plus its index, so Out1 is 8; band is the PEQ slot 0 to 9.
+	''' </summary>
+	Private Sub AdjustEqSetting( _
+	ByVal idx As Integer, _
+	ByVal band As Integer, _
+	ByVal gain As Integer, _
+	ByVal q As Integer, _
+	ByVal freq As Integer)
+
+		Dim dat As New ClassAdjustData
+
+		dat.Command = ClassAdjustData.CMD_EQ
+		dat.DataLength = 5
+		dat.Data(0) = CByte(GeneralConst.OutputChIndex + idx)
+		dat.Data(1) = CByte(band)
+		dat.Data(2) = CByte(gain)
+		dat.Data(3) = CByte(q)
+		dat.Data(4) = CByte(freq)
+		m_AdjustData.AddData(dat)
+
+	End Sub
+
+	''' <summary>
+	''' One PEQ band while no PEQ is set.
+	''' </summary>
+	Private Sub AdjustEqOffSetting( _
+	ByVal idx As Integer, _
+	ByVal band As Integer, _
+	ByVal gain As Integer, _
+	ByVal q As Integer, _
+	ByVal freq As Integer)
+
+		Dim dat As New ClassAdjustData
+
+		dat.Command = ClassAdjustData.CMD_EQ_OFF
+		dat.DataLength = 5
+		dat.Data(0) = CByte(GeneralConst.OutputChIndex + idx)
+		dat.Data(1) = CByte(band)
+		dat.Data(2) = CByte(gain)
+		dat.Data(3) = CByte(q)
+		dat.Data(4) = CByte(freq)
+		m_AdjustData.AddData(dat)
+
+	End Sub
+
+	''' <summary>
+	''' High-pass: 0 off, 1 to 14.
+	''' </summary>
+	Private Sub AdjustFilterSettingHpf( _
+	ByVal idx As Integer, _
+	ByVal hpf As Integer)
+
+		Dim dat As New ClassAdjustData
+
+		dat.Command = ClassAdjustData.CMD_FILTER_HPF
+		dat.DataLength = 2
+		dat.Data(0) = CByte(GeneralConst.OutputChIndex + idx)
+		dat.Data(1) = CByte(hpf)
+		m_AdjustData.AddData(dat)
+
+	End Sub
+
+	''' <summary>
+	''' Low-pass: 0 to 7, 8 off.
+	''' </summary>
+	Private Sub AdjustFilterSettingLpf( _
+	ByVal idx As Integer, _
+	ByVal lpf As Integer)
+
+		Dim dat As New ClassAdjustData
+
+		dat.Command = ClassAdjustData.CMD_FILTER_LPF
+		dat.DataLength = 2
+		dat.Data(0) = CByte(GeneralConst.OutputChIndex + idx)
+		dat.Data(1) = CByte(lpf)
+		m_AdjustData.AddData(dat)
+
+	End Sub
+
+	''' <summary>
+	''' Speaker EQ: 0 to 15, the index into m_SpeakerEqItems.
+	''' </summary>
+	Private Sub AdjustSpeakerEqSetting( _
+	ByVal idx As Integer, _
+	ByVal spkeq As Integer)
+
+		Dim dat As New ClassAdjustData
+
+		dat.Command = ClassAdjustData.CMD_SPEAKER_EQ
+		dat.DataLength = 2
+		dat.Data(0) = CByte(GeneralConst.OutputChIndex + idx)
+		dat.Data(1) = CByte(spkeq)
+		m_AdjustData.AddData(dat)
+
+	End Sub
 
 #End Region
 

@@ -227,6 +227,82 @@ Partial Public Class FormEvent
         Next
     End Sub
 
+    Private Sub ComboBoxUse_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBoxUse1.SelectedIndexChanged, ComboBoxUse2.SelectedIndexChanged, ComboBoxUse3.SelectedIndexChanged, ComboBoxUse4.SelectedIndexChanged, ComboBoxUse5.SelectedIndexChanged, ComboBoxUse6.SelectedIndexChanged, ComboBoxUse7.SelectedIndexChanged, ComboBoxUse8.SelectedIndexChanged, ComboBoxUse9.SelectedIndexChanged, ComboBoxUse10.SelectedIndexChanged, ComboBoxUse11.SelectedIndexChanged, ComboBoxUse12.SelectedIndexChanged, ComboBoxUse13.SelectedIndexChanged, ComboBoxUse14.SelectedIndexChanged, ComboBoxUse15.SelectedIndexChanged, ComboBoxUse16.SelectedIndexChanged, ComboBoxUse17.SelectedIndexChanged, ComboBoxUse18.SelectedIndexChanged, ComboBoxUse19.SelectedIndexChanged, ComboBoxUse20.SelectedIndexChanged, ComboBoxUse21.SelectedIndexChanged, ComboBoxUse22.SelectedIndexChanged, ComboBoxUse23.SelectedIndexChanged, ComboBoxUse24.SelectedIndexChanged, ComboBoxUse25.SelectedIndexChanged, ComboBoxUse26.SelectedIndexChanged, ComboBoxUse27.SelectedIndexChanged, ComboBoxUse28.SelectedIndexChanged, ComboBoxUse29.SelectedIndexChanged, ComboBoxUse30.SelectedIndexChanged, ComboBoxUse31.SelectedIndexChanged, ComboBoxUse32.SelectedIndexChanged
+        If m_SetData Is Nothing Then Return
+
+        Dim ComboBox As System.Windows.Forms.ComboBox = DirectCast(sender, System.Windows.Forms.ComboBox)
+        Dim num As Integer = GetStringNumber(ComboBox.Name)
+
+        Dim eidx As Integer = num - 1
+        If ComboBox.SelectedIndex < 0 Then Exit Sub
+        ' Index 0 to 3 is None, Route, BgmEnd and Base.
+        Dim idx As Integer = Array.IndexOf(m_EventUseItems, ComboBox.SelectedItem)
+        If m_SetData.Events(eidx).Use = idx Then Exit Sub
+
+        m_SetData.Events(eidx).Use = idx
+        ' A new use starts without a trigger, with the level signal and no busy input, as a new
+        ' trigger does. The trigger lists differ by use (no None for 2, Vox only for 1), and the
+        ' trigger of an event in use reserves its contact input, so an old trigger is not carried
+        ' over.
+        m_SetData.Events(eidx).Trigger = 0              'NONE
+        m_SetData.Events(eidx).Signal = 0               'L-LEVEL
+        m_SetData.Events(eidx).BusyInput = 0            'OFF
+
+        ' The use decides which controls of this row are shown, which events Power On and the
+        ' Base events' selections may name, and the reservation marks in the other rows' trigger
+        ' lists, so the whole form is redrawn.
+        UpdateDisplay()
+    End Sub
+
+    Private Sub PictureBoxInOut_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBoxInOut011.Click, PictureBoxInOut012.Click, PictureBoxInOut013.Click, PictureBoxInOut014.Click, PictureBoxInOut015.Click, PictureBoxInOut016.Click, PictureBoxInOut017.Click, PictureBoxInOut018.Click, _
+            PictureBoxInOut021.Click, PictureBoxInOut022.Click, PictureBoxInOut023.Click, PictureBoxInOut024.Click, PictureBoxInOut025.Click, PictureBoxInOut026.Click, PictureBoxInOut027.Click, PictureBoxInOut028.Click, _
+            PictureBoxInOut031.Click, PictureBoxInOut032.Click, PictureBoxInOut033.Click, PictureBoxInOut034.Click, PictureBoxInOut035.Click, PictureBoxInOut036.Click, PictureBoxInOut037.Click, PictureBoxInOut038.Click, _
+            PictureBoxInOut041.Click, PictureBoxInOut042.Click, PictureBoxInOut043.Click, PictureBoxInOut044.Click, PictureBoxInOut045.Click, PictureBoxInOut046.Click, PictureBoxInOut047.Click, PictureBoxInOut048.Click, _
+            PictureBoxInOut051.Click, PictureBoxInOut052.Click, PictureBoxInOut053.Click, PictureBoxInOut054.Click, PictureBoxInOut055.Click, PictureBoxInOut056.Click, PictureBoxInOut057.Click, PictureBoxInOut058.Click, _
+            PictureBoxInOut061.Click, PictureBoxInOut062.Click, PictureBoxInOut063.Click, PictureBoxInOut064.Click, PictureBoxInOut065.Click, PictureBoxInOut066.Click, PictureBoxInOut067.Click, PictureBoxInOut068.Click, _
+            PictureBoxInOut071.Click, PictureBoxInOut072.Click, PictureBoxInOut073.Click, PictureBoxInOut074.Click, PictureBoxInOut075.Click, PictureBoxInOut076.Click, PictureBoxInOut077.Click, PictureBoxInOut078.Click, _
+            PictureBoxInOut081.Click, PictureBoxInOut082.Click, PictureBoxInOut083.Click, PictureBoxInOut084.Click, PictureBoxInOut085.Click, PictureBoxInOut086.Click, PictureBoxInOut087.Click, PictureBoxInOut088.Click, _
+            PictureBoxInOut091.Click, PictureBoxInOut092.Click, PictureBoxInOut093.Click, PictureBoxInOut094.Click, PictureBoxInOut095.Click, PictureBoxInOut096.Click, PictureBoxInOut097.Click, PictureBoxInOut098.Click, _
+            PictureBoxInOut101.Click, PictureBoxInOut102.Click, PictureBoxInOut103.Click, PictureBoxInOut104.Click, PictureBoxInOut105.Click, PictureBoxInOut106.Click, PictureBoxInOut107.Click, PictureBoxInOut108.Click, _
+            PictureBoxInOut111.Click, PictureBoxInOut112.Click, PictureBoxInOut113.Click, PictureBoxInOut114.Click, PictureBoxInOut115.Click, PictureBoxInOut116.Click, PictureBoxInOut117.Click, PictureBoxInOut118.Click, _
+            PictureBoxInOut121.Click, PictureBoxInOut122.Click, PictureBoxInOut123.Click, PictureBoxInOut124.Click, PictureBoxInOut125.Click, PictureBoxInOut126.Click, PictureBoxInOut127.Click, PictureBoxInOut128.Click, _
+            PictureBoxInOut131.Click, PictureBoxInOut132.Click, PictureBoxInOut133.Click, PictureBoxInOut134.Click, PictureBoxInOut135.Click, PictureBoxInOut136.Click, PictureBoxInOut137.Click, PictureBoxInOut138.Click, _
+            PictureBoxInOut141.Click, PictureBoxInOut142.Click, PictureBoxInOut143.Click, PictureBoxInOut144.Click, PictureBoxInOut145.Click, PictureBoxInOut146.Click, PictureBoxInOut147.Click, PictureBoxInOut148.Click, _
+            PictureBoxInOut151.Click, PictureBoxInOut152.Click, PictureBoxInOut153.Click, PictureBoxInOut154.Click, PictureBoxInOut155.Click, PictureBoxInOut156.Click, PictureBoxInOut157.Click, PictureBoxInOut158.Click, _
+            PictureBoxInOut161.Click, PictureBoxInOut162.Click, PictureBoxInOut163.Click, PictureBoxInOut164.Click, PictureBoxInOut165.Click, PictureBoxInOut166.Click, PictureBoxInOut167.Click, PictureBoxInOut168.Click, _
+            PictureBoxInOut171.Click, PictureBoxInOut172.Click, PictureBoxInOut173.Click, PictureBoxInOut174.Click, PictureBoxInOut175.Click, PictureBoxInOut176.Click, PictureBoxInOut177.Click, PictureBoxInOut178.Click, _
+            PictureBoxInOut181.Click, PictureBoxInOut182.Click, PictureBoxInOut183.Click, PictureBoxInOut184.Click, PictureBoxInOut185.Click, PictureBoxInOut186.Click, PictureBoxInOut187.Click, PictureBoxInOut188.Click, _
+            PictureBoxInOut191.Click, PictureBoxInOut192.Click, PictureBoxInOut193.Click, PictureBoxInOut194.Click, PictureBoxInOut195.Click, PictureBoxInOut196.Click, PictureBoxInOut197.Click, PictureBoxInOut198.Click, _
+            PictureBoxInOut201.Click, PictureBoxInOut202.Click, PictureBoxInOut203.Click, PictureBoxInOut204.Click, PictureBoxInOut205.Click, PictureBoxInOut206.Click, PictureBoxInOut207.Click, PictureBoxInOut208.Click, _
+            PictureBoxInOut211.Click, PictureBoxInOut212.Click, PictureBoxInOut213.Click, PictureBoxInOut214.Click, PictureBoxInOut215.Click, PictureBoxInOut216.Click, PictureBoxInOut217.Click, PictureBoxInOut218.Click, _
+            PictureBoxInOut221.Click, PictureBoxInOut222.Click, PictureBoxInOut223.Click, PictureBoxInOut224.Click, PictureBoxInOut225.Click, PictureBoxInOut226.Click, PictureBoxInOut227.Click, PictureBoxInOut228.Click, _
+            PictureBoxInOut231.Click, PictureBoxInOut232.Click, PictureBoxInOut233.Click, PictureBoxInOut234.Click, PictureBoxInOut235.Click, PictureBoxInOut236.Click, PictureBoxInOut237.Click, PictureBoxInOut238.Click, _
+            PictureBoxInOut241.Click, PictureBoxInOut242.Click, PictureBoxInOut243.Click, PictureBoxInOut244.Click, PictureBoxInOut245.Click, PictureBoxInOut246.Click, PictureBoxInOut247.Click, PictureBoxInOut248.Click, _
+            PictureBoxInOut251.Click, PictureBoxInOut252.Click, PictureBoxInOut253.Click, PictureBoxInOut254.Click, PictureBoxInOut255.Click, PictureBoxInOut256.Click, PictureBoxInOut257.Click, PictureBoxInOut258.Click, _
+            PictureBoxInOut261.Click, PictureBoxInOut262.Click, PictureBoxInOut263.Click, PictureBoxInOut264.Click, PictureBoxInOut265.Click, PictureBoxInOut266.Click, PictureBoxInOut267.Click, PictureBoxInOut268.Click, _
+            PictureBoxInOut271.Click, PictureBoxInOut272.Click, PictureBoxInOut273.Click, PictureBoxInOut274.Click, PictureBoxInOut275.Click, PictureBoxInOut276.Click, PictureBoxInOut277.Click, PictureBoxInOut278.Click, _
+            PictureBoxInOut281.Click, PictureBoxInOut282.Click, PictureBoxInOut283.Click, PictureBoxInOut284.Click, PictureBoxInOut285.Click, PictureBoxInOut286.Click, PictureBoxInOut287.Click, PictureBoxInOut288.Click, _
+            PictureBoxInOut291.Click, PictureBoxInOut292.Click, PictureBoxInOut293.Click, PictureBoxInOut294.Click, PictureBoxInOut295.Click, PictureBoxInOut296.Click, PictureBoxInOut297.Click, PictureBoxInOut298.Click, _
+            PictureBoxInOut301.Click, PictureBoxInOut302.Click, PictureBoxInOut303.Click, PictureBoxInOut304.Click, PictureBoxInOut305.Click, PictureBoxInOut306.Click, PictureBoxInOut307.Click, PictureBoxInOut308.Click, _
+            PictureBoxInOut311.Click, PictureBoxInOut312.Click, PictureBoxInOut313.Click, PictureBoxInOut314.Click, PictureBoxInOut315.Click, PictureBoxInOut316.Click, PictureBoxInOut317.Click, PictureBoxInOut318.Click, _
+            PictureBoxInOut321.Click, PictureBoxInOut322.Click, PictureBoxInOut323.Click, PictureBoxInOut324.Click, PictureBoxInOut325.Click, PictureBoxInOut326.Click, PictureBoxInOut327.Click, PictureBoxInOut328.Click
+        If m_SetData Is Nothing Then Return
+
+        Dim PictureBox As System.Windows.Forms.PictureBox = DirectCast(sender, System.Windows.Forms.PictureBox)
+        Dim num As Integer = GetStringNumber(PictureBox.Name)
+
+        ' The name number splits into event and output as for the event selections: 103 gives
+        ' event index 9 and output index 2.
+        Dim eidx As Integer = Fix(num / 10) - 1
+        Dim oidx As Integer = (num Mod 10) - 1
+
+        ' Each click turns the event's output on or off. Several events may share an output;
+        ' the output exclusive control runs when the form closes.
+        m_SetData.Events(eidx).Output(oidx) = Not m_SetData.Events(eidx).Output(oidx)
+
+        UpdateOutput(eidx, oidx)
+    End Sub
+
 	'フォームの初期化
 	Private Sub InitFormControls()
 		Dim rs As System.Resources.ResourceManager = GetMessageResource()

@@ -578,6 +578,86 @@ err_:
 
 #End Region
 
+#Region "  Event Selection の更新 "
+
+    '-----------------------------
+    '   Event Selection の更新
+    '-----------------------------
+    Private Sub UpdateEventSelection(ByVal eidx As Integer, ByVal sidx As Integer)
+        If eidx < 0 Or eidx > 31 Then
+            Exit Sub
+        End If
+        If sidx < 0 Or sidx > 3 Then
+            Exit Sub
+        End If
+
+        On Error GoTo err_
+
+        ' Row is the event index and column the selection slot. Control names carry the 1-based
+        ' event number in two digits and then the 1-based slot, so (9, 2) is
+        ' ComboBoxEventSelection103.
+        Dim ComboBoxEventSelection(,) As ComboBox = {{ComboBoxEventSelection011, ComboBoxEventSelection012, ComboBoxEventSelection013, ComboBoxEventSelection014}, _
+                                                     {ComboBoxEventSelection021, ComboBoxEventSelection022, ComboBoxEventSelection023, ComboBoxEventSelection024}, _
+                                                     {ComboBoxEventSelection031, ComboBoxEventSelection032, ComboBoxEventSelection033, ComboBoxEventSelection034}, _
+                                                     {ComboBoxEventSelection041, ComboBoxEventSelection042, ComboBoxEventSelection043, ComboBoxEventSelection044}, _
+                                                     {ComboBoxEventSelection051, ComboBoxEventSelection052, ComboBoxEventSelection053, ComboBoxEventSelection054}, _
+                                                     {ComboBoxEventSelection061, ComboBoxEventSelection062, ComboBoxEventSelection063, ComboBoxEventSelection064}, _
+                                                     {ComboBoxEventSelection071, ComboBoxEventSelection072, ComboBoxEventSelection073, ComboBoxEventSelection074}, _
+                                                     {ComboBoxEventSelection081, ComboBoxEventSelection082, ComboBoxEventSelection083, ComboBoxEventSelection084}, _
+                                                     {ComboBoxEventSelection091, ComboBoxEventSelection092, ComboBoxEventSelection093, ComboBoxEventSelection094}, _
+                                                     {ComboBoxEventSelection101, ComboBoxEventSelection102, ComboBoxEventSelection103, ComboBoxEventSelection104}, _
+                                                     {ComboBoxEventSelection111, ComboBoxEventSelection112, ComboBoxEventSelection113, ComboBoxEventSelection114}, _
+                                                     {ComboBoxEventSelection121, ComboBoxEventSelection122, ComboBoxEventSelection123, ComboBoxEventSelection124}, _
+                                                     {ComboBoxEventSelection131, ComboBoxEventSelection132, ComboBoxEventSelection133, ComboBoxEventSelection134}, _
+                                                     {ComboBoxEventSelection141, ComboBoxEventSelection142, ComboBoxEventSelection143, ComboBoxEventSelection144}, _
+                                                     {ComboBoxEventSelection151, ComboBoxEventSelection152, ComboBoxEventSelection153, ComboBoxEventSelection154}, _
+                                                     {ComboBoxEventSelection161, ComboBoxEventSelection162, ComboBoxEventSelection163, ComboBoxEventSelection164}, _
+                                                     {ComboBoxEventSelection171, ComboBoxEventSelection172, ComboBoxEventSelection173, ComboBoxEventSelection174}, _
+                                                     {ComboBoxEventSelection181, ComboBoxEventSelection182, ComboBoxEventSelection183, ComboBoxEventSelection184}, _
+                                                     {ComboBoxEventSelection191, ComboBoxEventSelection192, ComboBoxEventSelection193, ComboBoxEventSelection194}, _
+                                                     {ComboBoxEventSelection201, ComboBoxEventSelection202, ComboBoxEventSelection203, ComboBoxEventSelection204}, _
+                                                     {ComboBoxEventSelection211, ComboBoxEventSelection212, ComboBoxEventSelection213, ComboBoxEventSelection214}, _
+                                                     {ComboBoxEventSelection221, ComboBoxEventSelection222, ComboBoxEventSelection223, ComboBoxEventSelection224}, _
+                                                     {ComboBoxEventSelection231, ComboBoxEventSelection232, ComboBoxEventSelection233, ComboBoxEventSelection234}, _
+                                                     {ComboBoxEventSelection241, ComboBoxEventSelection242, ComboBoxEventSelection243, ComboBoxEventSelection244}, _
+                                                     {ComboBoxEventSelection251, ComboBoxEventSelection252, ComboBoxEventSelection253, ComboBoxEventSelection254}, _
+                                                     {ComboBoxEventSelection261, ComboBoxEventSelection262, ComboBoxEventSelection263, ComboBoxEventSelection264}, _
+                                                     {ComboBoxEventSelection271, ComboBoxEventSelection272, ComboBoxEventSelection273, ComboBoxEventSelection274}, _
+                                                     {ComboBoxEventSelection281, ComboBoxEventSelection282, ComboBoxEventSelection283, ComboBoxEventSelection284}, _
+                                                     {ComboBoxEventSelection291, ComboBoxEventSelection292, ComboBoxEventSelection293, ComboBoxEventSelection294}, _
+                                                     {ComboBoxEventSelection301, ComboBoxEventSelection302, ComboBoxEventSelection303, ComboBoxEventSelection304}, _
+                                                     {ComboBoxEventSelection311, ComboBoxEventSelection312, ComboBoxEventSelection313, ComboBoxEventSelection314}, _
+                                                     {ComboBoxEventSelection321, ComboBoxEventSelection322, ComboBoxEventSelection323, ComboBoxEventSelection324}}
+
+        Dim flg_visible As Boolean = False
+
+        ' The four selection combos share the parameter column with Signal, Busy Input and Sync
+        ' Out, and are shown only for an event whose Use is 3 (Base).
+        Select Case m_SetData.Events(eidx).Use
+            Case 3
+
+                SetEventSelectionComboBox(eidx, sidx, ComboBoxEventSelection(eidx, sidx))
+                ComboBoxEventSelection(eidx, sidx).SelectedItem = m_EventSelectionItems(m_SetData.Events(eidx).Selection(sidx))
+                flg_visible = True
+
+            Case Else
+
+        End Select
+
+        ComboBoxEventSelection(eidx, sidx).Visible = flg_visible
+
+        Exit Sub
+
+err_:
+        MsgBox("ERROR:UpdateEventSelection" & _
+               " event index=" & eidx.ToString & _
+               ", selection index=" & sidx.ToString & _
+               ", selection=" & m_SetData.Events(eidx).Selection(sidx).ToString)
+
+    End Sub
+
+#End Region
+
 #Region "  コンボボックスの設定 "
 
     '-----------------------------

@@ -162,6 +162,48 @@ Partial Public Class FormFishBone
 
     End Sub
 
+    '全体-Paging-chボタン
+    Private Sub RadioButtonPaging_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RadioButtonPaging1.CheckedChanged, _
+                                                                                                    RadioButtonPaging2.CheckedChanged, _
+                                                                                                    RadioButtonPaging3.CheckedChanged, _
+                                                                                                    RadioButtonPaging4.CheckedChanged, _
+                                                                                                    RadioButtonPaging5.CheckedChanged, _
+                                                                                                    RadioButtonPaging6.CheckedChanged, _
+                                                                                                    RadioButtonPaging7.CheckedChanged, _
+                                                                                                    RadioButtonPaging8.CheckedChanged
+
+        If (m_SetData Is Nothing) Then Exit Sub
+
+        Dim RadioButton As RadioButton = CType(sender, RadioButton)
+        Dim OldInput As Integer = m_SetData.Paging.Input
+        Dim Index As Integer
+
+        ' As for the OFF button, only the change to checked is acted on.
+        If (RadioButton.Checked = False) Then Exit Sub
+
+        Index = GetStringNumber(RadioButton.Name) - 1
+
+        ' Paging goes on with this input. Checking the button that already matches changes
+        ' nothing.
+        If (m_SetData.Paging.OnOff = False Or m_SetData.Paging.Input <> Index) Then
+            m_SetData.Paging.OnOff = True
+            m_SetData.Paging.Input = Index
+
+            ' A ZP-001 input pages from its own port (trigger 1). VOX (0) is offered on D-001
+            ' only, so other inputs leaving trigger 1 or 0 take the contact inputs (2).
+            If (m_SetData.InputSetModule(Index) = ModuleCommon.GeneralConst.ModuleZp001) Then
+                m_SetData.Paging.Trigger = 1
+            ElseIf (m_SetData.Paging.Trigger = 1 Or (m_SetData.Paging.Trigger = 0 And m_SetData.InputSetModule(Index) <> ModuleCommon.GeneralConst.ModuleD001)) Then
+                m_SetData.Paging.Trigger = 2
+            End If
+
+            'duckerのpriorityは変化
+            UpdateDuckerPriority(OldInput)
+            UpdateDuckerPriority(Index)
+        End If
+
+    End Sub
+
     '全体-Pagingボタン
     Private Sub ButtonPaging_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonPaging.Click
 
@@ -570,6 +612,42 @@ Partial Public Class FormFishBone
         ' m_PowerOnItems, and a missing item gives -1.
         If (m_SetData.Inputs.PowerOn <> index) Then
             m_SetData.Inputs.PowerOn = index
+        End If
+
+    End Sub
+
+    '入力ch-->Priority
+    Private Sub ComboBoxInPriority_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ComboBoxInPriority1.SelectedIndexChanged, _
+                                                                                                          ComboBoxInPriority2.SelectedIndexChanged, _
+                                                                                                          ComboBoxInPriority3.SelectedIndexChanged, _
+                                                                                                          ComboBoxInPriority4.SelectedIndexChanged, _
+                                                                                                          ComboBoxInPriority5.SelectedIndexChanged, _
+                                                                                                          ComboBoxInPriority6.SelectedIndexChanged, _
+                                                                                                          ComboBoxInPriority7.SelectedIndexChanged, _
+                                                                                                          ComboBoxInPriority8.SelectedIndexChanged
+
+        If (m_SetData Is Nothing) Then Exit Sub
+
+        Dim ComboBox As ComboBox = CType(sender, ComboBox)
+        Dim index As Integer
+
+        Dim Index_2 As Integer
+        Dim No As Integer
+
+        No = GetStringNumber(ComboBox.Name)
+        Index_2 = No - 1
+
+        '選択がクリアされた場合、データの変更をおこなわずに返す
+        If (ComboBox.SelectedIndex < 0) Then Exit Sub
+
+        'コンボボックスが示している値がデータと異なっている場合にデータの値を変更する
+        index = Array.IndexOf(m_InPriorityItems, ComboBox.SelectedItem)
+        ' Priority is per channel and stored as the position in m_InPriorityItems, 7 for "8".
+        If (m_SetData.Inputs(Index_2).Priority <> index) Then
+            m_SetData.Inputs(Index_2).Priority = index
+
+            ' The power-on list offers only the inputs at priority 8, so it is rebuilt.
+            UpdatePowerOn()
         End If
 
     End Sub

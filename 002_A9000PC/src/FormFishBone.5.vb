@@ -448,6 +448,49 @@ Err_Renamed:
 
     End Sub
 
+    ''' <summary>
+    ''' The paging column appears only in Gate mode: one radio button per input that can page
+    ''' (D-001, ZP-001 and 900 module), OFF and the PAGING button. The paging input's button is
+    ''' checked while paging is on, OFF otherwise.
+    ''' </summary>
+    Private Sub UpdatePaging()
+
+        On Error GoTo Err_Renamed
+
+        Dim GroupRadioButtonPaging() As RadioButton = New RadioButton() {RadioButtonPaging1, RadioButtonPaging2, RadioButtonPaging3, RadioButtonPaging4, RadioButtonPaging5, RadioButtonPaging6, RadioButtonPaging7, RadioButtonPaging8}
+        Dim visible As Boolean = False
+
+        If m_SetData.Mode = ModeEnum.Gate Then
+
+            visible = True
+
+        End If
+
+        For i As Integer = 0 To 7
+            GroupRadioButtonPaging(i).Visible = visible And m_SetData.EnabledInputCh(i, True, False, True, True)
+        Next
+        RadioButtonPagingOff.Visible = visible
+        LabelPagingOff.Visible = visible
+        ButtonPaging.Visible = visible
+
+        ' Checking a button runs its CheckedChanged handler, which finds the data already
+        ' matching.
+        If visible Then
+            If m_SetData.Paging.OnOff Then
+                GroupRadioButtonPaging(m_SetData.Paging.Input).Checked = True
+            Else
+                RadioButtonPagingOff.Checked = True
+            End If
+        End If
+
+        Exit Sub
+
+Err_Renamed:
+
+        MsgBox("ERROR:UpdatePaging paging input=" & m_SetData.Paging.Input.ToString)
+
+    End Sub
+
     Private Sub UpdatePriorityLevel()
 
         On Error GoTo Err_Renamed

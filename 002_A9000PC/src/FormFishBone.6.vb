@@ -333,7 +333,7 @@ L_ERROR:
             Case CtpInputModule.M
                 ' Trigger buttons exist only in Matrix mode, and never in the InputToZone
                 ' sub-mode. The same rule repeats for Aech below.
-                If m_SetData.Mode = CtpMode.Matrix And m_SetData.SubMode <> CtpSubMode.InputToZone Then
+                If m_SetData.Mode = ModeEnum.Vox And m_SetData.SubMode <> CtpSubMode.InputToZone Then
                     InTriggerButtonArray(idx).Visible = True
                 Else
                     InTriggerButtonArray(idx).Visible = False 'OK 09.6.26
@@ -360,7 +360,7 @@ L_ERROR:
                 InZpButtonArray(idx).Visible = True
 
             Case CtpInputModule.Aech
-                If m_SetData.Mode = CtpMode.Matrix And m_SetData.SubMode <> CtpSubMode.InputToZone Then
+                If m_SetData.Mode = ModeEnum.Vox And m_SetData.SubMode <> CtpSubMode.InputToZone Then
                     InTriggerButtonArray(idx).Visible = True
                 Else
                     InTriggerButtonArray(idx).Visible = False 'OK 09.6.26

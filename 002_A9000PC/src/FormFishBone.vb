@@ -6,6 +6,94 @@ Partial Public Class FormFishBone
 
     '■■■■■ 定数 ■■■■■
 
+    ''' <summary>
+    ''' m_SetData.Mode as the layout routines name it. Vox is the matrix mode (priority, power-on,
+    ''' VOX and ducker), Gate the mixer mode (scenes, gate, ducker and NOM).
+    ''' </summary>
+    Private Enum ModeEnum As Integer
+        Vox = ClassSetData.enumMODE.Matrix
+        Gate = ClassSetData.enumMODE.Mixer
+    End Enum
+
+    ''' <summary>
+    ''' m_SetData.SubMode of the matrix mode. Paging is the Normal sub-mode (0), the one with preset
+    ''' events and no power-on input.
+    ''' </summary>
+    Private Enum SubModeEnum As Integer
+        Paging = ModuleCommon.GeneralConst.SubModeOrigin
+    End Enum
+
+    ''' <summary>
+    ''' m_SetData.Mode as the ducker, NOM and button routines name it. Both names stand for the
+    ''' mixer mode (1): the stereo-link lock, ducker priority, NOM and the output DELAY button exist
+    ''' only there.
+    ''' </summary>
+    Private Enum CtpMode As Integer
+        Matrix = ClassSetData.enumMODE.Mixer
+        Normal = ClassSetData.enumMODE.Mixer
+    End Enum
+
+    ''' <summary>
+    ''' m_SetData.SubMode that hides the input trigger buttons: the Normal sub-mode (0), where
+    ''' preset events route the inputs instead.
+    ''' </summary>
+    Private Enum CtpSubMode As Integer
+        InputToZone = ModuleCommon.GeneralConst.SubModeOrigin
+    End Enum
+
+    ''' <summary>
+    ''' Module codes of an input (m_SetData.InputSetModule): M is D-001, Ann AN-001, Ep ZP-001 and
+    ''' Aech the 900 module.
+    ''' </summary>
+    Private Enum CtpInputModule As Integer
+        M = ModuleCommon.GeneralConst.ModuleD001
+        Ann = ModuleCommon.GeneralConst.ModuleAn001
+        Ep = ModuleCommon.GeneralConst.ModuleZp001
+        Aech = ModuleCommon.GeneralConst.ModuleM900
+    End Enum
+
+    ''' <summary>
+    ''' Module codes of an output (m_SetData.OutputSetModule): PowerAmp is T-001, SpPowerAmp the main
+    ''' body (7) and RemoteLineUp the 900 module, which gets no output buttons.
+    ''' </summary>
+    Private Enum CtpOutputModule As Integer
+        PowerAmp = ModuleCommon.GeneralConst.ModuleT001
+        SpPowerAmp = 7
+        RemoteLineUp = ModuleCommon.GeneralConst.ModuleM900
+    End Enum
+
+    ''' <summary>
+    ''' Inputs.PowerOn values, the indexes of m_PowerOnItems: Input1 is In1 (0) and Link is Last
+    ''' (32).
+    ''' </summary>
+    Private Enum CtpPowerOn As Integer
+        Input1 = 0
+        Link = 32
+    End Enum
+
+    ''' <summary>
+    ''' Inputs(i).Priority 7, shown as "8": the inputs the power-on list offers.
+    ''' </summary>
+    Private Enum CtpPriority As Integer
+        P7_Level = ModuleCommon.GeneralConst.PriorityNo8
+    End Enum
+
+    ''' <summary>
+    ''' Inputs(i).Priority 7, shown as "8": the item a ZP-001 input is not offered.
+    ''' </summary>
+    Private Enum CtpInPriority As Integer
+        P7_Level = ModuleCommon.GeneralConst.PriorityNo8
+    End Enum
+
+    ''' <summary>
+    ''' Inputs(i).Ducker.Priority values, the indexes of m_DuckerPriorityItems: P2_Level
+    ''' ("Priority1") is offered on D-001 only, PXOR ("Priority2") on every module.
+    ''' </summary>
+    Private Enum CtpDuckerPriority As Integer
+        P2_Level = 2
+        PXOR = 3
+    End Enum
+
     '■■■■■ 変数 ■■■■■
 
     Private m_SetData As ClassSetData

@@ -650,6 +650,80 @@ ErrorHandler:
     End Sub
 
     '--------------------------------------------------------------------------------
+    '   コンボボックス変更処理(ZONE)
+    '--------------------------------------------------------------------------------
+    Private Sub ComboBoxZone_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If m_SetData Is Nothing Then Exit Sub
+
+        Dim ctl As System.Windows.Forms.ComboBox = DirectCast(sender, System.Windows.Forms.ComboBox)
+        Dim zidx As Integer
+        ' The zone index comes from the number in the control name, so ComboBoxZone2 gives 1.
+        zidx = GetStringNumber(ctl.Name) - 1
+
+        ' Trigger 1 offers the ZP item alone, so there is nothing to store.
+        If ctl.SelectedIndex < 0 Or m_SetData.Paging.Trigger = 1 Then Exit Sub
+
+        '  アイテム更新
+        Call Me.UpdateZoneItems(zidx)
+
+        ' データクラスへ設定
+        ' The array index is 0 for None, 1 for VOX and 2 to 13 for C-IN1 to C-IN12. VOX sets
+        ' trigger 0 with no zone input; any other choice sets trigger 2 and stores the cin number
+        ' plus 1, or 0 for None.
+        Dim iZone As Integer = Array.IndexOf(m_ZoneItems, ctl.SelectedItem)
+        Dim iTrigger As Integer = 2
+        Dim iValue As Integer = 0
+        If iZone < 0 Then Exit Sub
+        If iZone = 1 Then iTrigger = 0
+        If iZone >= 2 Then iValue = iZone - 1
+
+        ' As for the outputs, the refresh below raises this handler again, and the unchanged
+        ' values stop it there.
+        If m_SetData.Paging.Trigger <> iTrigger Or m_SetData.Paging(zidx) <> iValue Then
+            m_SetData.Paging.Trigger = iTrigger
+            m_SetData.Paging(zidx) = iValue
+            If iValue <> 0 Then
+                Dim iInput As Integer = iValue - 1
+
+                m_SetData.ExclusiveControlCinPagingZone(zidx, iInput)
+                m_SetData.ExclusiveControlCinPagingOut(-1, iInput)
+                m_SetData.ExclusiveControlCinCin(iInput)
+            End If
+
+            ' The trigger decides which zones, sync out and zone check boxes show, and the choice
+            ' changes which inputs are reserved, so the whole dialog is redrawn.
+            Call UpdateDisplay()
+        End If
+    End Sub
+
+    '--------------------------------------------------------------------------------
+    '   チェックボックス変更処理(PAGING ZONE)
+    '--------------------------------------------------------------------------------
+    Private Sub CheckBoxPagingZone_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If m_SetData Is Nothing Then Exit Sub
+
+        Dim ctl As System.Windows.Forms.CheckBox = DirectCast(sender, System.Windows.Forms.CheckBox)
+        Dim zidx As Integer, oidx As Integer
+        ' The name ends in the zone and output numbers, so CheckBoxPagingZone23 is zone index 1,
+        ' output index 2.
+        zidx = GetStringNumber(ctl.Name) \ 10 - 1
+        oidx = GetStringNumber(ctl.Name) Mod 10 - 1
+
+        ' データクラスへ設定
+        If m_SetData.Paging.PagingZone(zidx)(oidx) <> ctl.Checked Then
+            m_SetData.Paging.PagingZone(zidx)(oidx) = ctl.Checked
+
+            ' An output belongs to one zone only, so ticking it releases it from the other zones.
+            If ctl.Checked Then
+                m_SetData.ExclusiveControlOutOutputPagingZone(zidx, oidx)
+                For zidx = 0 To 3
+                    UpdatePagingZone(zidx, oidx)
+                Next zidx
+            End If
+        End If
+    End Sub
+
+    '--------------------------------------------------------------------------------
     '   コンボボックス変更処理(OUTPUT)
     '--------------------------------------------------------------------------------
     Private Sub ComboBoxOutput_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxOutput1.SelectedIndexChanged, ComboBoxOutput2.SelectedIndexChanged, ComboBoxOutput3.SelectedIndexChanged, ComboBoxOutput4.SelectedIndexChanged, ComboBoxOutput5.SelectedIndexChanged, ComboBoxOutput6.SelectedIndexChanged, ComboBoxOutput7.SelectedIndexChanged, ComboBoxOutput8.SelectedIndexChanged

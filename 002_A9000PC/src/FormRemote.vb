@@ -987,6 +987,189 @@ ErrorHandler:
 
     End Sub
 
+    ''' <summary>
+    ''' Fills and selects the Use combo of one contact input row. Entry 0 is refreshed first, so a
+    ''' matrix row reserved as a trigger shows "EVENT".
+    ''' </summary>
+    Private Sub UpdateZminUse(ByVal ridx As Integer, ByVal zidx As Integer)
+        '----------------------------------------------------
+        'Define : Update DATA to Form control.
+        '
+        'Argument:
+        '   ridx                    I:Remote channel.
+        '   zidx                    I:ZMIN. channel.
+        'Return:
+        '   None
+        '
+        '----------------------------------------------------
+        Dim idx As Integer
+
+        '/// Check input parameters ///
+        If ridx < 0 Or ridx > 1 Then Exit Sub
+        If zidx < 0 Or zidx > 5 Then Exit Sub
+
+        On Error GoTo ErrorHandler
+
+        Dim makeCmbs(,) As System.Windows.Forms.ComboBox = _
+            {{Me.ComboBoxZmInUse11, Me.ComboBoxZmInUse12, Me.ComboBoxZmInUse13, Me.ComboBoxZmInUse14, Me.ComboBoxZmInUse15, Me.ComboBoxZmInUse16}, _
+             {Me.ComboBoxZmInUse21, Me.ComboBoxZmInUse22, Me.ComboBoxZmInUse23, Me.ComboBoxZmInUse24, Me.ComboBoxZmInUse25, Me.ComboBoxZmInUse26}}
+
+        'Get set channel item index.
+        idx = m_SetData.RemoteSetZminChIndex(ridx) + zidx
+
+        If m_SetData.Mode = 0 Then
+
+            Call UpdateZminUseMatrixItems(idx)
+            Call SetZminUseMatrixComboBox(ridx, zidx, makeCmbs(ridx, zidx))
+
+            'Display current value.
+            makeCmbs(ridx, zidx).SelectedItem = m_ZminUseMatrixItems(m_SetData.Remotes.ZmCins(idx).Use)
+
+        Else
+
+            Call UpdateZminUseMixerItems(idx)
+            Call SetZminUseMixerComboBox(ridx, zidx, makeCmbs(ridx, zidx))
+
+            'Display current value.
+            makeCmbs(ridx, zidx).SelectedItem = m_ZminUseMixerItems(m_SetData.Remotes.ZmCins(idx).Use)
+
+        End If
+
+        Exit Sub
+ErrorHandler:
+        MsgBox("ERROR:UpdateZminUse remote index=" & ridx.ToString & ", zmin index=" & zidx.ToString & ", use=" & m_SetData.Remotes.ZmCins(idx).Use.ToString)
+
+    End Sub
+
+    ''' <summary>
+    ''' The Ch/Bank combo is shown for the volume functions (matrix 1 and 2, mixer 2 and 3) with
+    ''' the channel list, and for mixer LoadBank (1) with the bank list; otherwise it is hidden.
+    ''' </summary>
+    Private Sub UpdateZminSelection(ByVal ridx As Integer, ByVal zidx As Integer)
+        '----------------------------------------------------
+        'Define : Update DATA to Form control.
+        '
+        'Argument:
+        '   ridx                    I:Remote channel.
+        '   zidx                    I:ZMIN. channel.
+        'Return:
+        '   None
+        '
+        '----------------------------------------------------
+        Dim idx As Integer
+
+        '/// Check input parameters ///
+        If ridx < 0 Or ridx > 1 Then Exit Sub
+        If zidx < 0 Or zidx > 5 Then Exit Sub
+
+        On Error GoTo ErrorHandler
+
+        Dim makeCmbs(,) As System.Windows.Forms.ComboBox = _
+            {{Me.ComboBoxZmInChBank11, Me.ComboBoxZmInChBank12, Me.ComboBoxZmInChBank13, Me.ComboBoxZmInChBank14, Me.ComboBoxZmInChBank15, Me.ComboBoxZmInChBank16}, _
+             {Me.ComboBoxZmInChBank21, Me.ComboBoxZmInChBank22, Me.ComboBoxZmInChBank23, Me.ComboBoxZmInChBank24, Me.ComboBoxZmInChBank25, Me.ComboBoxZmInChBank26}}
+        Dim makeState As Boolean
+
+        'Get set channel item index.
+        idx = m_SetData.RemoteSetZminChIndex(ridx) + zidx
+
+        'デフォルトは非表示
+        makeState = False
+
+        If m_SetData.Mode = 0 Then
+
+            Select Case m_SetData.Remotes.ZmCins(idx).Use
+                Case 1, 2
+                    Call SetZminChSelectionComboBox(ridx, zidx, makeCmbs(ridx, zidx))
+                    makeCmbs(ridx, zidx).SelectedItem = m_ZminChSelectionItems(m_SetData.Remotes.ZmCins(idx).Selection)
+                    makeState = True
+            End Select
+
+        Else '//////////////////////////////////////[Mode Mixer]
+
+            Select Case m_SetData.Remotes.ZmCins(idx).Use
+                Case 1
+                    Call SetZminBankSelectionComboBox(ridx, zidx, makeCmbs(ridx, zidx))
+                    makeCmbs(ridx, zidx).SelectedItem = m_ZminBankSelectionItems(m_SetData.Remotes.ZmCins(idx).Selection)
+                    makeState = True
+                Case 2, 3
+                    Call SetZminChSelectionComboBox(ridx, zidx, makeCmbs(ridx, zidx))
+                    makeCmbs(ridx, zidx).SelectedItem = m_ZminChSelectionItems(m_SetData.Remotes.ZmCins(idx).Selection)
+                    makeState = True
+            End Select
+
+        End If
+
+        'Make visible/invisible
+        makeCmbs(ridx, zidx).Visible = makeState
+
+        Exit Sub
+ErrorHandler:
+        MsgBox("ERROR:UpdateZminSelection remote index=" & ridx.ToString & ", zmin index=" & zidx.ToString & ", ch/bank selection=" & m_SetData.Remotes.ZmCins(idx).Selection.ToString)
+
+    End Sub
+
+    ''' <summary>
+    ''' The Step combo is shown only for the volume functions: matrix 1 and 2, mixer 2 and 3.
+    ''' </summary>
+    Private Sub UpdateZminStep(ByVal ridx As Integer, ByVal zidx As Integer)
+        '----------------------------------------------------
+        'Define : Update DATA to Form control.
+        '
+        'Argument:
+        '   ridx                    I:Remote channel.
+        '   zidx                    I:ZMIN. channel.
+        'Return:
+        '   None
+        '
+        '----------------------------------------------------
+        Dim idx As Integer
+
+        '/// Check input parameters ///
+        If ridx < 0 Or ridx > 1 Then Exit Sub
+        If zidx < 0 Or zidx > 5 Then Exit Sub
+
+        On Error GoTo ErrorHandler
+
+        Dim makeCmbs(,) As System.Windows.Forms.ComboBox = _
+            {{Me.ComboBoxZmInStep11, Me.ComboBoxZmInStep12, Me.ComboBoxZmInStep13, Me.ComboBoxZmInStep14, Me.ComboBoxZmInStep15, Me.ComboBoxZmInStep16}, _
+             {Me.ComboBoxZmInStep21, Me.ComboBoxZmInStep22, Me.ComboBoxZmInStep23, Me.ComboBoxZmInStep24, Me.ComboBoxZmInStep25, Me.ComboBoxZmInStep26}}
+        Dim makeState As Boolean
+
+        'Get set channel item index.
+        idx = m_SetData.RemoteSetZminChIndex(ridx) + zidx
+
+        'デフォルトは非表示
+        makeState = False
+
+        If m_SetData.Mode = 0 Then
+
+            Select Case m_SetData.Remotes.ZmCins(idx).Use
+                Case 1, 2
+                    Call SetZminStepComboBox(ridx, zidx, makeCmbs(ridx, zidx))
+                    makeCmbs(ridx, zidx).SelectedItem = m_ZminStepItems(m_SetData.Remotes.ZmCins(idx).VolStep)
+                    makeState = True
+            End Select
+
+        Else '//////////////////////////////////////[Mode Mixer]
+
+            Select Case m_SetData.Remotes.ZmCins(idx).Use
+                Case 2, 3
+                    Call SetZminStepComboBox(ridx, zidx, makeCmbs(ridx, zidx))
+                    makeCmbs(ridx, zidx).SelectedItem = m_ZminStepItems(m_SetData.Remotes.ZmCins(idx).VolStep)
+                    makeState = True
+            End Select
+
+        End If
+
+        'Make visible/invisible
+        makeCmbs(ridx, zidx).Visible = makeState
+
+        Exit Sub
+ErrorHandler:
+        MsgBox("ERROR:UpdateZminStep remote index=" & ridx.ToString & ", zmin index=" & zidx.ToString & ", step=" & m_SetData.Remotes.ZmCins(idx).VolStep.ToString)
+
+    End Sub
+
 
     '/////////////////////////////////////////////////////////////////////////////
     '//  Set combo box.

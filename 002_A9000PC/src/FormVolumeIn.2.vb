@@ -257,6 +257,52 @@ Partial Public Class FormVolumeIn
         End If
     End Sub
 
+    Private Sub PictureBoxTick_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) _
+                                    Handles PictureBoxTick1.MouseDown, _
+                                            PictureBoxTick2.MouseDown, _
+                                            PictureBoxTick3.MouseDown, _
+                                            PictureBoxTick4.MouseDown, _
+                                            PictureBoxTick5.MouseDown, _
+                                            PictureBoxTick6.MouseDown, _
+                                            PictureBoxTick7.MouseDown, _
+                                            PictureBoxTick8.MouseDown
+
+        Dim pct As PictureBox
+        Dim idx, num As Integer
+
+        If Not (m_SetData Is Nothing) Then
+            pct = DirectCast(sender, PictureBox)
+            num = GetStringNumber(pct.Name)
+            idx = num - 1
+            ' The odd channel of a linked pair follows its partner, so no drag starts there.
+            If (m_SetData.Mode = MODE_STEREO And (idx Mod 2) <> 0 And _
+                m_SetData.Inputs.StereoLink(idx)) Then
+                Return
+            End If
+            ' A left press on the tick starts the drag. The point is kept in the tick's own
+            ' coordinates; GetDragVolumeValue moves the tick by the pointer's offset from it.
+            If (e.Button = Windows.Forms.MouseButtons.Left) Then
+                m_MousePoint = New Point(e.X, e.Y)
+                m_IsDragging = True
+            End If
+        End If
+    End Sub
+
+    Private Sub PanelVol_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) _
+                                    Handles PanelVol1.MouseDown, _
+                                            PanelVol2.MouseDown, _
+                                            PanelVol3.MouseDown, _
+                                            PanelVol4.MouseDown, _
+                                            PanelVol5.MouseDown, _
+                                            PanelVol6.MouseDown, _
+                                            PanelVol7.MouseDown, _
+                                            PanelVol8.MouseDown
+
+        ' The Click that follows reads this point, in the panel's coordinates, to tell whether the
+        ' press fell above or below the tick.
+        m_MousePoint = New Point(e.X, e.Y)
+    End Sub
+
     Private Sub PictureBoxTick_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) _
                                     Handles PictureBoxTick1.MouseMove, _
                                             PictureBoxTick2.MouseMove, _
@@ -970,6 +1016,75 @@ ERR_FINALLY:
             volItems(idx).Text = strVol
         End If
 
+    End Sub
+
+    '
+    'ADJUST: each queues one command on m_AdjustData; the channel byte is the input 0-7
+    '
+    Private Sub AdjustPhantomPowerSetting(ByVal idx As Integer, ByVal onoff As Boolean)
+
+        Dim dat As New ClassAdjustData
+
+        dat.Command = ClassAdjustData.CMD_PHANTOM_POWER
+        dat.DataLength = 2
+        dat.Data(0) = CByte(GeneralConst.InputChIndex + idx)
+        dat.Data(1) = CByte(If(onoff, 1, 0))
+        m_AdjustData.AddData(dat)
+    End Sub
+
+    Private Sub AdjustChannelFaderGain(ByVal idx As Integer, ByVal level As Integer)
+
+        Dim dat As New ClassAdjustData
+
+        dat.Command = ClassAdjustData.CMD_FADER_GAIN
+        dat.DataLength = 2
+        dat.Data(0) = CByte(GeneralConst.InputChIndex + idx)
+        dat.Data(1) = CByte(level)
+        m_AdjustData.AddData(dat)
+    End Sub
+
+    Private Sub AdjustToneControlBass(ByVal idx As Integer, ByVal bass As Integer)
+
+        Dim dat As New ClassAdjustData
+
+        dat.Command = ClassAdjustData.CMD_TONE_BASS
+        dat.DataLength = 2
+        dat.Data(0) = CByte(GeneralConst.InputChIndex + idx)
+        dat.Data(1) = CByte(bass)
+        m_AdjustData.AddData(dat)
+    End Sub
+
+    Private Sub AdjustToneControlTreble(ByVal idx As Integer, ByVal treble As Integer)
+
+        Dim dat As New ClassAdjustData
+
+        dat.Command = ClassAdjustData.CMD_TONE_TREBLE
+        dat.DataLength = 2
+        dat.Data(0) = CByte(GeneralConst.InputChIndex + idx)
+        dat.Data(1) = CByte(treble)
+        m_AdjustData.AddData(dat)
+    End Sub
+
+    Private Sub AdjustLoudnessSetting(ByVal idx As Integer, ByVal onoff As Boolean)
+
+        Dim dat As New ClassAdjustData
+
+        dat.Command = ClassAdjustData.CMD_LOUDNESS
+        dat.DataLength = 2
+        dat.Data(0) = CByte(GeneralConst.InputChIndex + idx)
+        dat.Data(1) = CByte(If(onoff, 1, 0))
+        m_AdjustData.AddData(dat)
+    End Sub
+
+    Private Sub AdjustSensitivitySetting(ByVal idx As Integer, ByVal sens As Integer)
+
+        Dim dat As New ClassAdjustData
+
+        dat.Command = ClassAdjustData.CMD_SENSITIVITY
+        dat.DataLength = 2
+        dat.Data(0) = CByte(GeneralConst.InputChIndex + idx)
+        dat.Data(1) = CByte(sens)
+        m_AdjustData.AddData(dat)
     End Sub
 
 End Class

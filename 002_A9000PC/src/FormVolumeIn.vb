@@ -13,6 +13,12 @@ Partial Public Class FormVolumeIn
     ''' The fader has a single fixed X, so only its Y position varies.
     ''' </summary>
     Private Const VOL_X As Integer = CInt(33)
+    ''' <summary>
+    ''' Values of m_SetData.Mode. The mixer mode links pairs of channels as stereo; the matrix
+    ''' mode has no links and shows the power-off memory instead.
+    ''' </summary>
+    Private Const MODE_STEREO As Integer = ClassSetData.enumMODE.Mixer
+    Private Const MODE_MONAURAL As Integer = ClassSetData.enumMODE.Matrix
 
     ''' <summary>
     ''' 162 entries (index 0 to 161) whose values rise from 0 to 126 and never decrease. Low values

@@ -197,6 +197,41 @@ Public Class FormVolumeOut
         End If
     End Sub
 
+    ''' <summary>
+    ''' Joined to the eight ticks by AddHandler in New. A left press starts the drag; the point is
+    ''' kept in the tick's own coordinates, and GetDragVolumeValue moves the tick by the pointer's
+    ''' offset from it.
+    ''' </summary>
+    Private Sub PictureBoxTick_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        If m_SetData Is Nothing Then
+            Exit Sub
+        End If
+
+        Dim idx As Integer
+        Dim ch As Integer
+        Dim pic As PictureBox = CType(sender, PictureBox)
+
+        ch = ModuleCommon.GetStringNumber(pic.Name)
+        idx = ch - 1
+        ' The odd output of a linked pair follows its partner, so no drag starts there.
+        If m_SetData.Mode = 1 And Not (idx Mod 2 = 0) And m_SetData.Outputs.StereoLink(idx) Then
+            Exit Sub
+        End If
+
+        If e.Button = MouseButtons.Left Then
+            m_MousePoint = New Point(e.X, e.Y)
+            m_IsDragging = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Joined to the eight panels by AddHandler in New. The Click that follows reads this point,
+    ''' in the panel's coordinates, to tell whether the press fell above or below the tick.
+    ''' </summary>
+    Private Sub PanelVol_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        m_MousePoint = New Point(e.X, e.Y)
+    End Sub
+
     Private Sub PictureBoxTick_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBoxTick1.MouseMove, PictureBoxTick2.MouseMove, PictureBoxTick3.MouseMove, PictureBoxTick4.MouseMove, PictureBoxTick5.MouseMove, PictureBoxTick6.MouseMove, PictureBoxTick7.MouseMove, PictureBoxTick8.MouseMove
         If m_SetData Is Nothing Then
             Exit Sub
@@ -618,6 +653,50 @@ ErrorHandler:
 
         GetClickVolumeValue = fader
     End Function
+
+    ''' <summary>
+    ''' ADJUST commands: each queues one ClassAdjustData on m_AdjustData. The channel byte of an
+    ''' output is OutputChIndex (8) plus its index, so Out1 is 8.
+    ''' </summary>
+    Private Sub AdjustChannelFaderGain(ByVal idx As Integer, ByVal level As Integer)
+        Dim dat As New ClassAdjustData
+
+        dat.Command = ClassAdjustData.CMD_FADER_GAIN
+        dat.DataLength = 2
+        dat.Data(0) = CByte(ModuleCommon.GeneralConst.OutputChIndex + idx)
+        dat.Data(1) = CByte(level)
+        m_AdjustData.AddData(dat)
+    End Sub
+
+    Private Sub AdjustToneControlBass(ByVal idx As Integer, ByVal bass As Integer)
+        Dim dat As New ClassAdjustData
+
+        dat.Command = ClassAdjustData.CMD_TONE_BASS
+        dat.DataLength = 2
+        dat.Data(0) = CByte(ModuleCommon.GeneralConst.OutputChIndex + idx)
+        dat.Data(1) = CByte(bass)
+        m_AdjustData.AddData(dat)
+    End Sub
+
+    Private Sub AdjustToneControlTreble(ByVal idx As Integer, ByVal treble As Integer)
+        Dim dat As New ClassAdjustData
+
+        dat.Command = ClassAdjustData.CMD_TONE_TREBLE
+        dat.DataLength = 2
+        dat.Data(0) = CByte(ModuleCommon.GeneralConst.OutputChIndex + idx)
+        dat.Data(1) = CByte(treble)
+        m_AdjustData.AddData(dat)
+    End Sub
+
+    Private Sub AdjustLoudnessSetting(ByVal idx As Integer, ByVal onoff As Boolean)
+        Dim dat As New ClassAdjustData
+
+        dat.Command = ClassAdjustData.CMD_LOUDNESS
+        dat.DataLength = 2
+        dat.Data(0) = CByte(ModuleCommon.GeneralConst.OutputChIndex + idx)
+        dat.Data(1) = CByte(If(onoff, 1, 0))
+        m_AdjustData.AddData(dat)
+    End Sub
 
     ''' <summary>
     ''' Load reads this once to fill every control, so it must be set before the form is shown.

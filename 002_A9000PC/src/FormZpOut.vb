@@ -68,6 +68,20 @@ Public Class FormZpOut
     Private Sub ButtonClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClose.Click
         Me.Close()
     End Sub
+    ''' <summary>
+    ''' A click on a mark switches that input's output to that zone (Inputs(i).ZpOut(z)) on or off.
+    ''' The name ends in the input and zone numbers, so PictureBoxInZone32 is input 3, zone 2.
+    ''' </summary>
+    Private Sub PictureBoxInZone_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        If m_SetData Is Nothing Then Return
+
+        Dim no As Integer = ModuleCommon.GetStringNumber(CType(sender, PictureBox).Name)
+        Dim iidx As Integer = no \ 10 - 1
+        Dim zidx As Integer = no Mod 10 - 1
+
+        m_SetData.Inputs(iidx)(zidx) = Not m_SetData.Inputs(iidx)(zidx)
+        UpdateInputZone(iidx, zidx)
+    End Sub
     Private Sub InitFormControls()
         Dim RM As System.Resources.ResourceManager = ModuleMain.GetMessageResource()
 

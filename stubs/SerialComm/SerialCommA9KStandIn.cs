@@ -2,8 +2,9 @@
 // it: neither the control nor a unit is available here, and Mono hosts no ActiveX. Outside Windows
 // AxSerialCommA9K creates it by its ProgId and advises its event sink on its connection point.
 // The unit's stored settings are kept in memory for the program's lifetime: Restore stores a
-// file's bytes and mode, Backup writes them back. StrSendData prints the frame on standard
-// output. Each end event is posted to the caller's UI thread after the call has returned.
+// file's bytes and mode, Backup writes them back. OpenCommPort prints the port settings and
+// StrSendData the frame on standard output. Each end event is posted to the caller's UI thread
+// after the call has returned.
 // End statuses: 1 done, 2 failed (nothing stored / frame that does not parse), 3 no response
 // (port closed), 5 stored mode differs.
 using System;

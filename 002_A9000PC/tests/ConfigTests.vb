@@ -1,0 +1,189 @@
+Imports System.Collections.Generic
+Imports System.Linq
+Imports System.Reflection
+
+''' <summary>
+''' FormConfig as ModuleMain starts it (New FormConfig, shown so Load runs), driven through its
+''' controls and menus. Its controls are Friend, so they are reached by name through reflection.
+''' </summary>
+Public Class ConfigTests
+
+    Private Const Flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+
+    Private Shared Function Res(ByVal key As String) As String
+        Return Resources.ResourceManager.CreateFileBasedResourceManager("MessageResource.en-US", "../resources", Nothing).GetString(key)
+    End Function
+
+    ''' <summary>A control or menu item of the form by its designer name.</summary>
+    Private Shared Function Ctl(Of T)(ByVal frm As FormConfig, ByVal name As String) As T
+        Return CType(GetType(FormConfig).GetProperty(name, Flags).GetValue(frm, Nothing), T)
+    End Function
+
+    Private Shared Function SetData(ByVal frm As FormConfig) As ClassSetData
+        Return CType(GetType(FormConfig).GetField("m_SetData", Flags).GetValue(frm), ClassSetData)
+    End Function
+
+    ''' <summary>Starts FormConfig and picks model and mode by combo index (-1 leaves it alone).</summary>
+    Private Shared Function OpenConfig(ByVal model As Integer, ByVal mode As Integer) As FormConfig
+        UseProgramFolder()
+        Dim frm As New FormConfig
+        frm.Show()
+        If model >= 0 Then Ctl(Of ComboBox)(frm, "ComboBoxModelSelect").SelectedIndex = model
+        If mode >= 0 Then Ctl(Of ComboBox)(frm, "ComboBoxMode").SelectedIndex = mode
+        Return frm
+    End Function
+
+    ''' <summary>Closes the form, answering Yes if it asks about unsaved changes.</summary>
+    Private Shared Sub CloseConfig(ByVal frm As FormConfig)
+        WhileAnswering(Sub(d) Click(d, "Yes"), Sub() frm.Close())
+        frm.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' Answers FormWarning with Warning, a message box with OK (keeping its text) and the file
+    ''' dialog by typing Path into its name box.
+    ''' </summary>
+    Private Class Answers
+        Public Warning As String = "Yes"
+        Public Path As String
+        Public ReadOnly Warnings As New List(Of FormWarning.enumWarning)
+        Public ReadOnly Messages As New List(Of String)
+
+        Public Sub Answer(ByVal d As Form)
+            Dim text As FieldInfo = d.GetType().GetField("msgbox_text", Flags)
+            If TypeOf d Is FormWarning Then
+                Warnings.Add(CType(d, FormWarning).WarningCode)
+                Click(d, Warning)
+            ElseIf text IsNot Nothing Then
+                Messages.Add(CStr(text.GetValue(d)))
+                Click(d, "OK")
+            Else
+                For Each c As ComboBox In Controls(d).OfType(Of ComboBox)()
+                    If c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown Then c.Text = Path
+                Next
+                Dim ok As Button = Controls(d).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open" OrElse b.Text.Replace("&", "") = "Save")
+                ok.PerformClick()
+            End If
+        End Sub
+
+        Private Shared Function Controls(ByVal c As Control) As IEnumerable(Of Control)
+            Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Controls(x)))
+        End Function
+    End Class
+
+    <Fact>
+    Public Sub StartShowsResourceTexts()
+        Dim frm As FormConfig = OpenConfig(-1, -1)
+
+        Assert.Equal(Res("TitleConfig"), frm.Text)
+        Assert.Equal(Res("MenuFile"), Ctl(Of MenuItem)(frm, "MenuItemFile").Text)
+        Assert.Equal(Res("ModelSelect"), Ctl(Of Label)(frm, "LabelModelSelect").Text)
+        ' Until model and mode are chosen only the mode panel and a few menus are usable.
+        Assert.False(Ctl(Of MenuItem)(frm, "MenuItemSave").Enabled)
+        CloseConfig(frm)
+    End Sub
+
+    <Fact>
+    Public Sub ModeChangeWithModulesAsksAndNoKeepsMode()
+        Dim frm As FormConfig = OpenConfig(2, 0)   ' A9120DH, Matrix
+        Dim subMode As ComboBox = Ctl(Of ComboBox)(frm, "ComboBoxMatrixSubMode")
+        Assert.Equal({Res("Normal"), Res("BgmPage")}, subMode.Items.Cast(Of String)())
+        subMode.SelectedItem = Res("BgmPage")
+        Assert.Equal(GeneralConst.SubModeNetwork2, CType(SetData(frm).SubMode, GeneralConst))
+        Ctl(Of ComboBox)(frm, "ComboBoxModule1").SelectedItem = Res("D001")
+
+        Dim a As New Answers With {.Warning = "No"}
+        WhileAnswering(AddressOf a.Answer, Sub() Ctl(Of ComboBox)(frm, "ComboBoxMode").SelectedIndex = 1)
+
+        Assert.Equal(FormWarning.enumWarning.Mode, Assert.Single(a.Warnings))
+        Assert.Equal(ClassSetData.enumMODE.Matrix, CType(SetData(frm).Mode, ClassSetData.enumMODE))
+        Assert.Equal(Res("MatrixMode"), Ctl(Of ComboBox)(frm, "ComboBoxMode").SelectedItem)
+        Assert.Equal(GeneralConst.ModuleD001, CType(SetData(frm)(0), GeneralConst))
+        CloseConfig(frm)
+    End Sub
+
+    <Fact>
+    Public Sub SaveAsThenOpenShowsSameSettings()
+        Dim path As String = TempFile("setting.mtx")
+        Dim frm As FormConfig = OpenConfig(2, 0)
+        Ctl(Of ComboBox)(frm, "ComboBoxModule1").SelectedItem = Res("D001")
+        ' CheckName drops what ASCII cannot hold; the file turns the space into "_".
+        Ctl(Of TextBox)(frm, "TextBoxInName1").Text = "MIC é1"
+        Ctl(Of CheckBox)(frm, "CheckBoxKeyIn2").Checked = True
+        ' CheckPassword keeps the digits 1 to 8.
+        Ctl(Of TextBox)(frm, "TextBoxPassword").Text = "1290"
+        Assert.Equal("12", SetData(frm).Keylock.Password)
+        Dim a As New Answers With {.Path = path}
+        WhileAnswering(AddressOf a.Answer, Sub() Ctl(Of MenuItem)(frm, "MenuItemAltSave").PerformClick())
+        CloseConfig(frm)
+
+        frm = OpenConfig(2, 0)
+        WhileAnswering(AddressOf a.Answer, Sub() Ctl(Of MenuItem)(frm, "MenuItemOpen").PerformClick())
+
+        Assert.Empty(a.Messages)
+        Assert.Equal(Res("TitleConfig") & " - setting.mtx", frm.Text)
+        Assert.Equal(Res("D001"), Ctl(Of ComboBox)(frm, "ComboBoxModule1").SelectedItem)
+        Assert.Equal("MIC_1", Ctl(Of TextBox)(frm, "TextBoxInName1").Text)
+        Assert.True(Ctl(Of CheckBox)(frm, "CheckBoxKeyIn2").Checked)
+        Assert.Equal("12", Ctl(Of TextBox)(frm, "TextBoxPassword").Text)
+        CloseConfig(frm)
+    End Sub
+
+    <Fact>
+    Public Sub MixerFileRenamedMtxShowsModeMessage()
+        Dim path As String = TempFile("mixer.mix")
+        Dim frm As FormConfig = OpenConfig(2, 1)   ' Mixer
+        Dim a As New Answers With {.Path = path}
+        WhileAnswering(AddressOf a.Answer, Sub() Ctl(Of MenuItem)(frm, "MenuItemAltSave").PerformClick())
+        a.Path = System.IO.Path.ChangeExtension(path, ".mtx")
+        System.IO.File.Move(path, a.Path)
+
+        WhileAnswering(AddressOf a.Answer, Sub() Ctl(Of MenuItem)(frm, "MenuItemOpen").PerformClick())
+
+        Assert.Equal(Res("MessageReadFileErrorMode"), Assert.Single(a.Messages))
+        CloseConfig(frm)
+    End Sub
+
+    <Fact>
+    Public Sub ExitWithUnsavedChangesAsksAndNoKeepsWindow()
+        Dim frm As FormConfig = OpenConfig(2, 0)
+        Ctl(Of ComboBox)(frm, "ComboBoxModule1").SelectedItem = Res("D001")
+
+        Dim a As New Answers With {.Warning = "No"}
+        WhileAnswering(AddressOf a.Answer, Sub() Ctl(Of MenuItem)(frm, "MenuItemExit").PerformClick())
+
+        Assert.Equal(FormWarning.enumWarning.AppClose, Assert.Single(a.Warnings))
+        Assert.True(frm.Visible)
+        CloseConfig(frm)
+    End Sub
+
+    <Fact>
+    Public Sub ModuleComboStoresModuleAndShowsItsChannels()
+        Dim frm As FormConfig = OpenConfig(2, 0)
+        ' Slot 2 can hold a D-001 only after slot 1 does.
+        Assert.DoesNotContain(Res("D001"), Ctl(Of ComboBox)(frm, "ComboBoxModule2").Items.Cast(Of String)())
+
+        Ctl(Of ComboBox)(frm, "ComboBoxModule1").SelectedItem = Res("D001")
+
+        Assert.Equal(GeneralConst.ModuleD001, CType(SetData(frm)(0), GeneralConst))
+        Assert.Equal(Res("ButtonNo1") & vbCrLf & Res("D001"), Ctl(Of Button)(frm, "ButtonSlot1").Text)
+        Assert.True(Ctl(Of TextBox)(frm, "TextBoxInName2").Visible)
+        Assert.Contains(Res("D001"), Ctl(Of ComboBox)(frm, "ComboBoxModule2").Items.Cast(Of String)())
+        CloseConfig(frm)
+    End Sub
+
+    <Fact>
+    Public Sub KeyAllAndKeyInSetKeylock()
+        Dim frm As FormConfig = OpenConfig(2, 0)
+        Ctl(Of ComboBox)(frm, "ComboBoxModule1").SelectedItem = Res("D001")
+
+        Ctl(Of CheckBox)(frm, "CheckBoxKeyIn1").Checked = True
+        Assert.True(SetData(frm).Keylock.Input(0))
+        Ctl(Of CheckBox)(frm, "CheckBoxKeyAll").Checked = True
+
+        Assert.True(SetData(frm).Keylock.All)
+        Assert.False(Ctl(Of CheckBox)(frm, "CheckBoxKeyIn1").Enabled)
+        CloseConfig(frm)
+    End Sub
+
+End Class

@@ -1,0 +1,258 @@
+Imports System.Linq
+Imports System.Reflection
+
+''' <summary>
+''' The I/O configuration (FormFishBone) and the dialogs it opens (FormPaging, FormTrigger, FormZp,
+''' FormZpOut), each opened as its caller does (New FormX, SetData, shown so Load runs) and driven
+''' through its controls. Controls are Friend, so they are reached by name through reflection.
+''' </summary>
+Public Class FishBoneTests
+
+    Private Const Flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+
+    Private Shared Function Res(ByVal key As String) As String
+        Return Resources.ResourceManager.CreateFileBasedResourceManager("MessageResource.en-US", "../resources", Nothing).GetString(key)
+    End Function
+
+    Private Shared Function Ctl(Of T)(ByVal frm As Form, ByVal name As String) As T
+        Return CType(frm.GetType().GetProperty(name, Flags).GetValue(frm, Nothing), T)
+    End Function
+
+    ''' <summary>
+    ''' Raises the control's MouseUp as a right click does. Under Mono the context menu it shows runs
+    ''' its own message loop until the menu window hides, so another thread asks the form's thread to
+    ''' hide it once it is up (a timer of this thread does not tick in that loop).
+    ''' </summary>
+    Private Shared Sub RightClickOn(ByVal c As Control, ByVal menu As ContextMenu)
+        Dim wndField As FieldInfo = GetType(Menu).GetField("Wnd", Flags)
+        Dim before As Object = wndField.GetValue(menu)
+        Dim closer As New Threading.Thread(Sub()
+                                               For i As Integer = 1 To 100
+                                                   Threading.Thread.Sleep(50)
+                                                   Dim wnd As Control = CType(wndField.GetValue(menu), Control)
+                                                   If wnd IsNot Nothing AndAlso wnd IsNot before Then
+                                                       c.BeginInvoke(New MethodInvoker(AddressOf wnd.Hide))
+                                                       Exit For
+                                                   End If
+                                               Next
+                                           End Sub)
+        closer.IsBackground = True
+        closer.Start()
+        GetType(Control).GetMethod("OnMouseUp", Flags).Invoke(c, New Object() {New MouseEventArgs(MouseButtons.Right, 1, 4, 4, 0)})
+    End Sub
+
+    ''' <summary>A cleared setting in mode/sub mode with the given modules in slots 1, 2, ...</summary>
+    Private Shared Function Setting(ByVal mode As Integer, ByVal subMode As Integer, ByVal ParamArray modules() As Integer) As ClassSetData
+        Dim sd As New ClassSetData
+        sd.Clear()
+        sd.Mode = mode
+        sd.SubMode = subMode
+        For i As Integer = 0 To modules.Length - 1
+            sd(i) = modules(i)
+        Next
+        sd.DevelopSlotSetModule()
+        Return sd
+    End Function
+
+    ''' <summary>Shows the dialog with sd as its caller does and checks no message box came up.</summary>
+    Private Shared Function Open(Of T As Form)(ByVal frm As T, ByVal sd As ClassSetData) As T
+        UseProgramFolder()
+        CObj(frm).SetData = sd
+        Assert.Empty(WhileAnswering(Sub(d) d.Close(), Sub() frm.Show()))
+        Return frm
+    End Function
+
+    ''' <summary>The setting after File > Save and File > Open (.mtx or .mix by its mode).</summary>
+    Private Shared Function SavedAndOpened(ByVal sd As ClassSetData) As ClassSetData
+        Dim setFile As Type = GetType(ClassSetData).Assembly.GetType("A9000_PC.ModuleSetFile")
+        Dim kind As String = If(sd.Mode = ClassSetData.enumMODE.Mixer, "Mix", "Mtx")
+        Dim args() As Object = {Nothing, sd}
+        Assert.Equal(0, CInt(setFile.GetMethod("Write" & kind & "Data").Invoke(Nothing, args)))
+        Dim back As New ClassSetData
+        back.Clear()
+        Dim readArgs() As Object = {args(0), back}
+        Assert.Equal(0, CInt(setFile.GetMethod("Read" & kind & "Data").Invoke(Nothing, readArgs)))
+        Return back
+    End Function
+
+    <Fact>
+    Public Sub FishBoneVoxReleaseIsSharedByAllRows()
+        Dim sd As ClassSetData = Setting(ClassSetData.enumMODE.Matrix, GeneralConst.SubModeOrigin, GeneralConst.ModuleD001, GeneralConst.ModuleD001)
+        Dim frm As FormFishBone = Open(New FormFishBone, sd)
+
+        Ctl(Of ComboBox)(frm, "ComboBoxVoxB3").SelectedItem = "2" & Res("Sec")
+
+        Assert.Equal(1, sd.Inputs.VoxReleaseTime)
+        Assert.Equal("2" & Res("Sec"), Ctl(Of ComboBox)(frm, "ComboBoxVoxB1").SelectedItem)
+        frm.Close()
+        frm = Open(New FormFishBone, SavedAndOpened(sd))
+        Assert.Equal("2" & Res("Sec"), Ctl(Of ComboBox)(frm, "ComboBoxVoxB4").SelectedItem)
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub FishBoneCopyPutsOneInputIntoAnother()
+        Dim sd As ClassSetData = Setting(ClassSetData.enumMODE.Matrix, GeneralConst.SubModeOrigin, GeneralConst.ModuleD001)
+        sd.Inputs(0).Ducker.OnOff = True
+        sd.Inputs(0).Ducker.Depth = 4
+        Dim frm As FormFishBone = Open(New FormFishBone, sd)
+
+        RightClickOn(Ctl(Of Label)(frm, "LabelPagingCh1"), Ctl(Of ContextMenu)(frm, "ContextMenuEdit"))
+        Ctl(Of MenuItem)(frm, "MenuItemCopy").PerformClick()
+        RightClickOn(Ctl(Of Label)(frm, "LabelPagingCh2"), Ctl(Of ContextMenu)(frm, "ContextMenuEdit"))
+        Assert.True(Ctl(Of MenuItem)(frm, "MenuItemPut").Enabled)
+        Ctl(Of MenuItem)(frm, "MenuItemPut").PerformClick()
+
+        Assert.True(sd.Inputs(1).Ducker.OnOff)
+        Assert.Equal(4, sd.Inputs(1).Ducker.Depth)
+        Assert.True(Ctl(Of CheckBox)(frm, "CheckBoxDucker2").Checked)
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub FishBoneInPriorityLeavesThePowerOnList()
+        Dim sd As ClassSetData = Setting(ClassSetData.enumMODE.Matrix, GeneralConst.SubModeNetwork1, GeneralConst.ModuleD001)
+        sd.Inputs.PowerOn = 0
+        Dim frm As FormFishBone = Open(New FormFishBone, sd)
+        Assert.Equal(Res("In1"), Ctl(Of ComboBox)(frm, "ComboBoxPowerOn").SelectedItem)
+
+        Ctl(Of ComboBox)(frm, "ComboBoxInPriority1").SelectedItem = "7"
+
+        Assert.Equal(GeneralConst.PriorityNo7, sd.Inputs(0).Priority)
+        Assert.DoesNotContain(Res("In1"), Ctl(Of ComboBox)(frm, "ComboBoxPowerOn").Items.Cast(Of String)())
+        Assert.Equal(32, sd.Inputs.PowerOn)
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub FishBonePagingRadioTurnsPagingOnAndOpensPaging()
+        Dim sd As ClassSetData = Setting(ClassSetData.enumMODE.Mixer, GeneralConst.SubModeOrigin, GeneralConst.ModuleD001)
+        sd.Inputs(1).Ducker.OnOff = True
+        Dim frm As FormFishBone = Open(New FormFishBone, sd)
+        Assert.True(Ctl(Of ComboBox)(frm, "ComboBoxDuckerB2").Enabled)
+        Assert.Empty(WhileAnswering(Sub(d) d.Close(), Sub() Ctl(Of Button)(frm, "ButtonPaging").PerformClick()))
+
+        Ctl(Of RadioButton)(frm, "RadioButtonPaging2").Checked = True
+
+        Assert.True(sd.Paging.OnOff)
+        Assert.Equal(1, sd.Paging.Input)
+        Assert.False(Ctl(Of ComboBox)(frm, "ComboBoxDuckerB2").Enabled)
+        Assert.Equal({Res("TitlePaging")}, WhileAnswering(Sub(d) d.Close(), Sub() Ctl(Of Button)(frm, "ButtonPaging").PerformClick()).ToArray())
+        Ctl(Of RadioButton)(frm, "RadioButtonPagingOff").Checked = True
+        Assert.False(sd.Paging.OnOff)
+        Assert.True(Ctl(Of ComboBox)(frm, "ComboBoxDuckerB2").Enabled)
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub FishBoneCloseWithEditsInMixerAsks()
+        Dim sd As ClassSetData = Setting(ClassSetData.enumMODE.Mixer, GeneralConst.SubModeOrigin, GeneralConst.ModuleD001)
+        Dim frm As FormFishBone = Open(New FormFishBone, sd)
+        Ctl(Of CheckBox)(frm, "CheckBoxDucker1").Checked = True
+
+        Dim titles = WhileAnswering(Sub(d) Click(d, "No"), Sub() frm.Close())
+
+        Assert.Equal({Res("Warning IOConfClose Title")}, titles.ToArray())
+        Assert.True(frm.Visible)
+        WhileAnswering(Sub(d) Click(d, "Yes"), Sub() frm.Close())
+        Assert.False(frm.Visible)
+        Assert.True(sd.Inputs(0).Ducker.OnOff)
+    End Sub
+
+    <Fact>
+    Public Sub PagingDisableClearsTheOutputs()
+        Dim sd As ClassSetData = Setting(ClassSetData.enumMODE.Mixer, GeneralConst.SubModeOrigin, GeneralConst.ModuleD001)
+        sd.Paging.OnOff = True
+        sd.Paging.Disable = True
+        sd.Paging.Output(0) = 2
+        Dim frm As FormPaging = Open(New FormPaging, sd)
+        Assert.Equal(Res("Cin2"), Ctl(Of ComboBox)(frm, "ComboBoxOutput1").SelectedItem)
+
+        Ctl(Of CheckBox)(frm, "CheckBoxDisable").Checked = False
+
+        Assert.False(sd.Paging.Disable)
+        Assert.Equal(0, sd.Paging.Output(0))
+        Assert.False(Ctl(Of ComboBox)(frm, "ComboBoxOutput1").Visible)
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PagingZoneTakesItsCinAndOutputFromOtherZones()
+        Dim sd As ClassSetData = Setting(ClassSetData.enumMODE.Mixer, GeneralConst.SubModeOrigin, GeneralConst.ModuleD001)
+        sd.Paging.OnOff = True
+        Dim frm As FormPaging = Open(New FormPaging, sd)
+        Assert.Equal(Res("Vox"), Ctl(Of ComboBox)(frm, "ComboBoxZone1").SelectedItem)
+        Assert.False(Ctl(Of ComboBox)(frm, "ComboBoxZone2").Visible)
+
+        Ctl(Of ComboBox)(frm, "ComboBoxZone1").SelectedItem = Res("Cin1")
+        Ctl(Of CheckBox)(frm, "CheckBoxPagingZone11").Checked = True
+        Ctl(Of ComboBox)(frm, "ComboBoxZone2").SelectedItem = Res("Cin1") & ":*"
+        Ctl(Of CheckBox)(frm, "CheckBoxPagingZone21").Checked = True
+
+        Assert.Equal(2, sd.Paging.Trigger)
+        Assert.Equal({0, 1}, {sd.Paging(0), sd.Paging(1)})
+        Assert.Equal({False, True}, {sd.Paging.PagingZone(0)(0), sd.Paging.PagingZone(1)(0)})
+        Assert.False(Ctl(Of CheckBox)(frm, "CheckBoxPagingZone11").Checked)
+        frm.Close()
+        sd = SavedAndOpened(sd)
+        Assert.Equal({0, 1}, {sd.Paging(0), sd.Paging(1)})
+        Assert.True(sd.Paging.PagingZone(1)(0))
+    End Sub
+
+    <Fact>
+    Public Sub TriggerCinMovesFromAnotherInput()
+        Dim sd As ClassSetData = Setting(ClassSetData.enumMODE.Matrix, GeneralConst.SubModeNetwork1, GeneralConst.ModuleD001)
+        sd.Inputs(1).Trigger = GeneralConst.InputTriggerC1
+        Dim frm As FormTrigger = Open(New FormTrigger, sd)
+
+        Ctl(Of ComboBox)(frm, "ComboBoxTrigger1").SelectedItem = Res("Cin1") & ":*"
+
+        Assert.Equal(GeneralConst.InputTriggerC1, sd.Inputs(0).Trigger)
+        Assert.Equal(GeneralConst.InputTriggerNotUse, sd.Inputs(1).Trigger)
+        Assert.Equal(Res("None"), Ctl(Of ComboBox)(frm, "ComboBoxTrigger2").SelectedItem)
+        frm.Close()
+        frm = Open(New FormTrigger, SavedAndOpened(sd))
+        Assert.Equal(Res("Cin1"), Ctl(Of ComboBox)(frm, "ComboBoxTrigger1").SelectedItem)
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ZpModeIsStoredForItsInput()
+        Dim sd As ClassSetData = Setting(ClassSetData.enumMODE.Matrix, GeneralConst.SubModeNetwork2, GeneralConst.ModuleD001, GeneralConst.ModuleZp001)
+        Dim frm As New FormZp
+        frm.Index = 2
+        Open(frm, sd)
+        Assert.Equal(Res("PagingPort"), Ctl(Of ComboBox)(frm, "ComboBoxMode").SelectedItem)
+
+        Ctl(Of ComboBox)(frm, "ComboBoxMode").SelectedItem = Res("RingSignal")
+
+        Assert.Equal(0, sd.Inputs(2).Zp001.OperationMode)
+        Assert.Equal(1, sd.Inputs(0).Zp001.OperationMode)
+        frm.Close()
+        frm = New FormZp
+        frm.Index = 2
+        Open(frm, SavedAndOpened(sd))
+        Assert.Equal(Res("RingSignal"), Ctl(Of ComboBox)(frm, "ComboBoxMode").SelectedItem)
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ZpOutClickTogglesTheInputsZone()
+        Dim sd As ClassSetData = Setting(ClassSetData.enumMODE.Matrix, GeneralConst.SubModeNetwork2, GeneralConst.ModuleD001, GeneralConst.ModuleZp001)
+        Dim frm As FormZpOut = Open(New FormZpOut, sd)
+        Dim mark As PictureBox = Ctl(Of PictureBox)(frm, "PictureBoxInZone23")
+        Dim onClick As MethodInfo = GetType(Control).GetMethod("OnClick", Flags)
+
+        onClick.Invoke(mark, New Object() {EventArgs.Empty})
+
+        Assert.True(sd.Inputs(1)(2))
+        Assert.Equal(Color.Orange, mark.BackColor)
+        frm.Close()
+        Assert.True(SavedAndOpened(sd).Inputs(1)(2))
+        frm = Open(New FormZpOut, sd)
+        onClick.Invoke(Ctl(Of PictureBox)(frm, "PictureBoxInZone23"), New Object() {EventArgs.Empty})
+        Assert.False(sd.Inputs(1)(2))
+        frm.Close()
+    End Sub
+
+End Class
