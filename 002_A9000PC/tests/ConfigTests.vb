@@ -15,8 +15,8 @@ Public Class ConfigTests
     End Function
 
     ''' <summary>A control or menu item of the form by its designer name.</summary>
-    Private Shared Function Ctl(Of T)(ByVal frm As FormConfig, ByVal name As String) As T
-        Return CType(GetType(FormConfig).GetProperty(name, Flags).GetValue(frm, Nothing), T)
+    Private Shared Function Ctl(Of T)(ByVal frm As Form, ByVal name As String) As T
+        Return CType(frm.GetType().GetProperty(name, Flags).GetValue(frm, Nothing), T)
     End Function
 
     Private Shared Function SetData(ByVal frm As FormConfig) As ClassSetData
@@ -183,6 +183,114 @@ Public Class ConfigTests
 
         Assert.True(SetData(frm).Keylock.All)
         Assert.False(Ctl(Of CheckBox)(frm, "CheckBoxKeyIn1").Enabled)
+        CloseConfig(frm)
+    End Sub
+
+    ''' <summary>Runs body with standard output captured, pumping messages until done is true.</summary>
+    Private Shared Function Captured(ByVal body As Action, ByVal done As Func(Of Boolean)) As String
+        Dim output As New System.IO.StringWriter
+        Dim stdout As System.IO.TextWriter = Console.Out
+        Console.SetOut(output)
+        Try
+            body()
+            Dim limit As Date = Date.Now.AddSeconds(10)
+            Do
+                Application.DoEvents()
+            Loop Until done() Or Date.Now > limit
+        Finally
+            Console.SetOut(stdout)
+        End Try
+        Return output.ToString()
+    End Function
+
+    ''' <summary>
+    ''' The form keeps its transfer file and workbooks in Application.StartupPath, which is the test
+    ''' host's folder here: point them at the program's output folder, where the workbooks are.
+    ''' </summary>
+    Private Shared Sub UseProgramFiles(ByVal frm As FormConfig)
+        For Each name As String In New String() {"COMM_FILE_NAME", "EXCEL_FILE_NAME"}
+            Dim paths As String() = CType(GetType(FormConfig).GetField(name, Flags).GetValue(frm), String())
+            For i As Integer = 0 To paths.Length - 1
+                paths(i) = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, paths(i).Substring(paths(i).LastIndexOf("\"c) + 1))
+            Next
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub CommSettingPicksPortAndBaudrate()
+        Dim frm As FormConfig = OpenConfig(2, 0)
+        WhileAnswering(Sub(d)
+                           Ctl(Of ComboBox)(d, "ComboBoxPort").SelectedIndex = 2
+                           Ctl(Of ComboBox)(d, "ComboBoxBaudrate").SelectedIndex = 0
+                           Click(d, Res("ButtonClose"))
+                       End Sub, Sub() Ctl(Of MenuItem)(frm, "MenuItemCommSetting").PerformClick())
+
+        Assert.Equal(2, SetData(frm).Comm.PortNo)
+        Assert.Equal(3, SetData(frm).Comm.PortNoValue)
+        Assert.Equal(115200, SetData(frm).Comm.BaudrateValue)
+        CloseConfig(frm)
+    End Sub
+
+    <Fact>
+    Public Sub UploadThenDownloadBringsTheUploadedSettingsBack()
+        Dim frm As FormConfig = OpenConfig(2, 1)   ' Mixer
+        UseProgramFiles(frm)
+        Ctl(Of ComboBox)(frm, "ComboBoxModule1").SelectedItem = Res("D001")
+        Ctl(Of TextBox)(frm, "TextBoxInName1").Text = "UNIT"
+        Dim a As New Answers With {.Warning = "Yes"}
+        WhileAnswering(AddressOf a.Answer, Sub() Captured(Sub() Ctl(Of MenuItem)(frm, "MenuItemUpload").PerformClick(), _
+                                                          Function() frm.Enabled))
+        Assert.True(frm.Enabled)
+        Assert.Empty(a.Messages.FindAll(Function(m) m <> Res("MessageConfirmBuckup")))
+
+        Ctl(Of TextBox)(frm, "TextBoxInName1").Text = "OTHER"
+        WhileAnswering(AddressOf a.Answer, Sub() Captured(Sub() Ctl(Of MenuItem)(frm, "MenuItemDownload").PerformClick(), _
+                                                          Function() frm.Enabled))
+
+        Assert.Equal(FormWarning.enumWarning.Download, Assert.Single(a.Warnings))
+        Assert.True(frm.Enabled)
+        Assert.Equal("UNIT", SetData(frm).Inputs.Name(0))
+        Assert.Equal("UNIT", Ctl(Of TextBox)(frm, "TextBoxInName1").Text)
+        Assert.False(System.IO.File.Exists(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "COMM.mix")))
+
+        ' The unit holds a mixer setting: a download in matrix mode is refused with the mode message.
+        WhileAnswering(AddressOf a.Answer, Sub() Ctl(Of ComboBox)(frm, "ComboBoxMode").SelectedIndex = 0)
+        a.Messages.Clear()
+        WhileAnswering(AddressOf a.Answer, Sub() Captured(Sub() Ctl(Of MenuItem)(frm, "MenuItemDownload").PerformClick(), _
+                                                          Function() frm.Enabled And a.Messages.Count = 2))
+        Assert.Equal(Res("MessageReadFileErrorMode"), a.Messages(1))
+        CloseConfig(frm)
+    End Sub
+
+    <Fact>
+    Public Sub PrintHandsTheInitFileToTheWorkbookAndDeletesIt()
+        Dim saved As String = TempFile("print.mtx")
+        Dim frm As FormConfig = OpenConfig(2, 0)
+        UseProgramFiles(frm)
+        Ctl(Of ComboBox)(frm, "ComboBoxModule1").SelectedItem = Res("D001")
+        Dim a As New Answers With {.Path = saved}
+        WhileAnswering(AddressOf a.Answer, Sub() Ctl(Of MenuItem)(frm, "MenuItemAltSave").PerformClick())
+
+        Dim report As String = Captured(Sub() WhileAnswering(AddressOf a.Answer, Sub() Ctl(Of MenuItem)(frm, "MenuItemPrint").PerformClick()), _
+                                        Function() True)
+        Assert.Empty(a.Messages)
+
+        Assert.Contains("ThisWorkbook.SetInitFile", report)
+        Assert.Contains("9000Series_SettingsForMATRIX.xls", report)
+        Assert.Contains("size=" & New System.IO.FileInfo(saved).Length, report)
+        Dim init As String = System.Text.RegularExpressions.Regex.Match(report, "file=(\S+)").Groups(1).Value
+        Assert.EndsWith("INIT.mtx", init)
+        Assert.False(System.IO.File.Exists(init))
+
+        ' Without its workbook the print fails with the print message.
+        Dim book As String = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "9000Series_SettingsForMATRIX.xls")
+        System.IO.File.Move(book, book & ".away")
+        Try
+            WhileAnswering(AddressOf a.Answer, Sub() Ctl(Of MenuItem)(frm, "MenuItemPrint").PerformClick())
+        Finally
+            System.IO.File.Move(book & ".away", book)
+        End Try
+        Assert.Equal(Res("MessagePrintError"), Assert.Single(a.Messages))
         CloseConfig(frm)
     End Sub
 
