@@ -217,6 +217,20 @@ Public Class ConfigTests
     End Sub
 
     <Fact>
+    Public Sub AboutShowsVersionWithTwoDigitMinor()
+        Dim frm As FormConfig = OpenConfig(-1, -1)
+        Dim shown As String = Nothing
+        WhileAnswering(Sub(d)
+                           shown = Ctl(Of Label)(d, "LabelVersion").Text
+                           d.Close()
+                       End Sub, Sub() Ctl(Of MenuItem)(frm, "MenuItemVersion").PerformClick())
+
+        Dim version As Version = New Version(Application.ProductVersion)
+        Assert.Equal(String.Format("{0} {1}.{2:00}", Res("Version"), version.Major, version.Minor), shown)
+        CloseConfig(frm)
+    End Sub
+
+    <Fact>
     Public Sub CommSettingPicksPortAndBaudrate()
         Dim frm As FormConfig = OpenConfig(2, 0)
         WhileAnswering(Sub(d)
