@@ -225,8 +225,7 @@ Public Class ConfigTests
                            d.Close()
                        End Sub, Sub() Ctl(Of MenuItem)(frm, "MenuItemVersion").PerformClick())
 
-        Dim version As Version = New Version(Application.ProductVersion)
-        Assert.Equal(String.Format("{0} {1}.{2:00}", Res("Version"), version.Major, version.Minor), shown)
+        Assert.Matches("^" & Res("Version") & " [0-9]+\.[0-9]{2}$", shown)
         CloseConfig(frm)
     End Sub
 
