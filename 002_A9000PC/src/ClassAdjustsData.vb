@@ -121,6 +121,20 @@ Public Class ClassAdjustsData
         m_Data.Add(dat)
     End Sub
     ''' <summary>
+    ''' Queues one command whose data bytes are values, in order; its length is their count.
+    ''' </summary>
+    Public Sub AddCommand(ByVal command As Byte, ByVal ParamArray values() As Integer)
+        Dim dat As New ClassAdjustData
+        Dim i As Integer
+
+        dat.Command = command
+        dat.DataLength = CByte(values.Length)
+        For i = 0 To values.Length - 1
+            dat.Data(i) = CByte(values(i))
+        Next
+        AddData(dat)
+    End Sub
+    ''' <summary>
     ''' Takes the oldest entry off the queue. An empty queue throws, so check Count first.
     ''' </summary>
     Public Function GetData() As ClassAdjustData

@@ -641,14 +641,7 @@ ExceptionHandler:
     ''' (OutputChIndex 8 plus the output index) and the level 0-161.
     ''' </summary>
     Private Sub AdjustCrossPointGain(ByVal inidx As Integer, ByVal outidx As Integer, ByVal level As Integer)
-        Dim dat As New ClassAdjustData
-
-        dat.Command = ClassAdjustData.CMD_CROSSPOINT_GAIN
-        dat.DataLength = 3
-        dat.Data(0) = CByte(GeneralConst.InputChIndex + inidx)
-        dat.Data(1) = CByte(GeneralConst.OutputChIndex + outidx)
-        dat.Data(2) = CByte(level)
-        m_AdjustData.AddData(dat)
+        m_AdjustData.AddCommand(ClassAdjustData.CMD_CROSSPOINT_GAIN, GeneralConst.InputChIndex + inidx, GeneralConst.OutputChIndex + outidx, level)
     End Sub
 
     Public Property SetData() As ClassSetData

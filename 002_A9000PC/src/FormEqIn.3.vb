@@ -1203,58 +1203,28 @@ LocalErr01:
     '         The channel byte is the input 0-7; band is the PEQ slot 0-9.
     '-------------------------------------------------------------------------------
     Private Sub AdjustEqSetting(ByVal idx As Integer, ByVal band As Integer, ByVal gain As Integer, ByVal q As Integer, ByVal freq As Integer)
-        Dim dat As New ClassAdjustData
-
-        dat.Command = ClassAdjustData.CMD_EQ
-        dat.DataLength = 5
-        dat.Data(0) = CByte(GeneralConst.InputChIndex + idx)
-        dat.Data(1) = CByte(band)
-        dat.Data(2) = CByte(gain)
-        dat.Data(3) = CByte(q)
-        dat.Data(4) = CByte(freq)
-        Me.m_AdjustData.AddData(dat)
+        Me.m_AdjustData.AddCommand(ClassAdjustData.CMD_EQ, GeneralConst.InputChIndex + idx, band, gain, q, freq)
     End Sub
 
     '-------------------------------------------------------------------------------
     '機能   : Queues one ADJUST command (one PEQ band while no PEQ is set)
     '-------------------------------------------------------------------------------
     Private Sub AdjustEqOffSetting(ByVal idx As Integer, ByVal band As Integer, ByVal gain As Integer, ByVal q As Integer, ByVal freq As Integer)
-        Dim dat As New ClassAdjustData
-
-        dat.Command = ClassAdjustData.CMD_EQ_OFF
-        dat.DataLength = 5
-        dat.Data(0) = CByte(GeneralConst.InputChIndex + idx)
-        dat.Data(1) = CByte(band)
-        dat.Data(2) = CByte(gain)
-        dat.Data(3) = CByte(q)
-        dat.Data(4) = CByte(freq)
-        Me.m_AdjustData.AddData(dat)
+        Me.m_AdjustData.AddCommand(ClassAdjustData.CMD_EQ_OFF, GeneralConst.InputChIndex + idx, band, gain, q, freq)
     End Sub
 
     '-------------------------------------------------------------------------------
     '機能   : Queues one ADJUST command (HPF: 0 off, 1-14)
     '-------------------------------------------------------------------------------
     Private Sub AdjustFilterSettingHpf(ByVal idx As Integer, ByVal hpf As Integer)
-        Dim dat As New ClassAdjustData
-
-        dat.Command = ClassAdjustData.CMD_FILTER_HPF
-        dat.DataLength = 2
-        dat.Data(0) = CByte(GeneralConst.InputChIndex + idx)
-        dat.Data(1) = CByte(hpf)
-        Me.m_AdjustData.AddData(dat)
+        Me.m_AdjustData.AddCommand(ClassAdjustData.CMD_FILTER_HPF, GeneralConst.InputChIndex + idx, hpf)
     End Sub
 
     '-------------------------------------------------------------------------------
     '機能   : Queues one ADJUST command (LPF: 0-7, 8 off)
     '-------------------------------------------------------------------------------
     Private Sub AdjustFilterSettingLpf(ByVal idx As Integer, ByVal lpf As Integer)
-        Dim dat As New ClassAdjustData
-
-        dat.Command = ClassAdjustData.CMD_FILTER_LPF
-        dat.DataLength = 2
-        dat.Data(0) = CByte(GeneralConst.InputChIndex + idx)
-        dat.Data(1) = CByte(lpf)
-        Me.m_AdjustData.AddData(dat)
+        Me.m_AdjustData.AddCommand(ClassAdjustData.CMD_FILTER_LPF, GeneralConst.InputChIndex + idx, lpf)
     End Sub
 
 #Region "メニューアイテムの表示"

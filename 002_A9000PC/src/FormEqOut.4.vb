@@ -1478,16 +1478,7 @@ error_handler:
 	ByVal q As Integer, _
 	ByVal freq As Integer)
 
-		Dim dat As New ClassAdjustData
-
-		dat.Command = ClassAdjustData.CMD_EQ
-		dat.DataLength = 5
-		dat.Data(0) = CByte(GeneralConst.OutputChIndex + idx)
-		dat.Data(1) = CByte(band)
-		dat.Data(2) = CByte(gain)
-		dat.Data(3) = CByte(q)
-		dat.Data(4) = CByte(freq)
-		m_AdjustData.AddData(dat)
+		m_AdjustData.AddCommand(ClassAdjustData.CMD_EQ, GeneralConst.OutputChIndex + idx, band, gain, q, freq)
 
 	End Sub
 
@@ -1501,16 +1492,7 @@ error_handler:
 	ByVal q As Integer, _
 	ByVal freq As Integer)
 
-		Dim dat As New ClassAdjustData
-
-		dat.Command = ClassAdjustData.CMD_EQ_OFF
-		dat.DataLength = 5
-		dat.Data(0) = CByte(GeneralConst.OutputChIndex + idx)
-		dat.Data(1) = CByte(band)
-		dat.Data(2) = CByte(gain)
-		dat.Data(3) = CByte(q)
-		dat.Data(4) = CByte(freq)
-		m_AdjustData.AddData(dat)
+		m_AdjustData.AddCommand(ClassAdjustData.CMD_EQ_OFF, GeneralConst.OutputChIndex + idx, band, gain, q, freq)
 
 	End Sub
 
@@ -1521,13 +1503,7 @@ error_handler:
 	ByVal idx As Integer, _
 	ByVal hpf As Integer)
 
-		Dim dat As New ClassAdjustData
-
-		dat.Command = ClassAdjustData.CMD_FILTER_HPF
-		dat.DataLength = 2
-		dat.Data(0) = CByte(GeneralConst.OutputChIndex + idx)
-		dat.Data(1) = CByte(hpf)
-		m_AdjustData.AddData(dat)
+		m_AdjustData.AddCommand(ClassAdjustData.CMD_FILTER_HPF, GeneralConst.OutputChIndex + idx, hpf)
 
 	End Sub
 
@@ -1538,13 +1514,7 @@ error_handler:
 	ByVal idx As Integer, _
 	ByVal lpf As Integer)
 
-		Dim dat As New ClassAdjustData
-
-		dat.Command = ClassAdjustData.CMD_FILTER_LPF
-		dat.DataLength = 2
-		dat.Data(0) = CByte(GeneralConst.OutputChIndex + idx)
-		dat.Data(1) = CByte(lpf)
-		m_AdjustData.AddData(dat)
+		m_AdjustData.AddCommand(ClassAdjustData.CMD_FILTER_LPF, GeneralConst.OutputChIndex + idx, lpf)
 
 	End Sub
 
@@ -1555,13 +1525,7 @@ error_handler:
 	ByVal idx As Integer, _
 	ByVal spkeq As Integer)
 
-		Dim dat As New ClassAdjustData
-
-		dat.Command = ClassAdjustData.CMD_SPEAKER_EQ
-		dat.DataLength = 2
-		dat.Data(0) = CByte(GeneralConst.OutputChIndex + idx)
-		dat.Data(1) = CByte(spkeq)
-		m_AdjustData.AddData(dat)
+		m_AdjustData.AddCommand(ClassAdjustData.CMD_SPEAKER_EQ, GeneralConst.OutputChIndex + idx, spkeq)
 
 	End Sub
 

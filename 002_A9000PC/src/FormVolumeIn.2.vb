@@ -1022,69 +1022,27 @@ ERR_FINALLY:
     'ADJUST: each queues one command on m_AdjustData; the channel byte is the input 0-7
     '
     Private Sub AdjustPhantomPowerSetting(ByVal idx As Integer, ByVal onoff As Boolean)
-
-        Dim dat As New ClassAdjustData
-
-        dat.Command = ClassAdjustData.CMD_PHANTOM_POWER
-        dat.DataLength = 2
-        dat.Data(0) = CByte(GeneralConst.InputChIndex + idx)
-        dat.Data(1) = CByte(If(onoff, 1, 0))
-        m_AdjustData.AddData(dat)
+        m_AdjustData.AddCommand(ClassAdjustData.CMD_PHANTOM_POWER, GeneralConst.InputChIndex + idx, If(onoff, 1, 0))
     End Sub
 
     Private Sub AdjustChannelFaderGain(ByVal idx As Integer, ByVal level As Integer)
-
-        Dim dat As New ClassAdjustData
-
-        dat.Command = ClassAdjustData.CMD_FADER_GAIN
-        dat.DataLength = 2
-        dat.Data(0) = CByte(GeneralConst.InputChIndex + idx)
-        dat.Data(1) = CByte(level)
-        m_AdjustData.AddData(dat)
+        m_AdjustData.AddCommand(ClassAdjustData.CMD_FADER_GAIN, GeneralConst.InputChIndex + idx, level)
     End Sub
 
     Private Sub AdjustToneControlBass(ByVal idx As Integer, ByVal bass As Integer)
-
-        Dim dat As New ClassAdjustData
-
-        dat.Command = ClassAdjustData.CMD_TONE_BASS
-        dat.DataLength = 2
-        dat.Data(0) = CByte(GeneralConst.InputChIndex + idx)
-        dat.Data(1) = CByte(bass)
-        m_AdjustData.AddData(dat)
+        m_AdjustData.AddCommand(ClassAdjustData.CMD_TONE_BASS, GeneralConst.InputChIndex + idx, bass)
     End Sub
 
     Private Sub AdjustToneControlTreble(ByVal idx As Integer, ByVal treble As Integer)
-
-        Dim dat As New ClassAdjustData
-
-        dat.Command = ClassAdjustData.CMD_TONE_TREBLE
-        dat.DataLength = 2
-        dat.Data(0) = CByte(GeneralConst.InputChIndex + idx)
-        dat.Data(1) = CByte(treble)
-        m_AdjustData.AddData(dat)
+        m_AdjustData.AddCommand(ClassAdjustData.CMD_TONE_TREBLE, GeneralConst.InputChIndex + idx, treble)
     End Sub
 
     Private Sub AdjustLoudnessSetting(ByVal idx As Integer, ByVal onoff As Boolean)
-
-        Dim dat As New ClassAdjustData
-
-        dat.Command = ClassAdjustData.CMD_LOUDNESS
-        dat.DataLength = 2
-        dat.Data(0) = CByte(GeneralConst.InputChIndex + idx)
-        dat.Data(1) = CByte(If(onoff, 1, 0))
-        m_AdjustData.AddData(dat)
+        m_AdjustData.AddCommand(ClassAdjustData.CMD_LOUDNESS, GeneralConst.InputChIndex + idx, If(onoff, 1, 0))
     End Sub
 
     Private Sub AdjustSensitivitySetting(ByVal idx As Integer, ByVal sens As Integer)
-
-        Dim dat As New ClassAdjustData
-
-        dat.Command = ClassAdjustData.CMD_SENSITIVITY
-        dat.DataLength = 2
-        dat.Data(0) = CByte(GeneralConst.InputChIndex + idx)
-        dat.Data(1) = CByte(sens)
-        m_AdjustData.AddData(dat)
+        m_AdjustData.AddCommand(ClassAdjustData.CMD_SENSITIVITY, GeneralConst.InputChIndex + idx, sens)
     End Sub
 
 End Class

@@ -659,43 +659,19 @@ ErrorHandler:
     ''' output is OutputChIndex (8) plus its index, so Out1 is 8.
     ''' </summary>
     Private Sub AdjustChannelFaderGain(ByVal idx As Integer, ByVal level As Integer)
-        Dim dat As New ClassAdjustData
-
-        dat.Command = ClassAdjustData.CMD_FADER_GAIN
-        dat.DataLength = 2
-        dat.Data(0) = CByte(ModuleCommon.GeneralConst.OutputChIndex + idx)
-        dat.Data(1) = CByte(level)
-        m_AdjustData.AddData(dat)
+        m_AdjustData.AddCommand(ClassAdjustData.CMD_FADER_GAIN, ModuleCommon.GeneralConst.OutputChIndex + idx, level)
     End Sub
 
     Private Sub AdjustToneControlBass(ByVal idx As Integer, ByVal bass As Integer)
-        Dim dat As New ClassAdjustData
-
-        dat.Command = ClassAdjustData.CMD_TONE_BASS
-        dat.DataLength = 2
-        dat.Data(0) = CByte(ModuleCommon.GeneralConst.OutputChIndex + idx)
-        dat.Data(1) = CByte(bass)
-        m_AdjustData.AddData(dat)
+        m_AdjustData.AddCommand(ClassAdjustData.CMD_TONE_BASS, ModuleCommon.GeneralConst.OutputChIndex + idx, bass)
     End Sub
 
     Private Sub AdjustToneControlTreble(ByVal idx As Integer, ByVal treble As Integer)
-        Dim dat As New ClassAdjustData
-
-        dat.Command = ClassAdjustData.CMD_TONE_TREBLE
-        dat.DataLength = 2
-        dat.Data(0) = CByte(ModuleCommon.GeneralConst.OutputChIndex + idx)
-        dat.Data(1) = CByte(treble)
-        m_AdjustData.AddData(dat)
+        m_AdjustData.AddCommand(ClassAdjustData.CMD_TONE_TREBLE, ModuleCommon.GeneralConst.OutputChIndex + idx, treble)
     End Sub
 
     Private Sub AdjustLoudnessSetting(ByVal idx As Integer, ByVal onoff As Boolean)
-        Dim dat As New ClassAdjustData
-
-        dat.Command = ClassAdjustData.CMD_LOUDNESS
-        dat.DataLength = 2
-        dat.Data(0) = CByte(ModuleCommon.GeneralConst.OutputChIndex + idx)
-        dat.Data(1) = CByte(If(onoff, 1, 0))
-        m_AdjustData.AddData(dat)
+        m_AdjustData.AddCommand(ClassAdjustData.CMD_LOUDNESS, ModuleCommon.GeneralConst.OutputChIndex + idx, If(onoff, 1, 0))
     End Sub
 
     ''' <summary>
