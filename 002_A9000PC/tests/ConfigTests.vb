@@ -10,15 +10,6 @@ Public Class ConfigTests
 
     Private Const Flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
 
-    Private Shared Function Res(ByVal key As String) As String
-        Return Resources.ResourceManager.CreateFileBasedResourceManager("MessageResource.en-US", "../resources", Nothing).GetString(key)
-    End Function
-
-    ''' <summary>A control or menu item of the form by its designer name.</summary>
-    Private Shared Function Ctl(Of T)(ByVal frm As Form, ByVal name As String) As T
-        Return CType(frm.GetType().GetProperty(name, Flags).GetValue(frm, Nothing), T)
-    End Function
-
     Private Shared Function SetData(ByVal frm As FormConfig) As ClassSetData
         Return CType(GetType(FormConfig).GetField("m_SetData", Flags).GetValue(frm), ClassSetData)
     End Function

@@ -10,14 +10,6 @@ Public Class FishBoneTests
 
     Private Const Flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
 
-    Private Shared Function Res(ByVal key As String) As String
-        Return Resources.ResourceManager.CreateFileBasedResourceManager("MessageResource.en-US", "../resources", Nothing).GetString(key)
-    End Function
-
-    Private Shared Function Ctl(Of T)(ByVal frm As Form, ByVal name As String) As T
-        Return CType(frm.GetType().GetProperty(name, Flags).GetValue(frm, Nothing), T)
-    End Function
-
     ''' <summary>
     ''' Raises the control's MouseUp as a right click does. Under Mono the context menu it shows runs
     ''' its own message loop until the menu window hides, so another thread asks the form's thread to
@@ -40,40 +32,6 @@ Public Class FishBoneTests
         closer.Start()
         GetType(Control).GetMethod("OnMouseUp", Flags).Invoke(c, New Object() {New MouseEventArgs(MouseButtons.Right, 1, 4, 4, 0)})
     End Sub
-
-    ''' <summary>A cleared setting in mode/sub mode with the given modules in slots 1, 2, ...</summary>
-    Private Shared Function Setting(ByVal mode As Integer, ByVal subMode As Integer, ByVal ParamArray modules() As Integer) As ClassSetData
-        Dim sd As New ClassSetData
-        sd.Clear()
-        sd.Mode = mode
-        sd.SubMode = subMode
-        For i As Integer = 0 To modules.Length - 1
-            sd(i) = modules(i)
-        Next
-        sd.DevelopSlotSetModule()
-        Return sd
-    End Function
-
-    ''' <summary>Shows the dialog with sd as its caller does and checks no message box came up.</summary>
-    Private Shared Function Open(Of T As Form)(ByVal frm As T, ByVal sd As ClassSetData) As T
-        UseProgramFolder()
-        CObj(frm).SetData = sd
-        Assert.Empty(WhileAnswering(Sub(d) d.Close(), Sub() frm.Show()))
-        Return frm
-    End Function
-
-    ''' <summary>The setting after File > Save and File > Open (.mtx or .mix by its mode).</summary>
-    Private Shared Function SavedAndOpened(ByVal sd As ClassSetData) As ClassSetData
-        Dim setFile As Type = GetType(ClassSetData).Assembly.GetType("A9000_PC.ModuleSetFile")
-        Dim kind As String = If(sd.Mode = ClassSetData.enumMODE.Mixer, "Mix", "Mtx")
-        Dim args() As Object = {Nothing, sd}
-        Assert.Equal(0, CInt(setFile.GetMethod("Write" & kind & "Data").Invoke(Nothing, args)))
-        Dim back As New ClassSetData
-        back.Clear()
-        Dim readArgs() As Object = {args(0), back}
-        Assert.Equal(0, CInt(setFile.GetMethod("Read" & kind & "Data").Invoke(Nothing, readArgs)))
-        Return back
-    End Function
 
     <Fact>
     Public Sub FishBoneVoxReleaseIsSharedByAllRows()

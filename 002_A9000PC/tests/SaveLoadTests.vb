@@ -7,10 +7,6 @@ Imports System.Reflection
 ''' </summary>
 Public Class SaveLoadTests
 
-    Private Shared Function Ctl(Of T)(ByVal frm As Form, ByVal name As String) As T
-        Return CType(frm.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm, Nothing), T)
-    End Function
-
     ''' <summary>Clicks the "No.n" label of scene n, which selects that scene.</summary>
     Private Shared Sub SelectScene(ByVal frm As Form, ByVal n As Integer)
         Dim lbl As Label = Ctl(Of Label)(frm, "LabelScene" & n)

@@ -1,4 +1,5 @@
 Imports System.Collections.Generic
+Imports System.Reflection
 ' The forms share one message-box-free UI thread and process-wide state, so the tests run one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -67,5 +68,54 @@ Public Module DialogAnswers
             found.AddRange(ButtonsOf(child))
         Next
         Return found
+    End Function
+End Module
+
+''' <summary>
+''' The forms as their callers open them. Controls are Friend, so they are reached by name through
+''' reflection; the file layer is reached the same way.
+''' </summary>
+Public Module FormAccess
+    Public Function Res(ByVal key As String) As String
+        Return Resources.ResourceManager.CreateFileBasedResourceManager("MessageResource.en-US", "../resources", Nothing).GetString(key)
+    End Function
+
+    ''' <summary>A control or menu item of the form by its designer name.</summary>
+    Public Function Ctl(Of T)(ByVal frm As Form, ByVal name As String) As T
+        Return CType(frm.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm, Nothing), T)
+    End Function
+
+    ''' <summary>A cleared setting in mode/sub mode with the given modules in slots 1, 2, ...</summary>
+    Public Function Setting(ByVal mode As Integer, ByVal subMode As Integer, ByVal ParamArray modules() As Integer) As ClassSetData
+        Dim sd As New ClassSetData
+        sd.Clear()
+        sd.Mode = mode
+        sd.SubMode = subMode
+        For i As Integer = 0 To modules.Length - 1
+            sd(i) = modules(i)
+        Next
+        sd.DevelopSlotSetModule()
+        Return sd
+    End Function
+
+    ''' <summary>Shows the dialog with sd as its caller does and checks no message box came up.</summary>
+    Public Function Open(Of T As Form)(ByVal frm As T, ByVal sd As ClassSetData) As T
+        UseProgramFolder()
+        CObj(frm).SetData = sd
+        Assert.Empty(WhileAnswering(Sub(d) d.Close(), Sub() frm.Show()))
+        Return frm
+    End Function
+
+    ''' <summary>The setting after File > Save and File > Open (.mtx or .mix by its mode).</summary>
+    Public Function SavedAndOpened(ByVal sd As ClassSetData) As ClassSetData
+        Dim setFile As Type = GetType(ClassSetData).Assembly.GetType("A9000_PC.ModuleSetFile")
+        Dim kind As String = If(sd.Mode = ClassSetData.enumMODE.Mixer, "Mix", "Mtx")
+        Dim args() As Object = {Nothing, sd}
+        Assert.Equal(0, CInt(setFile.GetMethod("Write" & kind & "Data").Invoke(Nothing, args)))
+        Dim back As New ClassSetData
+        back.Clear()
+        Dim readArgs() As Object = {args(0), back}
+        Assert.Equal(0, CInt(setFile.GetMethod("Read" & kind & "Data").Invoke(Nothing, readArgs)))
+        Return back
     End Function
 End Module

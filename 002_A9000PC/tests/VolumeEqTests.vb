@@ -10,10 +10,6 @@ Public Class VolumeEqTests
 
     Private Const Flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
 
-    Private Shared Function Ctl(Of T)(ByVal frm As Form, ByVal name As String) As T
-        Return CType(frm.GetType().GetProperty(name, Flags).GetValue(frm, Nothing), T)
-    End Function
-
     Private Shared Function Field(Of T)(ByVal frm As Form, ByVal name As String) As T
         Return CType(frm.GetType().GetField(name, Flags).GetValue(frm), T)
     End Function
