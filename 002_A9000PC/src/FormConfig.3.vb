@@ -233,7 +233,8 @@ Partial Public Class FormConfig
             Case ClassSetData.enumSlotModule.sendInput, _
                 ClassSetData.enumSlotModule.sendInputV, _
                 ClassSetData.enumSlotModule.sendOutput, _
-                ClassSetData.enumSlotModule.sendOutputV
+                ClassSetData.enumSlotModule.sendOutputV, _
+                GeneralConst.ModuleAn001, GeneralConst.ModuleZp001
                 ShowFormFishBone()
             Case ClassSetData.enumSlotModule.sendExpander
                 ShowFormCinCout()

@@ -164,6 +164,21 @@ Public Class ConfigTests
     End Sub
 
     <Fact>
+    Public Sub AnSlotButtonOpensTheIoConfiguration()
+        Dim frm As FormConfig = OpenConfig(2, 0)
+        Ctl(Of ComboBox)(frm, "ComboBoxModule1").SelectedItem = Res("AN001")
+        Dim opened As New List(Of Type)
+
+        WhileAnswering(Sub(d)
+                           opened.Add(d.GetType())
+                           d.Close()
+                       End Sub, Sub() Ctl(Of Button)(frm, "ButtonSlot1").PerformClick())
+
+        Assert.Equal({GetType(FormFishBone)}, opened)
+        CloseConfig(frm)
+    End Sub
+
+    <Fact>
     Public Sub KeyAllAndKeyInSetKeylock()
         Dim frm As FormConfig = OpenConfig(2, 0)
         Ctl(Of ComboBox)(frm, "ComboBoxModule1").SelectedItem = Res("D001")
