@@ -111,6 +111,13 @@ Partial Public Class FormVolumeIn
             End If
         End If
 
+        ' Stepping down from 0 or up from 161 is clamped here.
+        If fader < 0 Then
+            fader = 0
+        ElseIf fader > 161 Then
+            fader = 161
+        End If
+
         GetClickVolumeValue = fader
     End Function
 

@@ -65,6 +65,29 @@ Public Class VolumeEqTests
     End Sub
 
     <Fact>
+    Public Sub VolumeInClickAtEitherEndKeepsTheLevelInRange()
+        Dim sd As ClassSetData = NewSetData(ClassSetData.enumMODE.Matrix)
+        sd.Inputs(0).Volume.Level = 0
+        sd.Inputs(1).Volume.Level = 161
+        Dim frm As New FormVolumeIn
+        frm.SetData = sd
+        frm.Show()
+
+        ' Input 1 is at -INF: a click below its tick; input 2 is at the top: a click above it.
+        Dim tick As PictureBox = Ctl(Of PictureBox)(frm, "PictureBoxTick1")
+        Raise(Ctl(Of Panel)(frm, "PanelVol1"), "OnMouseDown", Mouse(tick.Left + 1, tick.Bottom))
+        Raise(Ctl(Of Panel)(frm, "PanelVol1"), "OnClick", EventArgs.Empty)
+        tick = Ctl(Of PictureBox)(frm, "PictureBoxTick2")
+        Raise(Ctl(Of Panel)(frm, "PanelVol2"), "OnMouseDown", Mouse(tick.Left + 1, tick.Top - 1))
+        Raise(Ctl(Of Panel)(frm, "PanelVol2"), "OnClick", EventArgs.Empty)
+
+        Assert.Equal(0, sd.Inputs(0).Volume.Level)
+        Assert.Equal(161, sd.Inputs(1).Volume.Level)
+        frm.Close()
+        frm.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub VolumeOutDragEndsOnMouseUp()
         Dim sd As ClassSetData = NewSetData(ClassSetData.enumMODE.Matrix)
         Dim frm As New FormVolumeOut
