@@ -2751,7 +2751,7 @@ Public Class ClassSetData
 
    End Sub
 
-   Private Sub CheckDataEvents()
+   Friend Sub CheckDataEvents()
       Dim i As Integer
       Dim val As Integer
 

@@ -247,6 +247,9 @@ Partial Public Class FormEvent
         m_SetData.Events(eidx).Trigger = 0              'NONE
         m_SetData.Events(eidx).Signal = 0               'L-LEVEL
         m_SetData.Events(eidx).BusyInput = 0            'OFF
+        ' The event checks give a BGM END event C-IN 01 (its list has no None) and drop the Base
+        ' selections that name an event no longer real-time.
+        m_SetData.CheckDataEvents()
 
         ' The use decides which controls of this row are shown, which events Power On and the
         ' Base events' selections may name, and the reservation marks in the other rows' trigger
