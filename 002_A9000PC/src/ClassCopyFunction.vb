@@ -67,7 +67,9 @@ Public Class ClassCopyFunction
    ''' </summary>
    Public ReadOnly Property EnabledPut() As Boolean
       Get
-         Return Not (m_SetData Is Nothing) And m_Copied And m_CopyType = m_Type
+         If m_SetData Is Nothing Then Return False
+         ' In mixer mode the odd input of a linked pair is greyed in FormFishBone: it follows its partner.
+         Return m_Copied And m_CopyType = m_Type And Not (m_Type = INPUT And m_SetData.Mode = 1 And m_Index Mod 2 <> 0 And m_SetData.Inputs.StereoLink(m_Index))
       End Get
    End Property
 
@@ -102,7 +104,26 @@ Public Class ClassCopyFunction
 
       Select Case m_Type
          Case INPUT
-            m_SetData.Inputs(m_Index).Copy(m_InputData)
+            ' The target keeps its own trigger, signal and busy input (a cin serves one input).
+            With m_SetData.Inputs(m_Index)
+               m_InputData.Trigger = .Trigger
+               m_InputData.Signal = .Signal
+               m_InputData.BusyInput = .BusyInput
+               .Copy(m_InputData)
+            End With
+            ' In mixer mode a linked pair stays as FormConfig's SetInputStereoLink keeps it.
+            If m_SetData.Mode = 1 And m_SetData.Inputs.StereoLink(m_Index) Then
+               With m_SetData.Inputs
+                  .Item(m_Index).D001.PhantomPower = False
+                  .Item(m_Index).Nom.OnOff = False
+                  .Item(m_Index + 1).Volume.Copy(.Item(m_Index).Volume)
+                  .Item(m_Index + 1).D001.Copy(.Item(m_Index).D001)
+                  .Item(m_Index + 1).Ducker.Copy(.Item(m_Index).Ducker)
+                  .Item(m_Index + 1).Nom.Copy(.Item(m_Index).Nom)
+               End With
+            End If
+            ' A value the target's module does not allow (PriorityNo8 on a ZP-001) is brought into its list.
+            m_SetData.CheckDataInput(m_Index)
          Case OUTPUT
             m_SetData.Outputs(m_Index).Copy(m_OutputData)
       End Select

@@ -2395,7 +2395,7 @@ Public Class ClassSetData
 
    End Sub
 
-   Private Sub CheckDataInput(ByVal idx As Integer)
+   Friend Sub CheckDataInput(ByVal idx As Integer)
       Dim mdl As Integer
       Dim objInput As ClassInputData
 

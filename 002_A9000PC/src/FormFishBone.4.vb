@@ -1143,18 +1143,26 @@ Partial Public Class FormFishBone
 
             ' Only input rows are redrawn after Put, one row per edited setting. This form does
             ' not redraw anything here after an output Put.
-            UpdateInPriority(m_CopyFunc.Index)
-            'VOX
-            UpdateVoxOnOff(m_CopyFunc.Index)
-            UpdateVoxSensitivity(m_CopyFunc.Index)
-            UpdateVoxReleaseTime(m_CopyFunc.Index)
-            'Duker
-            UpdateDuckerOnOff(m_CopyFunc.Index)
-            UpdateDuckerDepth(m_CopyFunc.Index)
-            UpdateDuckerPriority(m_CopyFunc.Index)
-            'NOM
-            UpdateNomOnOff(m_CopyFunc.Index)
-            UpdateNomAttenuation(m_CopyFunc.Index)
+            Dim i As Integer
+            Dim last As Integer = m_CopyFunc.Index
+            ' In mixer mode Put also writes the linked partner, so its row is redrawn too.
+            If (m_SetData.Mode = 1 And m_SetData.Inputs.StereoLink(last) = True) Then last = last + 1
+            For i = m_CopyFunc.Index To last
+                UpdateInPriority(i)
+                'VOX
+                UpdateVoxOnOff(i)
+                UpdateVoxSensitivity(i)
+                UpdateVoxReleaseTime(i)
+                'Duker
+                UpdateDuckerOnOff(i)
+                UpdateDuckerDepth(i)
+                UpdateDuckerPriority(i)
+                'NOM
+                UpdateNomOnOff(i)
+                UpdateNomAttenuation(i)
+            Next
+            ' The power-on list offers only the inputs at priority 8, so it is rebuilt.
+            UpdatePowerOn()
 
         End If
 

@@ -68,6 +68,57 @@ Public Class FishBoneTests
     End Sub
 
     <Fact>
+    Public Sub FishBonePutLeavesTheTargetsTrigger()
+        Dim sd As ClassSetData = Setting(ClassSetData.enumMODE.Matrix, GeneralConst.SubModeNetwork1, GeneralConst.ModuleD001)
+        sd.Inputs(0).Trigger = GeneralConst.InputTriggerC1
+        Dim frm As FormFishBone = Open(New FormFishBone, sd)
+
+        RightClickOn(Ctl(Of Label)(frm, "LabelPagingCh1"), Ctl(Of ContextMenu)(frm, "ContextMenuEdit"))
+        Ctl(Of MenuItem)(frm, "MenuItemCopy").PerformClick()
+        RightClickOn(Ctl(Of Label)(frm, "LabelPagingCh2"), Ctl(Of ContextMenu)(frm, "ContextMenuEdit"))
+        Ctl(Of MenuItem)(frm, "MenuItemPut").PerformClick()
+
+        Assert.Equal(GeneralConst.InputTriggerC1, sd.Inputs(0).Trigger)
+        Assert.Equal(GeneralConst.InputTriggerNotUse, sd.Inputs(1).Trigger)
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub FishBonePutOnZpKeepsAPriorityOfItsList()
+        Dim sd As ClassSetData = Setting(ClassSetData.enumMODE.Matrix, GeneralConst.SubModeNetwork2, GeneralConst.ModuleD001, GeneralConst.ModuleD001, GeneralConst.ModuleZp001)
+        Dim frm As FormFishBone = Open(New FormFishBone, sd)
+
+        RightClickOn(Ctl(Of Label)(frm, "LabelPagingCh2"), Ctl(Of ContextMenu)(frm, "ContextMenuEdit"))
+        Ctl(Of MenuItem)(frm, "MenuItemCopy").PerformClick()
+        RightClickOn(Ctl(Of Label)(frm, "LabelPagingCh5"), Ctl(Of ContextMenu)(frm, "ContextMenuEdit"))
+        Ctl(Of MenuItem)(frm, "MenuItemPut").PerformClick()
+
+        Assert.Equal(GeneralConst.PriorityNo7, sd.Inputs(4).Priority)
+        Assert.Equal("7", Ctl(Of ComboBox)(frm, "ComboBoxInPriority5").SelectedItem)
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub FishBonePutOnALinkedPairInMixerSetsBoth()
+        Dim sd As ClassSetData = Setting(ClassSetData.enumMODE.Mixer, GeneralConst.SubModeOrigin, GeneralConst.ModuleD001, GeneralConst.ModuleD001)
+        sd.Inputs.StereoLink(0) = True
+        sd.Inputs.StereoLink(1) = True
+        sd.Inputs(2).D001.Vox.OnOff = True
+        Dim frm As FormFishBone = Open(New FormFishBone, sd)
+
+        RightClickOn(Ctl(Of Label)(frm, "LabelPagingCh3"), Ctl(Of ContextMenu)(frm, "ContextMenuEdit"))
+        Ctl(Of MenuItem)(frm, "MenuItemCopy").PerformClick()
+        RightClickOn(Ctl(Of Label)(frm, "LabelPagingCh1"), Ctl(Of ContextMenu)(frm, "ContextMenuEdit"))
+        Ctl(Of MenuItem)(frm, "MenuItemPut").PerformClick()
+
+        Assert.True(sd.Inputs(1).D001.Vox.OnOff)
+        Assert.True(Ctl(Of CheckBox)(frm, "CheckBoxVox2").Checked)
+        RightClickOn(Ctl(Of Label)(frm, "LabelPagingCh2"), Ctl(Of ContextMenu)(frm, "ContextMenuEdit"))
+        Assert.False(Ctl(Of MenuItem)(frm, "MenuItemPut").Enabled)
+        WhileAnswering(Sub(d) Click(d, "Yes"), Sub() frm.Close())
+    End Sub
+
+    <Fact>
     Public Sub FishBoneInPriorityLeavesThePowerOnList()
         Dim sd As ClassSetData = Setting(ClassSetData.enumMODE.Matrix, GeneralConst.SubModeNetwork1, GeneralConst.ModuleD001)
         sd.Inputs.PowerOn = 0
