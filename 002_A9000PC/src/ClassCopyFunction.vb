@@ -112,16 +112,7 @@ Public Class ClassCopyFunction
                .Copy(m_InputData)
             End With
             ' In mixer mode a linked pair stays as FormConfig's SetInputStereoLink keeps it.
-            If m_SetData.Mode = 1 And m_SetData.Inputs.StereoLink(m_Index) Then
-               With m_SetData.Inputs
-                  .Item(m_Index).D001.PhantomPower = False
-                  .Item(m_Index).Nom.OnOff = False
-                  .Item(m_Index + 1).Volume.Copy(.Item(m_Index).Volume)
-                  .Item(m_Index + 1).D001.Copy(.Item(m_Index).D001)
-                  .Item(m_Index + 1).Ducker.Copy(.Item(m_Index).Ducker)
-                  .Item(m_Index + 1).Nom.Copy(.Item(m_Index).Nom)
-               End With
-            End If
+            If m_SetData.Mode = 1 And m_SetData.Inputs.StereoLink(m_Index) Then m_SetData.Inputs.CopyLinkedPair(m_Index)
             ' A value the target's module does not allow (PriorityNo8 on a ZP-001) is brought into its list.
             m_SetData.CheckDataInput(m_Index)
          Case OUTPUT

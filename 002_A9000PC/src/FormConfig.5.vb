@@ -102,16 +102,7 @@ Partial Public Class FormConfig
         If m_SetData.Mode <> 1 Then Exit Sub
         If Not m_SetData.Inputs.StereoLink(idx) Then Exit Sub
 
-        With m_SetData.Inputs
-            ' Phantom power and Nom on/off are cleared on the even channel before copying, so the
-            ' linked odd channel also ends up with both off.
-            .Item(idx).D001.PhantomPower = False
-            .Item(idx).Nom.OnOff = False
-            .Item(idx + 1).Volume.Copy(.Item(idx).Volume)
-            .Item(idx + 1).D001.Copy(.Item(idx).D001)
-            .Item(idx + 1).Ducker.Copy(.Item(idx).Ducker)
-            .Item(idx + 1).Nom.Copy(.Item(idx).Nom)
-        End With
+        m_SetData.Inputs.CopyLinkedPair(idx)
     End Sub
 #End Region
 

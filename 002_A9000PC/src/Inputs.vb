@@ -399,6 +399,19 @@ Public Class ClassInputsData
         End With
     End Sub
 
+    ''' <summary>
+    ''' Makes input idx + 1 follow input idx of a linked pair. Phantom power and Nom on/off are
+    ''' cleared on the even channel before copying, so the linked odd channel also ends up with both off.
+    ''' </summary>
+    Public Sub CopyLinkedPair(ByVal idx As Integer)
+        m_Item(idx).D001.PhantomPower = False
+        m_Item(idx).Nom.OnOff = False
+        m_Item(idx + 1).Volume.Copy(m_Item(idx).Volume)
+        m_Item(idx + 1).D001.Copy(m_Item(idx).D001)
+        m_Item(idx + 1).Ducker.Copy(m_Item(idx).Ducker)
+        m_Item(idx + 1).Nom.Copy(m_Item(idx).Nom)
+    End Sub
+
     Public Function Equal(ByRef op As ClassInputsData) As Boolean
         Dim i As Integer
         Equal = True

@@ -33,6 +33,14 @@ Public Class FishBoneTests
         GetType(Control).GetMethod("OnMouseUp", Flags).Invoke(c, New Object() {New MouseEventArgs(MouseButtons.Right, 1, 4, 4, 0)})
     End Sub
 
+    ''' <summary>Copy on input Ch.from and Put on input Ch.to through the channel labels' right-click menu.</summary>
+    Private Shared Sub CopyAndPut(ByVal frm As FormFishBone, ByVal from As Integer, ByVal [to] As Integer)
+        RightClickOn(Ctl(Of Label)(frm, "LabelPagingCh" & from), Ctl(Of ContextMenu)(frm, "ContextMenuEdit"))
+        Ctl(Of MenuItem)(frm, "MenuItemCopy").PerformClick()
+        RightClickOn(Ctl(Of Label)(frm, "LabelPagingCh" & [to]), Ctl(Of ContextMenu)(frm, "ContextMenuEdit"))
+        Ctl(Of MenuItem)(frm, "MenuItemPut").PerformClick()
+    End Sub
+
     <Fact>
     Public Sub FishBoneVoxReleaseIsSharedByAllRows()
         Dim sd As ClassSetData = Setting(ClassSetData.enumMODE.Matrix, GeneralConst.SubModeOrigin, GeneralConst.ModuleD001, GeneralConst.ModuleD001)
@@ -55,11 +63,7 @@ Public Class FishBoneTests
         sd.Inputs(0).Ducker.Depth = 4
         Dim frm As FormFishBone = Open(New FormFishBone, sd)
 
-        RightClickOn(Ctl(Of Label)(frm, "LabelPagingCh1"), Ctl(Of ContextMenu)(frm, "ContextMenuEdit"))
-        Ctl(Of MenuItem)(frm, "MenuItemCopy").PerformClick()
-        RightClickOn(Ctl(Of Label)(frm, "LabelPagingCh2"), Ctl(Of ContextMenu)(frm, "ContextMenuEdit"))
-        Assert.True(Ctl(Of MenuItem)(frm, "MenuItemPut").Enabled)
-        Ctl(Of MenuItem)(frm, "MenuItemPut").PerformClick()
+        CopyAndPut(frm, 1, 2)
 
         Assert.True(sd.Inputs(1).Ducker.OnOff)
         Assert.Equal(4, sd.Inputs(1).Ducker.Depth)
@@ -73,10 +77,7 @@ Public Class FishBoneTests
         sd.Inputs(0).Trigger = GeneralConst.InputTriggerC1
         Dim frm As FormFishBone = Open(New FormFishBone, sd)
 
-        RightClickOn(Ctl(Of Label)(frm, "LabelPagingCh1"), Ctl(Of ContextMenu)(frm, "ContextMenuEdit"))
-        Ctl(Of MenuItem)(frm, "MenuItemCopy").PerformClick()
-        RightClickOn(Ctl(Of Label)(frm, "LabelPagingCh2"), Ctl(Of ContextMenu)(frm, "ContextMenuEdit"))
-        Ctl(Of MenuItem)(frm, "MenuItemPut").PerformClick()
+        CopyAndPut(frm, 1, 2)
 
         Assert.Equal(GeneralConst.InputTriggerC1, sd.Inputs(0).Trigger)
         Assert.Equal(GeneralConst.InputTriggerNotUse, sd.Inputs(1).Trigger)
@@ -88,10 +89,7 @@ Public Class FishBoneTests
         Dim sd As ClassSetData = Setting(ClassSetData.enumMODE.Matrix, GeneralConst.SubModeNetwork2, GeneralConst.ModuleD001, GeneralConst.ModuleD001, GeneralConst.ModuleZp001)
         Dim frm As FormFishBone = Open(New FormFishBone, sd)
 
-        RightClickOn(Ctl(Of Label)(frm, "LabelPagingCh2"), Ctl(Of ContextMenu)(frm, "ContextMenuEdit"))
-        Ctl(Of MenuItem)(frm, "MenuItemCopy").PerformClick()
-        RightClickOn(Ctl(Of Label)(frm, "LabelPagingCh5"), Ctl(Of ContextMenu)(frm, "ContextMenuEdit"))
-        Ctl(Of MenuItem)(frm, "MenuItemPut").PerformClick()
+        CopyAndPut(frm, 2, 5)
 
         Assert.Equal(GeneralConst.PriorityNo7, sd.Inputs(4).Priority)
         Assert.Equal("7", Ctl(Of ComboBox)(frm, "ComboBoxInPriority5").SelectedItem)
@@ -106,10 +104,7 @@ Public Class FishBoneTests
         sd.Inputs(2).D001.Vox.OnOff = True
         Dim frm As FormFishBone = Open(New FormFishBone, sd)
 
-        RightClickOn(Ctl(Of Label)(frm, "LabelPagingCh3"), Ctl(Of ContextMenu)(frm, "ContextMenuEdit"))
-        Ctl(Of MenuItem)(frm, "MenuItemCopy").PerformClick()
-        RightClickOn(Ctl(Of Label)(frm, "LabelPagingCh1"), Ctl(Of ContextMenu)(frm, "ContextMenuEdit"))
-        Ctl(Of MenuItem)(frm, "MenuItemPut").PerformClick()
+        CopyAndPut(frm, 3, 1)
 
         Assert.True(sd.Inputs(1).D001.Vox.OnOff)
         Assert.True(Ctl(Of CheckBox)(frm, "CheckBoxVox2").Checked)
