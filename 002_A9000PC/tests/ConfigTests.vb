@@ -69,6 +69,8 @@ Public Class ConfigTests
         Assert.Equal(Res("TitleConfig"), frm.Text)
         Assert.Equal(Res("MenuFile"), Ctl(Of MenuItem)(frm, "MenuItemFile").Text)
         Assert.Equal(Res("ModelSelect"), Ctl(Of Label)(frm, "LabelModelSelect").Text)
+        ' The white labels stand on the placeholder art that the form's .resx holds.
+        Assert.NotNull(frm.BackgroundImage)
         ' Until model and mode are chosen only the mode panel and a few menus are usable.
         Assert.False(Ctl(Of MenuItem)(frm, "MenuItemSave").Enabled)
         CloseConfig(frm)
