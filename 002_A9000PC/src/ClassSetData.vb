@@ -932,83 +932,63 @@ Public Class ClassSetData
    Public Sub DevelopSlotSetModule()
       Dim i As Integer
       Dim slot As Integer
-      Dim sno(11) As Integer
+      Dim mdl As Integer
+      Dim sno() As Integer
+      Dim inCnt(8), outCnt(8), cinCnt(8), coutCnt(8) As Integer
 
-      ' Inputs
-      For i = 0 To 7
-         sno(i) = 9
+      ' Channels per slot 0-7, and of the main body at 8.
+      For slot = 0 To 8
+         mdl = 7
+         If slot <= 7 Then mdl = m_SlotModule(slot)
+         inCnt(slot) = GetInputChCount(mdl)
+         outCnt(slot) = GetOutputChCount(mdl, m_Mode, m_SubMode)
+         cinCnt(slot) = GetCinChCount(mdl)
+         coutCnt(slot) = GetCoutChCount(mdl)
       Next
-      For i = 0 To GetInputChCount(7) - 1
-         sno(i) = 8
-      Next
-      For slot = 0 To 7
-         For i = SlotSetInputChIndex(slot) To SlotSetInputChIndex(slot) + GetInputChCount(m_SlotModule(slot)) - 1
-            If i <= 7 Then
-               sno(i) = slot
-            End If
-         Next
-      Next
+
+      sno = DevelopSlotNo(7, inCnt)
       For i = 0 To 7
          If m_Inputs.SlotNo(i) <> sno(i) Then
             m_Inputs.SlotNo(i) = sno(i)
             m_Inputs.Clear(i, SlotSetModule(sno(i)))
          End If
       Next
-
-      ' Outputs
-      For i = 0 To 7
-         sno(i) = 9
-      Next
-      For i = 0 To GetOutputChCount(7, m_Mode, m_SubMode) - 1
-         sno(i) = 8
-      Next
-      For slot = 0 To 7
-         For i = SlotSetOutputChIndex(slot) To SlotSetOutputChIndex(slot) + GetOutputChCount(m_SlotModule(slot), m_Mode, m_SubMode) - 1
-            If i <= 7 Then
-               sno(i) = slot
-            End If
-         Next
-      Next
+      sno = DevelopSlotNo(7, outCnt)
       For i = 0 To 7
          m_Outputs.SlotNo(i) = sno(i)
       Next
-
-      ' Cins
-      For i = 0 To 11
-         sno(i) = 9
-      Next
-      For i = 0 To GetCinChCount(7) - 1
-         sno(i) = 8
-      Next
-      For slot = 0 To 7
-         For i = SlotSetCinChIndex(slot) To SlotSetCinChIndex(slot) + GetCinChCount(m_SlotModule(slot)) - 1
-            If i <= 11 Then
-               sno(i) = slot
-            End If
-         Next
-      Next
+      sno = DevelopSlotNo(11, cinCnt)
       For i = 0 To 11
          m_Cins.SlotNo(i) = sno(i)
       Next
-
-      ' Couts
-      For i = 0 To 11
-         sno(i) = 9
-      Next
-      For i = 0 To GetCoutChCount(7) - 1
-         sno(i) = 8
-      Next
-      For slot = 0 To 7
-         For i = SlotSetCoutChIndex(slot) To SlotSetCoutChIndex(slot) + GetCoutChCount(m_SlotModule(slot)) - 1
-            If i <= 11 Then
-               sno(i) = slot
-            End If
-         Next
-      Next
+      sno = DevelopSlotNo(11, coutCnt)
       For i = 0 To 11
          m_Couts.SlotNo(i) = sno(i)
       Next
    End Sub
+
+   ''' <summary>
+   ''' Slot number of channels 0 to last when the main body takes the first cnt(8) channels and
+   ''' each slot then takes cnt(slot) in slot order, as SlotSet*ChIndex count them. A channel that
+   ''' no module carries gets 9.
+   ''' </summary>
+   Private Function DevelopSlotNo(ByVal last As Integer, ByVal cnt() As Integer) As Integer()
+      Dim sno(last) As Integer
+      Dim i As Integer
+      Dim n As Integer
+
+      For i = 0 To last
+         sno(i) = 9
+      Next
+      n = 0
+      For Each slot As Integer In New Integer() {8, 0, 1, 2, 3, 4, 5, 6, 7}
+         For i = 1 To cnt(slot)
+            If n <= last Then sno(n) = slot
+            n = n + 1
+         Next
+      Next
+      Return sno
+   End Function
 
    ''' <summary>
    ''' Lays the zone contact inputs out over the two remotes, remote 0 first. Each zmin's SlotNo
