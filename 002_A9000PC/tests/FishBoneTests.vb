@@ -57,10 +57,11 @@ Public Class FishBoneTests
     End Sub
 
     <Fact>
-    Public Sub FishBoneCopyPutsOneInputIntoAnother()
-        Dim sd As ClassSetData = Setting(ClassSetData.enumMODE.Matrix, GeneralConst.SubModeOrigin, GeneralConst.ModuleD001)
+    Public Sub FishBoneCopyPutsOneInputIntoAnotherButNotItsTrigger()
+        Dim sd As ClassSetData = Setting(ClassSetData.enumMODE.Matrix, GeneralConst.SubModeNetwork1, GeneralConst.ModuleD001)
         sd.Inputs(0).Ducker.OnOff = True
         sd.Inputs(0).Ducker.Depth = 4
+        sd.Inputs(0).Trigger = GeneralConst.InputTriggerC1
         Dim frm As FormFishBone = Open(New FormFishBone, sd)
 
         CopyAndPut(frm, 1, 2)
@@ -68,17 +69,7 @@ Public Class FishBoneTests
         Assert.True(sd.Inputs(1).Ducker.OnOff)
         Assert.Equal(4, sd.Inputs(1).Ducker.Depth)
         Assert.True(Ctl(Of CheckBox)(frm, "CheckBoxDucker2").Checked)
-        frm.Close()
-    End Sub
-
-    <Fact>
-    Public Sub FishBonePutLeavesTheTargetsTrigger()
-        Dim sd As ClassSetData = Setting(ClassSetData.enumMODE.Matrix, GeneralConst.SubModeNetwork1, GeneralConst.ModuleD001)
-        sd.Inputs(0).Trigger = GeneralConst.InputTriggerC1
-        Dim frm As FormFishBone = Open(New FormFishBone, sd)
-
-        CopyAndPut(frm, 1, 2)
-
+        ' A contact input serves one input, so the target keeps its own trigger.
         Assert.Equal(GeneralConst.InputTriggerC1, sd.Inputs(0).Trigger)
         Assert.Equal(GeneralConst.InputTriggerNotUse, sd.Inputs(1).Trigger)
         frm.Close()
