@@ -68,8 +68,9 @@ Public Class ClassCopyFunction
    Public ReadOnly Property EnabledPut() As Boolean
       Get
          If m_SetData Is Nothing Then Return False
-         ' In mixer mode the odd input of a linked pair is greyed in FormFishBone: it follows its partner.
-         Return m_Copied And m_CopyType = m_Type And Not (m_Type = INPUT And m_SetData.Mode = 1 And m_Index Mod 2 <> 0 And m_SetData.Inputs.StereoLink(m_Index))
+         ' In mixer mode the odd channel of a linked pair is greyed in FormFishBone: it follows its partner.
+         Dim linked As Boolean = IIf(m_Type = INPUT, m_SetData.Inputs.StereoLink(m_Index), m_SetData.Outputs.StereoLink(m_Index))
+         Return m_Copied And m_CopyType = m_Type And Not (m_SetData.Mode = 1 And m_Index Mod 2 <> 0 And linked)
       End Get
    End Property
 
@@ -104,11 +105,15 @@ Public Class ClassCopyFunction
 
       Select Case m_Type
          Case INPUT
-            ' The target keeps its own trigger, signal and busy input (a cin serves one input).
+            ' The target keeps its own trigger, signal and busy input (a cin serves one input), and
+            ' its AN-001 on/off, output channel and monitor out, handed out under FormAn's exclusive control.
             With m_SetData.Inputs(m_Index)
                m_InputData.Trigger = .Trigger
                m_InputData.Signal = .Signal
                m_InputData.BusyInput = .BusyInput
+               m_InputData.An001.OnOff = .An001.OnOff
+               m_InputData.An001.OutputCh = .An001.OutputCh
+               m_InputData.An001.MonitorOut = .An001.MonitorOut
                .Copy(m_InputData)
             End With
             ' In mixer mode a linked pair stays as FormConfig's SetInputStereoLink keeps it.
@@ -117,6 +122,8 @@ Public Class ClassCopyFunction
             m_SetData.CheckDataInput(m_Index)
          Case OUTPUT
             m_SetData.Outputs(m_Index).Copy(m_OutputData)
+            ' In mixer mode a linked pair stays as FormConfig's SetOutputStereoLink keeps it.
+            If m_SetData.Mode = 1 And m_SetData.Outputs.StereoLink(m_Index) Then m_SetData.Outputs.CopyLinkedPair(m_Index)
       End Select
    End Sub
 

@@ -115,12 +115,7 @@ Partial Public Class FormConfig
         If m_SetData.Mode <> 1 Then Exit Sub
         If Not m_SetData.Outputs.StereoLink(idx) Then Exit Sub
 
-        With m_SetData.Outputs
-            ' The delay is clamped to 20 before the copy so both channels get the same value; a
-            ' time of exactly 41 is left unchanged.
-            If .Item(idx).Delay.Time <> 41 And .Item(idx).Delay.Time > 20 Then .Item(idx).Delay.Time = 20
-            .Item(idx + 1).Copy(.Item(idx))
-        End With
+        m_SetData.Outputs.CopyLinkedPair(idx)
     End Sub
 #End Region
 

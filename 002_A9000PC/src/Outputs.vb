@@ -244,6 +244,15 @@ Public Class ClassOutputsData
         End With
     End Sub
 
+    ''' <summary>
+    ''' Makes output idx + 1 a copy of output idx of a linked pair. The delay is clamped to 20
+    ''' before the copy so both channels get the same value; a time of exactly 41 is left unchanged.
+    ''' </summary>
+    Public Sub CopyLinkedPair(ByVal idx As Integer)
+        If m_Item(idx).Delay.Time <> 41 And m_Item(idx).Delay.Time > 20 Then m_Item(idx).Delay.Time = 20
+        m_Item(idx + 1).Copy(m_Item(idx))
+    End Sub
+
     Public Function Equal(ByRef op As ClassOutputsData) As Boolean
         Dim i As Integer
         Equal = True

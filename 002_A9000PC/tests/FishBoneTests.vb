@@ -33,11 +33,11 @@ Public Class FishBoneTests
         GetType(Control).GetMethod("OnMouseUp", Flags).Invoke(c, New Object() {New MouseEventArgs(MouseButtons.Right, 1, 4, 4, 0)})
     End Sub
 
-    ''' <summary>Copy on input Ch.from and Put on input Ch.to through the channel labels' right-click menu.</summary>
-    Private Shared Sub CopyAndPut(ByVal frm As FormFishBone, ByVal from As Integer, ByVal [to] As Integer)
-        RightClickOn(Ctl(Of Label)(frm, "LabelPagingCh" & from), Ctl(Of ContextMenu)(frm, "ContextMenuEdit"))
+    ''' <summary>Copy on Ch.from and Put on Ch.to through the channel labels' right-click menu (inputs, or outputs by LabelOutCh).</summary>
+    Private Shared Sub CopyAndPut(ByVal frm As FormFishBone, ByVal from As Integer, ByVal [to] As Integer, Optional ByVal label As String = "LabelPagingCh")
+        RightClickOn(Ctl(Of Label)(frm, label & from), Ctl(Of ContextMenu)(frm, "ContextMenuEdit"))
         Ctl(Of MenuItem)(frm, "MenuItemCopy").PerformClick()
-        RightClickOn(Ctl(Of Label)(frm, "LabelPagingCh" & [to]), Ctl(Of ContextMenu)(frm, "ContextMenuEdit"))
+        RightClickOn(Ctl(Of Label)(frm, label & [to]), Ctl(Of ContextMenu)(frm, "ContextMenuEdit"))
         Ctl(Of MenuItem)(frm, "MenuItemPut").PerformClick()
     End Sub
 
@@ -102,6 +102,46 @@ Public Class FishBoneTests
         RightClickOn(Ctl(Of Label)(frm, "LabelPagingCh2"), Ctl(Of ContextMenu)(frm, "ContextMenuEdit"))
         Assert.False(Ctl(Of MenuItem)(frm, "MenuItemPut").Enabled)
         WhileAnswering(Sub(d) Click(d, "Yes"), Sub() frm.Close())
+    End Sub
+
+    <Fact>
+    Public Sub FishBonePutOnALinkedOutputPairInMixerSetsBoth()
+        Dim sd As ClassSetData = Setting(ClassSetData.enumMODE.Mixer, GeneralConst.SubModeOrigin, GeneralConst.ModuleD001, GeneralConst.ModuleNone, GeneralConst.ModuleNone, GeneralConst.ModuleNone, GeneralConst.ModuleT001)
+        sd.Outputs.StereoLink(0) = True
+        sd.Outputs.StereoLink(1) = True
+        sd.Outputs(2).Compressor.Depth = 3
+        Dim frm As FormFishBone = Open(New FormFishBone, sd)
+
+        CopyAndPut(frm, 3, 1, "LabelOutCh")
+
+        Assert.Equal(3, sd.Outputs(0).Compressor.Depth)
+        Assert.Equal(3, sd.Outputs(1).Compressor.Depth)
+        RightClickOn(Ctl(Of Label)(frm, "LabelOutCh2"), Ctl(Of ContextMenu)(frm, "ContextMenuEdit"))
+        Assert.False(Ctl(Of MenuItem)(frm, "MenuItemPut").Enabled)
+        WhileAnswering(Sub(d) Click(d, "Yes"), Sub() frm.Close())
+    End Sub
+
+    <Fact>
+    Public Sub FishBonePutOnAnKeepsItsOwnOnOffOutputAndMonitor()
+        Dim sd As ClassSetData = Setting(ClassSetData.enumMODE.Matrix, GeneralConst.SubModeOrigin, GeneralConst.ModuleAn001, GeneralConst.ModuleAn001)
+        With sd.Inputs(0).An001
+            .OnOff = True
+            .OutputCh = 1
+            .MonitorOut = 3
+            .Sensitivity = 2
+        End With
+        Dim frm As FormFishBone = Open(New FormFishBone, sd)
+
+        CopyAndPut(frm, 1, 3)
+
+        ' AN on/off, output channel and monitor out are handed out by FormAn's exclusive control.
+        Assert.Equal(2, sd.Inputs(2).An001.Sensitivity)
+        Assert.False(sd.Inputs(2).An001.OnOff)
+        Assert.Equal(0, sd.Inputs(2).An001.OutputCh)
+        Assert.Equal(8, sd.Inputs(2).An001.MonitorOut)
+        Assert.True(sd.Inputs(0).An001.OnOff)
+        Assert.Equal(1, sd.Inputs(0).An001.OutputCh)
+        frm.Close()
     End Sub
 
     <Fact>
