@@ -69,7 +69,7 @@ Public Class ClassCopyFunction
       Get
          If m_SetData Is Nothing Then Return False
          ' In mixer mode the odd channel of a linked pair is greyed in FormFishBone: it follows its partner.
-         Dim linked As Boolean = IIf(m_Type = INPUT, m_SetData.Inputs.StereoLink(m_Index), m_SetData.Outputs.StereoLink(m_Index))
+         Dim linked As Boolean = If(m_Type = INPUT, m_SetData.Inputs.StereoLink(m_Index), m_SetData.Outputs.StereoLink(m_Index))
          Return m_Copied And m_CopyType = m_Type And Not (m_SetData.Mode = 1 And m_Index Mod 2 <> 0 And linked)
       End Get
    End Property
