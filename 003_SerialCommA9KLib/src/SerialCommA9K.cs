@@ -41,12 +41,12 @@ namespace SerialCommA9KLib {
     }
 
     /// <summary>
-    /// It shares its GUID with the class, so that new SerialCommA9K() in C# creates the coclass
+    /// It shares its GUID with the default interface, so that new SerialCommA9K() in C# creates the coclass
     /// through the CoClass attribute.
     /// </summary>
     [ComImport]
     [TypeLibType((short)TypeLibTypeFlags.FDual | (short)TypeLibTypeFlags.FDispatchable)]
-    [Guid("08C2251A-D06F-4776-8169-7E12DDF91122")]
+    [Guid("C921FCEC-62B1-4A7B-8CB6-DEB831C3D4FC")]
     [CoClass(typeof(SerialCommA9KClass))]
     public interface SerialCommA9K: _DSerialCommA9K {
     };
