@@ -64,4 +64,56 @@ Partial Class FormConfig
     Friend WithEvents CheckBoxKeyIn2 As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBoxKeyIn3 As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBoxKeyIn4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxKeyIn5 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxKeyIn6 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxKeyIn7 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxKeyIn8 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxKeyOut1 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxKeyOut2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxKeyOut3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxKeyOut4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxKeyOut5 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxKeyOut6 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxKeyOut7 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxKeyOut8 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxKeyUtility As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxKeyPower As System.Windows.Forms.CheckBox
+    Friend WithEvents PanelModuleSetting As System.Windows.Forms.Panel
+    Friend WithEvents PanelSlotSetting As System.Windows.Forms.Panel
+    Friend WithEvents PanelKeyLock As System.Windows.Forms.Panel
+    Friend WithEvents ButtonRemote As System.Windows.Forms.Button
+    Friend WithEvents MenuItemFile As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemOpen As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemSave As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemAltSave As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemCommunication As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemDownload As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemUpload As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemHelp As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItemVersion As System.Windows.Forms.MenuItem
+    Friend WithEvents PanelLogo As System.Windows.Forms.Panel
+    Friend WithEvents MenuItemExit As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem2 As System.Windows.Forms.MenuItem
+    Friend WithEvents TextBoxOutName1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxOutName2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxInName1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxInName2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxInName3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxInName4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxInName5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxInName6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxInName7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxInName8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxOutName3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxOutName4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxOutName5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxOutName6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxOutName7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxOutName8 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBoxOutLink4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxOutLink3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxOutLink2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxOutLink1 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxInLink4 As System.Windows.Forms.CheckBox
 End Class

@@ -55,5 +55,62 @@ Partial Class FormCrosspoint
     Friend WithEvents PictureBoxInOut66 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBoxInOut65 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBoxInOut64 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut63 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut62 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut61 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut78 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut77 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut76 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut75 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut74 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut73 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut72 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut71 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut88 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut87 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut85 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut84 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut83 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut82 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut81 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInOut86 As System.Windows.Forms.PictureBox
+    Friend WithEvents PanelCrossPointGain As System.Windows.Forms.Panel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents LabelInCh8 As System.Windows.Forms.Label
+    Friend WithEvents LabelInCh7 As System.Windows.Forms.Label
+    Friend WithEvents LabelInCh6 As System.Windows.Forms.Label
+    Friend WithEvents LabelInCh5 As System.Windows.Forms.Label
+    Friend WithEvents LabelInCh4 As System.Windows.Forms.Label
+    Friend WithEvents LabelInCh3 As System.Windows.Forms.Label
+    Friend WithEvents LabelInCh2 As System.Windows.Forms.Label
+    Friend WithEvents LabelInCh1 As System.Windows.Forms.Label
+    Friend WithEvents PanelLevel8 As System.Windows.Forms.Panel
+    Friend WithEvents PanelLevel7 As System.Windows.Forms.Panel
+    Friend WithEvents PanelLevel6 As System.Windows.Forms.Panel
+    Friend WithEvents PanelLevel5 As System.Windows.Forms.Panel
+    Friend WithEvents PanelLevel4 As System.Windows.Forms.Panel
+    Friend WithEvents PanelLevel3 As System.Windows.Forms.Panel
+    Friend WithEvents PanelLevel2 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBoxSetTick As System.Windows.Forms.PictureBox
+    Friend WithEvents LabelSetDb As System.Windows.Forms.Label
+    Friend WithEvents LabelInDb8 As System.Windows.Forms.Label
+    Friend WithEvents LabelInDb7 As System.Windows.Forms.Label
+    Friend WithEvents LabelInDb6 As System.Windows.Forms.Label
+    Friend WithEvents LabelInDb5 As System.Windows.Forms.Label
+    Friend WithEvents PictureBoxInTick5 As System.Windows.Forms.PictureBox
+    Friend WithEvents LabelInDb4 As System.Windows.Forms.Label
+    Friend WithEvents PictureBoxInTick4 As System.Windows.Forms.PictureBox
+    Friend WithEvents LabelInDb3 As System.Windows.Forms.Label
+    Friend WithEvents PictureBoxInTick3 As System.Windows.Forms.PictureBox
+    Friend WithEvents LabelInDb2 As System.Windows.Forms.Label
+    Friend WithEvents PictureBoxInTick2 As System.Windows.Forms.PictureBox
+    Friend WithEvents LabelInDb1 As System.Windows.Forms.Label
+    Friend WithEvents PictureBoxInTick1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PanelLevel1 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBoxInTick8 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInTick7 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxInTick6 As System.Windows.Forms.PictureBox
+    Friend WithEvents ButtonAdjust As System.Windows.Forms.Button
 
 End Class
