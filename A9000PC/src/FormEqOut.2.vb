@@ -1,3 +1,0 @@
-Partial Public Class FormEqOut
-    Inherits System.Windows.Forms.Form
-End Class
