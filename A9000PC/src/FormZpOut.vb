@@ -97,7 +97,7 @@ Public Class FormZpOut
                                 LabelInputCh7, _
                                 LabelInputCh8}
 
-        'ISSUE-005: Fit the window to the resolution
+        'Fit the window to the resolution
         If Me.Width > ModuleCommon.SCREEN_WIDTH Then
             ' The window is moved to the screen edge only when it is shrunk.
             Me.Width = ModuleCommon.SCREEN_WIDTH
