@@ -5,7 +5,7 @@ Partial Public Class FormFishBone
     ''' The display is filled before the edit baseline is recorded. That way, whatever filling the
     ''' controls leaves in m_SetData counts as the starting state, not as an edit.
     ''' </summary>
-    Private Sub FormFishVaughn_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub FormFishBone_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
 
         ' With no data the form stays unpopulated, and the change handlers below also return early
         ' on Nothing.

@@ -915,8 +915,8 @@ Partial Module ModuleSetFile
 	''' right byte, and Selection survives a save and reload.
 	''' </summary>
 	Private Sub ReadMixCtrlIn(ByRef br As System.IO.BinaryReader, ByRef sdat As ClassCinData)
-		Dim swRedrOut As Byte
-		Dim chRedrOut As Byte
+		Dim swRedOut As Byte
+		Dim swGreenOut As Byte
 		Dim swSyncOut As Integer
 		Dim chSyncOut As Integer
 
@@ -928,12 +928,12 @@ Partial Module ModuleSetFile
 			' Sel 1  → SceneOrSink_Selection
 			' Sel 0  → SceneAndSink_Selection
 			' Red Output Sw, Green Output Sw, Red Output Ch, Green Output Ch
-			swRedrOut = br.ReadByte()		' Red Output Sw
-			chRedrOut = br.ReadByte()		' Green Output Sw
+			swRedOut = br.ReadByte()		' Red Output Sw
+			swGreenOut = br.ReadByte()		' Green Output Sw
 			If (sdat.Use = 1) Then
-				sdat.Selection = swRedrOut	' Red Output Sw
+				sdat.Selection = swRedOut	' Red Output Sw
 			Else
-				sdat.Selection = chRedrOut	' Green Output Sw
+				sdat.Selection = swGreenOut	' Green Output Sw
 			End If
 
 			' VolStep
