@@ -132,8 +132,8 @@ Partial Public Class FormCrosspoint
         m_SettingNo = no
         ' The point that loses the selection look and the one that takes it are redrawn, and the
         ' gain fader shows the chosen point's level. UpdateCrossPoint ignores the 0 of no choice.
-        UpdateCrossPoint(CInt(oldNo \ 10) - 1, CInt(oldNo Mod 10) - 1)
-        UpdateCrossPoint(CInt(no \ 10) - 1, CInt(no Mod 10) - 1)
+        UpdateCrossPoint(oldNo \ 10 - 1, oldNo Mod 10 - 1)
+        UpdateCrossPoint(no \ 10 - 1, no Mod 10 - 1)
         UpdateCrossPointGain(m_SettingNo)
     End Sub
 
