@@ -70,7 +70,7 @@ Public Class ClassCopyFunction
          If m_SetData Is Nothing Then Return False
          ' In mixer mode the odd channel of a linked pair is greyed in FormFishBone: it follows its partner.
          Dim linked As Boolean = If(m_Type = INPUT, m_SetData.Inputs.StereoLink(m_Index), m_SetData.Outputs.StereoLink(m_Index))
-         Return m_Copied And m_CopyType = m_Type And Not (m_SetData.Mode = 1 And m_Index Mod 2 <> 0 And linked)
+         Return m_Copied And m_CopyType = m_Type And Not (m_SetData.Mode = ClassSetData.enumMODE.Mixer And m_Index Mod 2 <> 0 And linked)
       End Get
    End Property
 
@@ -117,13 +117,13 @@ Public Class ClassCopyFunction
                .Copy(m_InputData)
             End With
             ' In mixer mode a linked pair stays as FormConfig's SetInputStereoLink keeps it.
-            If m_SetData.Mode = 1 And m_SetData.Inputs.StereoLink(m_Index) Then m_SetData.Inputs.CopyLinkedPair(m_Index)
+            If m_SetData.Mode = ClassSetData.enumMODE.Mixer And m_SetData.Inputs.StereoLink(m_Index) Then m_SetData.Inputs.CopyLinkedPair(m_Index)
             ' A value the target's module does not allow (PriorityNo8 on a ZP-001) is brought into its list.
             m_SetData.CheckDataInput(m_Index)
          Case OUTPUT
             m_SetData.Outputs(m_Index).Copy(m_OutputData)
             ' In mixer mode a linked pair stays as FormConfig's SetOutputStereoLink keeps it.
-            If m_SetData.Mode = 1 And m_SetData.Outputs.StereoLink(m_Index) Then m_SetData.Outputs.CopyLinkedPair(m_Index)
+            If m_SetData.Mode = ClassSetData.enumMODE.Mixer And m_SetData.Outputs.StereoLink(m_Index) Then m_SetData.Outputs.CopyLinkedPair(m_Index)
       End Select
    End Sub
 

@@ -184,7 +184,7 @@ Public Class ClassPagingData
         m_Disable = False
         m_Input = 0
         m_Trigger = 0
-        m_SyncOut = 12
+        m_SyncOut = GeneralConst.CinSyncOutNotUse
         For i = LBound(m_Item) To UBound(m_Item)
             m_Item(i) = 0
         Next

@@ -63,8 +63,8 @@ Partial Public Class FormConfig
                 If CheckSlotModuleList(idx, ModuleCommon.enumMODULE.C001) Then .Items.Add(m_ModuleItems(4))
                 ' VB's And binds tighter than Or, so T001 is offered when Mode is 0 with SubMode
                 ' 0, or whenever Mode is 1.
-                If (m_SetData.Mode = 0 And m_SetData.SubMode = 0 Or _
-                        m_SetData.Mode = 1) AndAlso CheckSlotModuleList(idx, ModuleCommon.enumMODULE.T001) Then .Items.Add(m_ModuleItems(5))
+                If (m_SetData.Mode = MatrixModeIndex And m_SetData.SubMode = MatrixSubModeIndex.Normal Or _
+                        m_SetData.Mode = MixerModeIndex) AndAlso CheckSlotModuleList(idx, ModuleCommon.enumMODULE.T001) Then .Items.Add(m_ModuleItems(5))
                 .Items.Add(m_ModuleItems(6))
             Else
                 If CheckSlotModuleList(idx, ModuleCommon.enumMODULE.M900) Then .Items.Add(m_ModuleItems(3))
@@ -99,7 +99,7 @@ Partial Public Class FormConfig
         ' Only the even channel of a pair leads the link, and only in Mode 1; it overwrites
         ' channel idx + 1.
         If idx Mod 2 <> 0 Then Exit Sub
-        If m_SetData.Mode <> 1 Then Exit Sub
+        If m_SetData.Mode <> MixerModeIndex Then Exit Sub
         If Not m_SetData.Inputs.StereoLink(idx) Then Exit Sub
 
         m_SetData.Inputs.CopyLinkedPair(idx)
@@ -112,7 +112,7 @@ Partial Public Class FormConfig
         ' Only the even output of a pair leads the link, and only in Mode 1; the whole output is
         ' copied to idx + 1.
         If idx Mod 2 <> 0 Then Exit Sub
-        If m_SetData.Mode <> 1 Then Exit Sub
+        If m_SetData.Mode <> MixerModeIndex Then Exit Sub
         If Not m_SetData.Outputs.StereoLink(idx) Then Exit Sub
 
         m_SetData.Outputs.CopyLinkedPair(idx)
@@ -338,7 +338,7 @@ Partial Public Class FormConfig
         ' Settings are at risk only when the model family changes or the new model is M9000, and
         ' then only if Mode is not 1 and SubMode is not 0.
         If GetModelKind(m_Model) <> GetModelKind(newModel) OrElse newModel = enumMODEL.M9000 Then
-            If m_SetData.Mode <> 1 AndAlso m_SetData.SubMode <> 0 Then
+            If m_SetData.Mode <> MixerModeIndex AndAlso m_SetData.SubMode <> MatrixSubModeIndex.Normal Then
                 If ShowWarning(FormWarning.enumWarning.Model, Me) <> Windows.Forms.DialogResult.Yes Then
                     ret = False
                 End If

@@ -620,7 +620,7 @@ ExceptionHandler:
         pictureBoxInTick = New PictureBox() {PictureBoxInTick1, PictureBoxInTick2, PictureBoxInTick3, PictureBoxInTick4, _
                                              PictureBoxInTick5, PictureBoxInTick6, PictureBoxInTick7, PictureBoxInTick8}
 
-        value = CInt((161 - fader) * SLOPE + 74)   ' Y = f(fader)
+        value = CInt((161 - fader) * SLOPE + IN_LEVEL_Y_MAX)   ' Y = f(fader)
 
 
         objMessage = GetMessageResource()

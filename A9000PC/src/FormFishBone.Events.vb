@@ -529,7 +529,7 @@ Partial Public Class FormFishBone
         If (m_SetData.Mode = 0) Then
 
             If (m_SetData.SubMode <> 0) Then
-                If (m_SetData.SlotSetModuleCount(2) > 0) Then
+                If (m_SetData.SlotSetModuleCount(ModuleCommon.GeneralConst.ModuleZp001) > 0) Then
 
                     'ダイアログを開く
                     Dim frm As New FormZpOut

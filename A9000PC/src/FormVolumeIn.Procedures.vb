@@ -980,7 +980,7 @@ ERR_FINALLY:
         rate = 1.5
         ' 1.5 pixels per fader step. Fader 161 puts the tick at y=224, fader 81 at y=344, and
         ' fader 0 at y=466 (465.5 rounded to even). The x position is always VOL_X.
-        y = CInt((161 - fader) * rate + 224)
+        y = CInt((161 - fader) * rate + VOL_Y_MAX)
 
         msgResource = GetMessageResource()
         pictureItems(idx).Location = New Point(VOL_X, y)

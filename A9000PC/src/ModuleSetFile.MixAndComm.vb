@@ -387,7 +387,7 @@ Partial Module ModuleSetFile
 			.OnOff = (br.ReadByte() <> STS_OFF)
 			.Input = br.ReadByte
 			.Trigger = br.ReadByte
-			For i = 0 To 4 - 1
+			For i = 0 To PAGING_ZONE_MAX - 1
 				.Item(i) = br.ReadByte
 			Next i
 			.SyncOut = ChangeSyncOutR(br.ReadByte, br.ReadByte)
@@ -403,7 +403,7 @@ Partial Module ModuleSetFile
 		Dim i As Integer
 
 		With sdat
-			For i = 0 To 8 - 1
+			For i = 0 To OUTPUT_MAX - 1
 				.Item(i) = (br.ReadByte() <> STS_OFF)
 			Next
 		End With
@@ -777,12 +777,12 @@ Partial Module ModuleSetFile
 			.Volume.Level = br.ReadByte
 
 			' Input Ch XPoint
-			For ch = 0 To 8 - 1
+			For ch = 0 To OUTPUT_MAX - 1
 				.CrossPoint(ch) = (br.ReadByte() <> STS_OFF)
 			Next ch
 
 			' Input MaxLv
-			For ch = 0 To 8 - 1
+			For ch = 0 To OUTPUT_MAX - 1
 				.CrossPoint.Level(ch) = br.ReadByte
 			Next ch
 		End With
