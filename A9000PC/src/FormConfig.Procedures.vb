@@ -276,7 +276,7 @@ Partial Public Class FormConfig
         If m_Connect Then Exit Sub
         Try
             With m_SetData.Comm
-                ocxSerialComm.SetCommPort(CType(.PortNoValue, Short), CType(.BaudrateValue, Integer), CType(.ByteSizeValue, Byte), CType(.ParityValue, Byte), _
+                ocxSerialComm.SetCommPort(CType(.PortNoValue, Short), .BaudrateValue, CType(.ByteSizeValue, Byte), CType(.ParityValue, Byte), _
                     CType(.StopBitValue, Byte), CType(.ParityCheckValue, Short))
             End With
 

@@ -162,8 +162,8 @@ Partial Public Class FormCrosspoint
 
         ' m_SettingNo packs the selected point as input*10 + output, both 1-based, so 35 gives
         ' input index 2 and output index 4.
-        index = CInt(m_SettingNo \ 10) - 1
-        outidx = CInt(m_SettingNo Mod 10) - 1
+        index = m_SettingNo \ 10 - 1
+        outidx = m_SettingNo Mod 10 - 1
 
         ' The stored level changes only while a drag is active; plain mouse movement over the tick
         ' has no effect.
@@ -195,8 +195,8 @@ Partial Public Class FormCrosspoint
 
         ' Same decoding as the drag handler: tens digit is the input, units digit is the output,
         ' both 1-based.
-        index = CInt(m_SettingNo \ 10) - 1
-        outidx = CInt(m_SettingNo Mod 10) - 1
+        index = m_SettingNo \ 10 - 1
+        outidx = m_SettingNo Mod 10 - 1
 
         With m_SetData.Inputs
             ' Each click moves the level one step from its current value, up or down depending on
@@ -305,8 +305,8 @@ Partial Public Class FormCrosspoint
 
         ' Any number whose digits are not both between 1 and 8, such as 0 or 90, hides the gain
         ' panel.
-        inidx = CInt(no \ 10) - 1
-        outidx = CInt(no Mod 10) - 1
+        inidx = no \ 10 - 1
+        outidx = no Mod 10 - 1
         isVisible = False
 
         If ((inidx >= 0) And (inidx <= 7)) And _
@@ -390,7 +390,7 @@ ExceptionHandler:
             m_SetData.EnabledOutputCh(outidx, True) And _
             (outidx <> monidx2) Then
             ' The selected point always gets the selection look, even when its routing is off.
-            If CInt((inidx + 1) * 10 + (outidx + 1)) = m_SettingNo Then
+            If (inidx + 1) * 10 + (outidx + 1) = m_SettingNo Then
                 With pictureBoxInOut(inidx, outidx)
                     .BackColor = COLOR_CHECK_SET
                     .Image = CType(objMessage.GetObject("CrossPointSet"), System.Drawing.Image)

@@ -1238,7 +1238,7 @@ error_handler:
 				' A stored high-pass of 0 means off, so stored values start at 1. The slot
 				' frequency index is the stored value minus one: stored 1 gives index 0, and
 				' stored 14 gives index 13.
-				m_EqWork.Item(pt).Freq = CInt(0 + (.Filter.Hpf - 1))
+				m_EqWork.Item(pt).Freq = 0 + (.Filter.Hpf - 1)
 
 				m_EqWork.Item(pt).Enable = True
 
@@ -1253,7 +1253,7 @@ error_handler:
 
 				' A stored low-pass of 8 means off. Values 0 to 7 map to frequency indexes 23 to
 				' 30, which is the range the low-pass list offers.
-				m_EqWork.Item(pt).Freq = CInt(23 + (.Filter.Lpf - 0))
+				m_EqWork.Item(pt).Freq = 23 + (.Filter.Lpf - 0)
 
 				m_EqWork.Item(pt).Enable = True
 
@@ -1321,7 +1321,7 @@ error_handler:
 							' Frequency index 23 becomes 0 and 30 becomes 7. With no enabled
 							' low-pass slot, this line is not reached and the value left by
 							' Filter.Clear stays.
-							.Filter.Lpf = CInt(m_EqWork.Item(n).Freq - &H17)
+							.Filter.Lpf = m_EqWork.Item(n).Freq - &H17
 
 						End If
 
