@@ -779,7 +779,6 @@ ErrorHandler:
     Private Function CheckSetModule() As Boolean
         Dim i As Integer
         Dim res As System.Resources.ResourceManager = GetMessageResource()
-        Dim msg As String
 
         ' Every slot goes through CheckSlotSetModule before the ZP001 count is taken, so the count
         ' sees the checked slot settings.
@@ -792,8 +791,7 @@ ErrorHandler:
         ' CheckSlotSetModule.
         If m_SetData.SubMode = MatrixSubModeIndex.BgmPage And m_SetData.SlotSetModuleCount(GeneralConst.ModuleZp001) = 0 Then
             'BGMページなのにZP001設定無し
-            msg = res.GetString("MessageSetZp001")
-            MessageBox.Show(msg, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show(res.GetString("MessageSetZp001"), Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
             CheckSetModule = False
         Else
             m_SetData.CheckData()

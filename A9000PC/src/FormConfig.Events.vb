@@ -228,8 +228,7 @@ Partial Public Class FormConfig
         Dim slot As Integer = GetStringNumber(btn.Name)
         ' Button names run 1 to 8 and map to slot indexes 0 to 7. An empty slot (sendNone) opens
         ' no form.
-        Dim module_type As Integer = m_SetData(slot - 1)
-        Select Case module_type
+        Select Case m_SetData(slot - 1)
             Case ClassSetData.enumSlotModule.sendInput, _
                 ClassSetData.enumSlotModule.sendInputV, _
                 ClassSetData.enumSlotModule.sendOutput, _

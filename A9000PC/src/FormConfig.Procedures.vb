@@ -318,10 +318,8 @@ Partial Public Class FormConfig
             m_AdjustForm.Enabled = False
         End If
 
-        Dim data As String
         'データの生成
-        data = m_AdjustData.GetDataString()
-        ocxSerialComm.StrSendData(data)
+        ocxSerialComm.StrSendData(m_AdjustData.GetDataString())
 
         Exit Sub
 
@@ -462,8 +460,7 @@ Partial Public Class FormConfig
         ' OpenCommPort is a no-op when already connected, so this only checks the result.
         OpenCommPort()
         If Not m_Connect Then
-            Dim sMessage As String = rm.GetString("MessageCommunicationError")
-            MessageBox.Show(sMessage, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            MessageBox.Show(rm.GetString("MessageCommunicationError"), Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
         End If
 

@@ -861,15 +861,11 @@ LocalErr01:
     '機能   : Typeコンボボックスに項目をセット
     '-------------------------------------------------------------------------------
     Private Sub SetTypeComboBox(ByVal idx As Integer, ByRef cmb As ComboBox)
-        Dim cmbwork As ComboBox
-
         If idx < 0 Or idx > 11 Then
             Exit Sub
         End If
 
-        cmbwork = cmb
-
-        With cmbwork
+        With cmb
             .BeginUpdate()
             .Items.Clear()
 
@@ -884,16 +880,13 @@ LocalErr01:
     '機能   : Freqコンボボックスに項目をセット
     '-------------------------------------------------------------------------------
     Private Sub SetFreqComboBox(ByVal idx As Integer, ByRef cmb As ComboBox)
-        Dim cmbwork As ComboBox
         Dim i As Integer
 
         If idx < 0 Or idx > 11 Then
             Exit Sub
         End If
 
-        cmbwork = cmb
-
-        With cmbwork
+        With cmb
             .BeginUpdate()
             .Items.Clear()
 
@@ -931,16 +924,13 @@ LocalErr01:
     '機能   : Gainコンボボックスに項目をセット
     '-------------------------------------------------------------------------------
     Private Sub SetGainComboBox(ByVal idx As Integer, ByRef cmb As ComboBox)
-        Dim cmbwork As ComboBox
         Dim i As Integer
 
         If idx < 0 Or idx > 11 Then
             Exit Sub
         End If
 
-        cmbwork = cmb
-
-        With cmbwork
+        With cmb
             .BeginUpdate()
             .Items.Clear()
 
@@ -959,16 +949,13 @@ LocalErr01:
     '機能   : Qコンボボックスに項目をセット
     '-------------------------------------------------------------------------------
     Private Sub SetQComboBox(ByVal idx As Integer, ByRef cmb As ComboBox)
-        Dim cmbwork As ComboBox
         Dim i As Integer
 
         If idx < 0 Or idx > 11 Then
             Exit Sub
         End If
 
-        cmbwork = cmb
-
-        With cmbwork
+        With cmb
             .BeginUpdate()
             .Items.Clear()
 
