@@ -102,6 +102,7 @@ Public Class ClassKeylockData
             Next
             m_Utility = .Utility
             m_Power = .Power
+            m_Password = .Password
         End With
     End Sub
     ''' <summary>
