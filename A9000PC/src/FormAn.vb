@@ -268,7 +268,7 @@ Public Class FormAn
                                 If (i <> m_Index) Then
 
                                     If (m_SetData.Inputs.Item(i).An001.OnOff = True) Then
-                                        If (m_SetData.EnabledOutputCh(i, True) = True) And _
+                                        If (m_SetData.EnabledOutputCh(m_SetData.Inputs.Item(i).An001.OutputCh, True) = True) And _
                                            (m_SetData.Inputs.Item(m_Index).An001.MonitorOut = m_SetData.Inputs.Item(i).An001.OutputCh) Then
 
                                             'ANを無効にする

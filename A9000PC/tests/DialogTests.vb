@@ -61,6 +61,25 @@ Public Class DialogTests
     End Sub
 
     <Fact>
+    Public Sub AnOnTurnsOffTheAnWhoseOutputIsItsMonitor()
+        Dim sd As ClassSetData = Setting(ClassSetData.enumMODE.Matrix, GeneralConst.SubModeOrigin, GeneralConst.ModuleAn001, GeneralConst.ModuleAn001)
+        ' In3 has AN on output 2; In1 kept output 2 as its monitor while its AN was off.
+        sd.Inputs(2).An001.OnOff = True
+        sd.Inputs(2).An001.OutputCh = 1
+        sd.Inputs(0).An001.MonitorOut = 1
+        Dim frm As New FormAn
+        frm.Index = 0
+        Open(frm, sd)
+
+        Ctl(Of CheckBox)(frm, "CheckBoxAnOn").Checked = True
+
+        Assert.True(sd.Inputs(0).An001.OnOff)
+        Assert.Equal(1, sd.Inputs(0).An001.MonitorOut)
+        Assert.False(sd.Inputs(2).An001.OnOff)
+        frm.Close()
+    End Sub
+
+    <Fact>
     Public Sub CinNewUseReleasesEventTrigger()
         Dim sd As ClassSetData = Setting(ClassSetData.enumMODE.Matrix, GeneralConst.SubModeOrigin, GeneralConst.ModuleD001)
         sd.Events(0).Use = 1
