@@ -246,12 +246,10 @@ Partial Public Class FormConfig
     '*******************************************************************************
     Private Function WriteSetFile(ByVal sFilePath As String) As Integer
         Dim bSet() As Byte = Nothing
-        ' Stays 1 on any exception or an unhandled extension, and then the comparison data is not
+        ' Is 1 on any exception or an unhandled extension, and then the comparison data is not
         ' updated.
         WriteSetFile = 1
         Try
-            ' FileMode.Create truncates an existing file as soon as it is opened.
-            Dim fs As New System.IO.FileStream(sFilePath, System.IO.FileMode.Create, System.IO.FileAccess.Write)
             Select Case System.IO.Path.GetExtension(sFilePath).ToLower
                 Case ".mtx"
                     WriteSetFile = ModuleSetFile.WriteMtxData(bSet, m_SetData)
@@ -259,13 +257,15 @@ Partial Public Class FormConfig
                     WriteSetFile = ModuleSetFile.WriteMixData(bSet, m_SetData)
             End Select
             If WriteSetFile = 0 Then
-                fs.Write(bSet, 0, bSet.Length)
-                'ファイル書き込み成功時に比較データを更新
-                m_CmpData.Copy(m_SetData)
+                ' Opened only once the data is made, as FileMode.Create empties an existing file.
+                Using fs As New System.IO.FileStream(sFilePath, System.IO.FileMode.Create, System.IO.FileAccess.Write)
+                    fs.Write(bSet, 0, bSet.Length)
+                    'ファイル書き込み成功時に比較データを更新
+                    m_CmpData.Copy(m_SetData)
+                End Using
             End If
-            fs.Close()
         Catch ex As Exception
-
+            WriteSetFile = 1
         End Try
         Return WriteSetFile
     End Function

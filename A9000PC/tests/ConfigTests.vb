@@ -123,6 +123,19 @@ Public Class ConfigTests
     End Sub
 
     <Fact>
+    Public Sub SaveAsOtherExtensionWritesNoFile()
+        Dim path As String = TempFile("setting.txt")
+        Dim frm As FormConfig = OpenConfig(2, 0)
+        Dim a As New Answers With {.Path = path}
+
+        WhileAnswering(AddressOf a.Answer, Sub() Ctl(Of MenuItem)(frm, "MenuItemAltSave").PerformClick())
+
+        Assert.Equal(Res("MessageSaveFileError"), Assert.Single(a.Messages))
+        Assert.False(System.IO.File.Exists(path))
+        CloseConfig(frm)
+    End Sub
+
+    <Fact>
     Public Sub MixerFileRenamedMtxShowsModeMessage()
         Dim path As String = TempFile("mixer.mix")
         Dim frm As FormConfig = OpenConfig(2, 1)   ' Mixer
