@@ -219,6 +219,7 @@ Partial Public Class FormEqIn
 
         Next i
 
+        pen.Dispose()
     End Sub
 
     '-------------------------------------------------------------------------------
@@ -684,6 +685,7 @@ LocalErr01:
         Const STR_PEQ As String = "BmpPeq"
         Const STR_HPF As String = "BmpHpf6dB"
         Const STR_LPF As String = "BmpLpf6dB"
+        Dim oldImage As Image = pic(idx).BackgroundImage
 
         Select Case Me.m_EqWork.Item(idx).Type
             Case 1         'PEQ
@@ -700,6 +702,10 @@ LocalErr01:
             Case Else     'その他は非表示
                 pic(idx).Visible = False
         End Select
+
+        If oldImage IsNot Nothing AndAlso oldImage IsNot pic(idx).BackgroundImage Then
+            oldImage.Dispose()
+        End If
 
         Exit Sub
 
