@@ -251,6 +251,8 @@ Partial Public Class FormEqOut
 			Next
 		End With
 
+		p.Dispose()
+
 	End Sub
 
 #End Region
@@ -815,6 +817,8 @@ error_handler:
 		PictureBoxType5, PictureBoxType6, PictureBoxType7, PictureBoxType8, _
 		PictureBoxType9, PictureBoxType10, PictureBoxType11, PictureBoxType12}
 
+		Dim oldImage As Image = picbox(idx).BackgroundImage
+
 		Select Case m_EqWork.Item(idx).Type
 
 			Case ClassEqFormatData.TYPE_PEQ
@@ -833,6 +837,10 @@ error_handler:
 				picbox(idx).Visible = False
 
 		End Select
+
+		If oldImage IsNot Nothing AndAlso oldImage IsNot picbox(idx).BackgroundImage Then
+			oldImage.Dispose()
+		End If
 
 		Exit Sub
 
