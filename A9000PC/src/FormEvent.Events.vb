@@ -31,6 +31,7 @@ Partial Public Class FormEvent
         Dim ComboBox As System.Windows.Forms.ComboBox = DirectCast(sender, System.Windows.Forms.ComboBox)
         ' Index 0 to 31 means events 1 to 32, and index 32 is "Last". Array.IndexOf compares by
         ' Equals, so equal strings match.
+        If ComboBox.SelectedIndex < 0 Then Return
         Dim idx As Integer = Array.IndexOf(m_PowerOnItems, ComboBox.SelectedItem)
         If m_SetData.Events.PowerOn = idx Then Return
 
