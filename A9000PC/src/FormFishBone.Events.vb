@@ -994,9 +994,10 @@ Partial Public Class FormFishBone
 
             'データを書き込む入力ch
             If (m_SetData.Mode = 1 And m_SetData.Inputs.StereoLink(Index_2) = True) Then
-                ' Only the partner's data and attenuation row are touched here. Its data is
+                ' The partner's data, checkbox and attenuation row are touched here. Its data is
                 ' written first, so the compare in its handler stays quiet.
                 m_SetData.Inputs(Index_2 + 1).Nom.OnOff = CheckBox.Checked
+                UpdateNomOnOff(Index_2 + 1)
                 UpdateNomAttenuation(Index_2 + 1)
             End If
         End If
