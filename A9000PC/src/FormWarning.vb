@@ -120,7 +120,7 @@ Public Class FormWarning
                     Me.AcceptButton = Me.btnNo1
                     Me.Label1.Text = msgResource.GetString(CStr("Warning SubMode1"))
                     Me.Label2.Text = msgResource.GetString(CStr("Warning SubMode2"))
-                    Me.Label3.Text = msgResource.GetString(CStr("Warning AppClose3"))
+                    Me.Label3.Text = msgResource.GetString(CStr("Warning SubMode3"))
                     Me.Text = msgResource.GetString(CStr("Warning SubMode Title"))
 
                 Case CInt(enumWarning.IOConfClose)

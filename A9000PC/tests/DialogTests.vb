@@ -244,4 +244,16 @@ Public Class DialogTests
         Assert.Equal(DialogResult.OK, ret)
     End Sub
 
+    <Fact>
+    Public Sub WarningSubModeAsksToChangeTheSubMode()
+        UseProgramFolder()
+        Dim question As String = Nothing
+        WhileAnswering(Sub(d)
+                           question = Ctl(Of Label)(d, "Label3").Text
+                           Click(d, "No")
+                       End Sub, Sub() ShowWarning(FormWarning.enumWarning.SubMode, Nothing))
+
+        Assert.Equal(Res("Warning SubMode3"), question)
+    End Sub
+
 End Class
