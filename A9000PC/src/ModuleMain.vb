@@ -18,10 +18,10 @@ Module ModuleMain
     Function GetMessageResource() As System.Resources.ResourceManager
         Dim asm As System.Reflection.Assembly = System.Reflection.Assembly.GetExecutingAssembly()
 
-        ' Reads MessageResource.en-US.resources; the relative folder resolves against the current
-        ' working directory.
+        ' Reads MessageResource.en-US.resources; the relative folder resolves against the
+        ' executable's folder.
         Dim msgRsc As System.Resources.ResourceManager = System.Resources.ResourceManager.CreateFileBasedResourceManager("MessageResource" + _
-            "." + gLanguage, "../resources", Nothing)
+            "." + gLanguage, System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../resources"), Nothing)
         Return msgRsc
     End Function
 

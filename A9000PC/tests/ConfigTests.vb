@@ -77,6 +77,18 @@ Public Class ConfigTests
     End Sub
 
     <Fact>
+    Public Sub StartFromAnotherFolderFindsTheTexts()
+        UseProgramFolder()
+        Dim title As String = Res("TitleConfig")
+        Environment.CurrentDirectory = System.IO.Path.GetDirectoryName(TempFile("start"))
+        Dim frm As New FormConfig
+        frm.Show()
+
+        Assert.Equal(title, frm.Text)
+        CloseConfig(frm)
+    End Sub
+
+    <Fact>
     Public Sub ModeChangeWithModulesAsksAndNoKeepsMode()
         Dim frm As FormConfig = OpenConfig(2, 0)   ' A9120DH, Matrix
         Dim subMode As ComboBox = Ctl(Of ComboBox)(frm, "ComboBoxMatrixSubMode")

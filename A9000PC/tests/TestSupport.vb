@@ -5,8 +5,8 @@ Imports System.Reflection
 
 Public Module TestSupport
     ''' <summary>
-    ''' GetMessageResource reads ../resources relative to the current directory, as the program does
-    ''' when it is started from its output folder.
+    ''' Res reads ../resources relative to the current directory, as the program reads it relative
+    ''' to its own folder.
     ''' </summary>
     Public Sub UseProgramFolder()
         Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
