@@ -129,8 +129,8 @@ Public Class UserControlFilterGraph
 
             g = e.Graphics
 
-            Dim unx As Double = (.Width / HOR_SCALE_STEP_MAX)
-            Dim uny As Double = (.Height / VER_SCALE_STEP_MAX)
+            Dim unx As Double = ((.Width - 1) / HOR_SCALE_STEP_MAX)
+            Dim uny As Double = ((.Height - 1) / VER_SCALE_STEP_MAX)
 
             Dim x1 As Double = 0
             Dim x2 As Double = 0
@@ -159,6 +159,7 @@ Public Class UserControlFilterGraph
                 p1y = CInt(y1)
                 p2y = CInt(y2)
 
+                If p IsNot Nothing Then p.Dispose()
                 If ((ux = 0) Or (ux = VER_SCALE_CNT)) Then
                     p = New Pen(COLOR_LINE_FRAME)
                 Else
@@ -201,6 +202,7 @@ Public Class UserControlFilterGraph
                 p1y = CInt(y1)
                 p2y = CInt(y2)
 
+                If p IsNot Nothing Then p.Dispose()
                 If ((ux = 0) Or (ux = HOR_SCALE_CNT)) Then
                     p = New Pen(COLOR_LINE_FRAME)
                 Else
