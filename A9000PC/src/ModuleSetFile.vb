@@ -1948,7 +1948,7 @@ Partial Module ModuleSetFile
 			bw.Write(.OnOff)
 			bw.Write(CByte(.Input))
 			bw.Write(CByte(.Trigger))
-			For i = 0 To 4 - 1
+			For i = 0 To PAGING_ZONE_MAX - 1
 				bw.Write(CByte(.Item(i)))
 			Next i
 			bw.Write(CByte(ChangeSyncOutSwW(.SyncOut)))
@@ -1996,7 +1996,7 @@ Partial Module ModuleSetFile
 		Dim i As Integer
 
 		With sdat
-			For i = 0 To 8 - 1
+			For i = 0 To OUTPUT_MAX - 1
 				bw.Write(.Item(i))
 			Next
 		End With
@@ -2202,12 +2202,12 @@ Partial Module ModuleSetFile
 			bw.Write(CByte(.Volume.Level))
 
 			' Input Ch XPoint
-			For ch = 0 To 8 - 1
+			For ch = 0 To OUTPUT_MAX - 1
 				bw.Write(.CrossPoint(ch))
 			Next ch
 
 			' Input MaxLv
-			For ch = 0 To 8 - 1
+			For ch = 0 To OUTPUT_MAX - 1
 				bw.Write(CByte(.CrossPoint.Level(ch)))
 			Next ch
 		End With
