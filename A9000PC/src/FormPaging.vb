@@ -195,7 +195,7 @@ ErrorHandler:
         Dim bVisible As Boolean = False
 
         ' 表示
-        If CBool(m_SetData.EnabledInputCh(m_SetData.Paging.Input, True, False, False, True)) AndAlso (m_SetData.Paging.Trigger <> 0) Then
+        If m_SetData.EnabledInputCh(m_SetData.Paging.Input, True, False, False, True) AndAlso (m_SetData.Paging.Trigger <> 0) Then
             Call SetSyncOutComboBox(Me.ComboBoxSyncOut)
             Me.ComboBoxSyncOut.SelectedItem = m_SyncOutItems(m_SetData.Paging.SyncOut)
             bVisible = True
@@ -239,7 +239,7 @@ ErrorHandler:
         ' An output combo appears only while Disable is checked and that output channel is
         ' enabled. Otherwise it is hidden and its stored value is left untouched. And does not
         ' short-circuit, so both conditions are always evaluated.
-        If (m_SetData.Paging.Disable = True) And CBool(m_SetData.EnabledOutputCh(oidx, True) = True) Then
+        If (m_SetData.Paging.Disable = True) And (m_SetData.EnabledOutputCh(oidx, True) = True) Then
             ' アイテム更新
             Call UpdateOutputItems(oidx)
             ' プルダウン設定
@@ -274,7 +274,7 @@ ErrorHandler:
         ' 初期化
         Dim bVisible As Boolean = False
 
-        If CBool(m_SetData.EnabledOutputCh(oidx, True)) = True Then
+        If m_SetData.EnabledOutputCh(oidx, True) = True Then
             Select Case m_SetData.InputSetModule(m_SetData.Paging.Input)
                 ' For modules 0 and 3, zones 2 to 4 show only with a nonzero trigger, while zone 1
                 ' always shows. Module 2 shows every zone. Any other module hides them all.
@@ -316,7 +316,7 @@ ErrorHandler:
             ' Only enabled inputs are listed, so a combo position need not equal an array index.
             Dim iInput As Integer
             For iInput = 2 To 13  '#### 081103
-                If CBool(m_SetData.EnabledCinCh(iInput - 2, True)) = True Then
+                If m_SetData.EnabledCinCh(iInput - 2, True) = True Then
                     .Items.Add(m_ZoneItems(iInput))
                 End If
             Next iInput
@@ -352,7 +352,7 @@ ErrorHandler:
 
             Dim iInput As Integer
             For iInput = 1 To 12
-                If CBool(m_SetData.EnabledCinCh(iInput - 1, True)) = True Then
+                If m_SetData.EnabledCinCh(iInput - 1, True) = True Then
                     .Items.Add(m_OutputItems(iInput))
                 End If
             Next iInput
@@ -375,7 +375,7 @@ ErrorHandler:
 
             Dim iInput As Integer
             For iInput = 0 To 11
-                If CBool(m_SetData.EnabledCoutCh(iInput - 0, True)) = True Then
+                If m_SetData.EnabledCoutCh(iInput - 0, True) = True Then
                     .Items.Add(m_SyncOutItems(iInput))
                 End If
             Next iInput
@@ -410,7 +410,7 @@ ErrorHandler:
             If (zidx = 0) Or (0 < zidx And m_SetData.Paging.Trigger <> 0) Then
 
                 For oidx = 0 To 7
-                    If CBool(m_SetData.EnabledOutputCh(oidx, True) = True) And m_SetData.Paging.PagingZone(zidx)(oidx) = True Then
+                    If (m_SetData.EnabledOutputCh(oidx, True) = True) And m_SetData.Paging.PagingZone(zidx)(oidx) = True Then
                         Call ExclusiveControlOutput(oidx)
                     End If
                 Next oidx

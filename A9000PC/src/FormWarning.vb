@@ -68,60 +68,60 @@ Public Class FormWarning
                     Me.btnNo1.Visible = True
                     Me.AcceptButton = Me.btnNo1
                     ' GetString returns Nothing for a missing key, which shows as an empty label.
-                    Me.Label1.Text = msgResource.GetString(CStr("Warning AppClose1"))
-                    Me.Label2.Text = msgResource.GetString(CStr("Warning AppClose2"))
-                    Me.Label3.Text = msgResource.GetString(CStr("Warning AppClose3"))
-                    Me.Text = msgResource.GetString(CStr("Warning AppClose Title"))
+                    Me.Label1.Text = msgResource.GetString("Warning AppClose1")
+                    Me.Label2.Text = msgResource.GetString("Warning AppClose2")
+                    Me.Label3.Text = msgResource.GetString("Warning AppClose3")
+                    Me.Text = msgResource.GetString("Warning AppClose Title")
 
                 Case CInt(enumWarning.Open)
                     Me.PictureBox1.Visible = True
                     Me.btnYes1.Visible = True
                     Me.btnNo1.Visible = True
                     Me.AcceptButton = Me.btnNo1
-                    Me.Label1.Text = msgResource.GetString(CStr("Warning Open1"))
-                    Me.Label2.Text = msgResource.GetString(CStr("Warning Open2"))
-                    Me.Label3.Text = msgResource.GetString(CStr("Warning Open3"))
-                    Me.Text = msgResource.GetString(CStr("Warning Open Title"))
+                    Me.Label1.Text = msgResource.GetString("Warning Open1")
+                    Me.Label2.Text = msgResource.GetString("Warning Open2")
+                    Me.Label3.Text = msgResource.GetString("Warning Open3")
+                    Me.Text = msgResource.GetString("Warning Open Title")
 
                 Case CInt(enumWarning.Download)
                     Me.PictureBox1.Visible = True
                     Me.btnYes1.Visible = True
                     Me.btnNo1.Visible = True
                     Me.AcceptButton = Me.btnNo1
-                    Me.Label1.Text = msgResource.GetString(CStr("Warning Download1"))
-                    Me.Label2.Text = msgResource.GetString(CStr("Warning Download2"))
-                    Me.Label3.Text = msgResource.GetString(CStr("Warning Download3"))
-                    Me.Text = msgResource.GetString(CStr("Warning Download Title"))
+                    Me.Label1.Text = msgResource.GetString("Warning Download1")
+                    Me.Label2.Text = msgResource.GetString("Warning Download2")
+                    Me.Label3.Text = msgResource.GetString("Warning Download3")
+                    Me.Text = msgResource.GetString("Warning Download Title")
 
                 Case CInt(enumWarning.Model)
                     Me.PictureBox1.Visible = True
                     Me.btnYes1.Visible = True
                     Me.btnNo1.Visible = True
                     Me.AcceptButton = Me.btnNo1
-                    Me.Label1.Text = msgResource.GetString(CStr("Warning Model1"))
-                    Me.Label2.Text = msgResource.GetString(CStr("Warning Model2"))
-                    Me.Label3.Text = msgResource.GetString(CStr("Warning Model3"))
-                    Me.Text = msgResource.GetString(CStr("Warning Model Title"))
+                    Me.Label1.Text = msgResource.GetString("Warning Model1")
+                    Me.Label2.Text = msgResource.GetString("Warning Model2")
+                    Me.Label3.Text = msgResource.GetString("Warning Model3")
+                    Me.Text = msgResource.GetString("Warning Model Title")
 
                 Case CInt(enumWarning.Mode)
                     Me.PictureBox1.Visible = True
                     Me.btnYes1.Visible = True
                     Me.btnNo1.Visible = True
                     Me.AcceptButton = Me.btnNo1
-                    Me.Label1.Text = msgResource.GetString(CStr("Warning Mode1"))
-                    Me.Label2.Text = msgResource.GetString(CStr("Warning Mode2"))
-                    Me.Label3.Text = msgResource.GetString(CStr("Warning Mode3"))
-                    Me.Text = msgResource.GetString(CStr("Warning Mode Title"))
+                    Me.Label1.Text = msgResource.GetString("Warning Mode1")
+                    Me.Label2.Text = msgResource.GetString("Warning Mode2")
+                    Me.Label3.Text = msgResource.GetString("Warning Mode3")
+                    Me.Text = msgResource.GetString("Warning Mode Title")
 
                 Case CInt(enumWarning.SubMode)
                     Me.PictureBox1.Visible = True
                     Me.btnYes1.Visible = True
                     Me.btnNo1.Visible = True
                     Me.AcceptButton = Me.btnNo1
-                    Me.Label1.Text = msgResource.GetString(CStr("Warning SubMode1"))
-                    Me.Label2.Text = msgResource.GetString(CStr("Warning SubMode2"))
-                    Me.Label3.Text = msgResource.GetString(CStr("Warning SubMode3"))
-                    Me.Text = msgResource.GetString(CStr("Warning SubMode Title"))
+                    Me.Label1.Text = msgResource.GetString("Warning SubMode1")
+                    Me.Label2.Text = msgResource.GetString("Warning SubMode2")
+                    Me.Label3.Text = msgResource.GetString("Warning SubMode3")
+                    Me.Text = msgResource.GetString("Warning SubMode Title")
 
                 Case CInt(enumWarning.IOConfClose)
                     Me.PictureBox1.Visible = True
@@ -134,10 +134,10 @@ Public Class FormWarning
                     Me.btnOK.Visible = True
                     Me.btnNo2.Visible = True
                     Me.AcceptButton = Me.btnNo2
-                    Me.Label1.Text = msgResource.GetString(CStr("Warning IOConfClose1"))
-                    Me.Label2.Text = msgResource.GetString(CStr("Warning IOConfClose2"))
-                    Me.Label3.Text = msgResource.GetString(CStr("Warning IOConfClose3"))
-                    Me.Text = msgResource.GetString(CStr("Warning IOConfClose Title"))
+                    Me.Label1.Text = msgResource.GetString("Warning IOConfClose1")
+                    Me.Label2.Text = msgResource.GetString("Warning IOConfClose2")
+                    Me.Label3.Text = msgResource.GetString("Warning IOConfClose3")
+                    Me.Text = msgResource.GetString("Warning IOConfClose Title")
 
                 Case CInt(enumWarning.EQClose)
                     Me.PictureBox1.Visible = True
@@ -147,39 +147,39 @@ Public Class FormWarning
                     Me.btnOK.Visible = True
                     Me.btnNo2.Visible = True
                     Me.AcceptButton = Me.btnNo2
-                    Me.Label1.Text = msgResource.GetString(CStr("Warning EQClose1"))
-                    Me.Label2.Text = msgResource.GetString(CStr("Warning EQClose2"))
-                    Me.Label3.Text = msgResource.GetString(CStr("Warning EQClose3"))
-                    Me.Text = msgResource.GetString(CStr("Warning EQClose Title"))
+                    Me.Label1.Text = msgResource.GetString("Warning EQClose1")
+                    Me.Label2.Text = msgResource.GetString("Warning EQClose2")
+                    Me.Label3.Text = msgResource.GetString("Warning EQClose3")
+                    Me.Text = msgResource.GetString("Warning EQClose Title")
 
                 Case CInt(enumWarning.SceneLoad)
                     Me.PictureBox1.Visible = True
                     Me.btnYes1.Visible = True
                     Me.btnNo1.Visible = True
                     Me.AcceptButton = Me.btnNo1
-                    Me.Label1.Text = msgResource.GetString(CStr("Warning Scene Load1"))
-                    Me.Label2.Text = msgResource.GetString(CStr("Warning Scene Load2"))
-                    Me.Label3.Text = msgResource.GetString(CStr("Warning Scene Load3"))
-                    Me.Text = msgResource.GetString(CStr("Warning Scene Load Title"))
+                    Me.Label1.Text = msgResource.GetString("Warning Scene Load1")
+                    Me.Label2.Text = msgResource.GetString("Warning Scene Load2")
+                    Me.Label3.Text = msgResource.GetString("Warning Scene Load3")
+                    Me.Text = msgResource.GetString("Warning Scene Load Title")
 
                 Case CInt(enumWarning.SceneLoadComplete)
                     ' Completion notices show no icon and only OK, which Enter also selects.
                     Me.PictureBox1.Visible = False
                     Me.btnOK.Visible = True
                     Me.AcceptButton = Me.btnOK
-                    Me.Label1.Text = msgResource.GetString(CStr("Warning Scene Load Complete1"))
-                    Me.Label2.Text = msgResource.GetString(CStr("Warning Scene Load Complete2"))
-                    Me.Label3.Text = msgResource.GetString(CStr("Warning Scene Load Complete3"))
-                    Me.Text = msgResource.GetString(CStr("Warning Scene Load Complete Title"))
+                    Me.Label1.Text = msgResource.GetString("Warning Scene Load Complete1")
+                    Me.Label2.Text = msgResource.GetString("Warning Scene Load Complete2")
+                    Me.Label3.Text = msgResource.GetString("Warning Scene Load Complete3")
+                    Me.Text = msgResource.GetString("Warning Scene Load Complete Title")
 
                 Case CInt(enumWarning.SceneSaveComplete)
                     Me.PictureBox1.Visible = False
                     Me.btnOK.Visible = True
                     Me.AcceptButton = Me.btnOK
-                    Me.Label1.Text = msgResource.GetString(CStr("Warning Scene Save Complete1"))
-                    Me.Label2.Text = msgResource.GetString(CStr("Warning Scene Save Complete2"))
-                    Me.Label3.Text = msgResource.GetString(CStr("Warning Scene Save Complete3"))
-                    Me.Text = msgResource.GetString(CStr("Warning Scene Save Complete Title"))
+                    Me.Label1.Text = msgResource.GetString("Warning Scene Save Complete1")
+                    Me.Label2.Text = msgResource.GetString("Warning Scene Save Complete2")
+                    Me.Label3.Text = msgResource.GetString("Warning Scene Save Complete3")
+                    Me.Text = msgResource.GetString("Warning Scene Save Complete Title")
 
 
             End Select
