@@ -179,8 +179,6 @@ Partial Public Class FormConfig
             .Filter = filter
             .RestoreDirectory = True
             If .ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
-                Dim iFilePath As String
-                iFilePath = .FileName
                 ShowOpenDialog = .FileName
             End If
             .Dispose()
@@ -201,8 +199,6 @@ Partial Public Class FormConfig
             .Filter = filter
             .RestoreDirectory = True
             If .ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
-                Dim iFilePath As String
-                iFilePath = .FileName
                 ShowSaveDialog = .FileName
             End If
             .Dispose()
