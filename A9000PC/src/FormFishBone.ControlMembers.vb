@@ -46,9 +46,9 @@ Partial Public Class FormFishBone
             DuckerOnOffArray(idx).Checked = m_SetData.Inputs(idx).Ducker.OnOff
             DuckerOnOffLabelVisible = True
             ' VB's And does not short-circuit, so StereoLink(idx) is read in every mode. Only odd
-            ' indexes (1, 3, 5, 7) are greyed out when linked in Matrix mode; idx 3 gives 3 Mod 2
+            ' indexes (1, 3, 5, 7) are greyed out when linked in mixer mode; idx 3 gives 3 Mod 2
             ' = 1.
-            If m_SetData.Mode = CtpMode.Matrix And idx Mod 2 <> 0 And m_SetData.Inputs.StereoLink(idx) Then
+            If m_SetData.Mode = CtpMode.Mixer And idx Mod 2 <> 0 And m_SetData.Inputs.StereoLink(idx) Then
                 DuckerOnOffEnabled = False
             End If
         End If
@@ -95,7 +95,7 @@ L_ERROR:
 
             DuckerDepthComboBoxVisible = True
 
-            If m_SetData.Mode = CtpMode.Matrix And idx Mod 2 <> 0 And m_SetData.Inputs.StereoLink(idx) Then
+            If m_SetData.Mode = CtpMode.Mixer And idx Mod 2 <> 0 And m_SetData.Inputs.StereoLink(idx) Then
                 DuckerDepthComboBoxEnabled = False
             Else
                 ' Depth is only editable while the ducker itself is switched on.
@@ -111,7 +111,7 @@ L_ERROR:
     End Sub
 
     ''' <summary>
-    ''' Syncs the ducker priority combo box. It is shown only in Matrix mode, and only for channels
+    ''' Syncs the ducker priority combo box. It is shown only in mixer mode, and only for channels
     ''' passing the enabled check.
     ''' </summary>
     Private Sub UpdateDuckerPriority(ByVal idx As Integer)
@@ -134,7 +134,7 @@ L_ERROR:
         DuckerPriorityComboBoxVisible = False
         DuckerPriorityComboBoxEnabled = True
 
-        If m_SetData.EnabledInputCh(idx, True, False, True, True) = True And m_SetData.Mode = CtpMode.Matrix Then
+        If m_SetData.EnabledInputCh(idx, True, False, True, True) = True And m_SetData.Mode = CtpMode.Mixer Then
             SetDuckerPriorityComboBox(idx, DuckerPriorityComboBoxArray(idx))
             ' SetDuckerPriorityComboBox may leave out P2_Level, so the stored priority is not
             ' always among the items just added.
@@ -142,7 +142,7 @@ L_ERROR:
 
             DuckerPriorityComboBoxVisible = True
 
-            If m_SetData.Mode = CtpMode.Matrix Then
+            If m_SetData.Mode = CtpMode.Mixer Then
                 ' Besides the odd linked channel, the input currently assigned to paging is locked
                 ' while paging is on.
                 If (idx Mod 2 <> 0 And m_SetData.Inputs.StereoLink(idx)) Or (m_SetData.Paging.OnOff And m_SetData.Paging.Input = idx) Then
@@ -161,7 +161,7 @@ L_ERROR:
     End Sub
 
     ''' <summary>
-    ''' Syncs the NOM on/off checkbox. It is shown only in Matrix mode, using a different
+    ''' Syncs the NOM on/off checkbox. It is shown only in mixer mode, using a different
     ''' EnabledInputCh flag set from the ducker controls.
     ''' </summary>
     Private Sub UpdateNomOnOff(ByVal idx As Integer)
@@ -194,12 +194,12 @@ L_ERROR:
         NomOnOffLabelVisible = False
         NomOnOffEnabled = True
 
-        If m_SetData.EnabledInputCh(idx, True, False, False, False) = True And m_SetData.Mode = CtpMode.Matrix Then
+        If m_SetData.EnabledInputCh(idx, True, False, False, False) = True And m_SetData.Mode = CtpMode.Mixer Then
             NomOnOffArray(idx).Checked = m_SetData.Inputs(idx).Nom.OnOff
             NomOnOffLabelVisible = True
             ' Unlike the ducker controls, there is no odd-index test here. Any index whose link
             ' flag is set is greyed out, even or odd.
-            If m_SetData.Mode = CtpMode.Matrix And m_SetData.Inputs.StereoLink(idx) Then
+            If m_SetData.Mode = CtpMode.Mixer And m_SetData.Inputs.StereoLink(idx) Then
                 NomOnOffEnabled = False
             End If
         End If
@@ -236,7 +236,7 @@ L_ERROR:
         NomAttenuationComboBoxVisible = False
         NomAttenuationComboBoxEnabled = True
 
-        If m_SetData.EnabledInputCh(idx, True, False, False, False) = True And m_SetData.Mode = CtpMode.Matrix Then
+        If m_SetData.EnabledInputCh(idx, True, False, False, False) = True And m_SetData.Mode = CtpMode.Mixer Then
             SetNomAttenuationComboBox(idx, NomAttenuationComboBoxArray(idx))
             ' The selection comes from the single Inputs.NomAttenuation value, not a per-channel
             ' field, so every visible NOM box shows the same attenuation.
@@ -247,7 +247,7 @@ L_ERROR:
             ' Order matters: the enable state follows NOM on/off first, and the stereo-link test
             ' then overrides it to False.
             NomAttenuationComboBoxEnabled = m_SetData.Inputs(idx).Nom.OnOff
-            If m_SetData.Mode = CtpMode.Matrix And m_SetData.Inputs.StereoLink(idx) Then
+            If m_SetData.Mode = CtpMode.Mixer And m_SetData.Inputs.StereoLink(idx) Then
                 NomAttenuationComboBoxEnabled = False
             End If
         End If
@@ -330,9 +330,9 @@ L_ERROR:
         InZpButtonArray(7) = ButtonInZp8
 
         Select Case m_SetData.InputSetModule(idx)
-            Case CtpInputModule.M
+            Case CtpInputModule.D001
                 ' Trigger buttons exist only in Matrix mode, and never in the InputToZone
-                ' sub-mode. The same rule repeats for Aech below.
+                ' sub-mode. The same rule repeats for M900 below.
                 If m_SetData.Mode = ModeEnum.Vox And m_SetData.SubMode <> CtpSubMode.InputToZone Then
                     InTriggerButtonArray(idx).Visible = True
                 Else
@@ -344,14 +344,14 @@ L_ERROR:
                 InCompButtonArray(idx).Visible = True
                 InAnButtonArray(idx).Visible = False 'OK 09.6.26
                 InZpButtonArray(idx).Visible = False 'OK 09.6.26
-            Case CtpInputModule.Ann
+            Case CtpInputModule.An001
                 InTriggerButtonArray(idx).Visible = False 'OK 09.6.26
                 InVolButtonArray(idx).Visible = False 'OK 09.6.26
                 InEqButtonArray(idx).Visible = False 'OK 09.6.26
                 InCompButtonArray(idx).Visible = False 'OK 09.6.26
                 InAnButtonArray(idx).Visible = True 'OK 09.6.26
                 InZpButtonArray(idx).Visible = False 'OK 09.6.26
-            Case CtpInputModule.Ep
+            Case CtpInputModule.Zp001
                 InTriggerButtonArray(idx).Visible = False 'OK 09.6.26
                 InVolButtonArray(idx).Visible = True
                 InEqButtonArray(idx).Visible = False 'OK 09.6.26
@@ -359,7 +359,7 @@ L_ERROR:
                 InAnButtonArray(idx).Visible = False 'OK 09.6.26
                 InZpButtonArray(idx).Visible = True
 
-            Case CtpInputModule.Aech
+            Case CtpInputModule.M900
                 If m_SetData.Mode = ModeEnum.Vox And m_SetData.SubMode <> CtpSubMode.InputToZone Then
                     InTriggerButtonArray(idx).Visible = True
                 Else
@@ -383,7 +383,7 @@ L_ERROR:
 
         ' Only visible buttons are disabled here. Hidden ones keep whatever Enabled state they
         ' had. Announce and zipper buttons are never touched by the link rule.
-        If m_SetData.Mode = CtpMode.Matrix And idx Mod 2 <> 0 And m_SetData.Inputs.StereoLink(idx) Then
+        If m_SetData.Mode = CtpMode.Mixer And idx Mod 2 <> 0 And m_SetData.Inputs.StereoLink(idx) Then
             If InVolButtonArray(idx).Visible = True Then InVolButtonArray(idx).Enabled = False
             If InEqButtonArray(idx).Visible = True Then InEqButtonArray(idx).Enabled = False
             If InCompButtonArray(idx).Visible = True Then InCompButtonArray(idx).Enabled = False
@@ -475,7 +475,7 @@ L_ERROR:
                 OutDelayButtonArray(idx).Visible = False 'OK 09.6.26
         End Select
 
-        If m_SetData.Mode = CtpMode.Matrix And idx Mod 2 <> 0 And m_SetData.Outputs.StereoLink(idx) Then
+        If m_SetData.Mode = CtpMode.Mixer And idx Mod 2 <> 0 And m_SetData.Outputs.StereoLink(idx) Then
             If OutVolButtonArray(idx).Visible = True Then OutVolButtonArray(idx).Enabled = False
             If OutEqButtonArray(idx).Visible = True Then OutEqButtonArray(idx).Enabled = False
             If OutCompButtonArray(idx).Visible = True Then OutCompButtonArray(idx).Enabled = False
@@ -539,7 +539,7 @@ L_ERROR:
             .Items.Clear()
 
             ' EP modules cannot select P7_Level, so their list holds 7 items instead of 8.
-            If m_SetData.InputSetModule(idx) <> CtpInputModule.Ep Then
+            If m_SetData.InputSetModule(idx) <> CtpInputModule.Zp001 Then
                 .Items.Add(m_InPriorityItems(CtpInPriority.P7_Level))
             End If
 
@@ -602,7 +602,7 @@ L_ERROR:
             .Items.Clear()
             ' P2_Level is offered only on M modules. PXOR is always present, so the list is never
             ' empty.
-            If m_SetData.InputSetModule(idx) = CtpInputModule.M Then
+            If m_SetData.InputSetModule(idx) = CtpInputModule.D001 Then
                 .Items.Add(m_DuckerPriorityItems(CtpDuckerPriority.P2_Level))
             End If
             .Items.Add(m_DuckerPriorityItems(CtpDuckerPriority.PXOR))

@@ -29,7 +29,7 @@ Partial Public Class FormFishBone
     ''' only there.
     ''' </summary>
     Private Enum CtpMode As Integer
-        Matrix = ClassSetData.enumMODE.Mixer
+        Mixer = ClassSetData.enumMODE.Mixer
         Normal = ClassSetData.enumMODE.Mixer
     End Enum
 
@@ -42,14 +42,13 @@ Partial Public Class FormFishBone
     End Enum
 
     ''' <summary>
-    ''' Module codes of an input (m_SetData.InputSetModule): M is D-001, Ann AN-001, Ep ZP-001 and
-    ''' Aech the 900 module.
+    ''' Module codes of an input (m_SetData.InputSetModule).
     ''' </summary>
     Private Enum CtpInputModule As Integer
-        M = ModuleCommon.GeneralConst.ModuleD001
-        Ann = ModuleCommon.GeneralConst.ModuleAn001
-        Ep = ModuleCommon.GeneralConst.ModuleZp001
-        Aech = ModuleCommon.GeneralConst.ModuleM900
+        D001 = ModuleCommon.GeneralConst.ModuleD001
+        An001 = ModuleCommon.GeneralConst.ModuleAn001
+        Zp001 = ModuleCommon.GeneralConst.ModuleZp001
+        M900 = ModuleCommon.GeneralConst.ModuleM900
     End Enum
 
     ''' <summary>
