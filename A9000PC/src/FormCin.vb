@@ -86,7 +86,7 @@ Partial Public Class FormCin
         ' Item 0 is refreshed to "None" or "EVENT"/"PAGE" before the lookup so its text matches
         ' what UpdateUse put in the combo. Stored Use is the index in the full item array, not the
         ' position in the combo.
-        If m_SetData.Mode = 0 Then
+        If m_SetData.Mode = ClassSetData.enumMODE.Matrix Then
             UpdateUseMatrixItems(idx)
             sel = Array.IndexOf(m_UseMatrixItems, cmb.SelectedItem)
         Else
@@ -106,7 +106,7 @@ Partial Public Class FormCin
             m_SetData.Cins(idx).SyncOut = 12
             ' 関連チャンネルの設定
             ' チャンネル選択初期化対応
-            If m_SetData.Mode = 0 Then
+            If m_SetData.Mode = ClassSetData.enumMODE.Matrix Then
                 ' Matrix Use 1 to 3 (volume up, volume down, mute) act on a channel. Selection
                 ' falls back to 8, the first output item, when no input channel 0 to 7 is enabled.
                 Select Case m_SetData.Cins(idx).Use
@@ -141,9 +141,9 @@ Partial Public Class FormCin
             ' Once this C-IN takes a function, the reservations that made item 0 read "EVENT" or
             ' "PAGE" are cleared with -1. SubMode chooses the event or input pair, matching the
             ' checks in UpdateUseMatrixItems.
-            If m_SetData.Mode = 0 Then
+            If m_SetData.Mode = ClassSetData.enumMODE.Matrix Then
                 ' マトリクスモード
-                If m_SetData.SubMode = 0 Then
+                If m_SetData.SubMode = GeneralConst.SubModeOrigin Then
                     ' 排他制御ファンクションキー解除
                     If m_SetData.Cins(idx).Use <> 0 Then
                         m_SetData.ExclusiveControlCinEventTrigger(-1, idx)
@@ -186,7 +186,7 @@ Partial Public Class FormCin
         If cmb.SelectedIndex < 0 Then Exit Sub
         ' The lookup list must be the one UpdateSelection filled. Mixer load bank uses scenes, and
         ' everything else uses the input/output list, where 0-7 are inputs and 8-15 are outputs.
-        If m_SetData.Mode = 1 And m_SetData.Cins(idx).Use = 1 Then
+        If m_SetData.Mode = ClassSetData.enumMODE.Mixer And m_SetData.Cins(idx).Use = 1 Then
             sel = Array.IndexOf(m_BankSelectionItems, cmb.SelectedItem)
         Else
             sel = Array.IndexOf(m_ChSelectionItems, cmb.SelectedItem)
@@ -321,7 +321,7 @@ Partial Public Class FormCin
     Private Sub UpdateDisplay()
         Dim message As System.Resources.ResourceManager = ModuleMain.GetMessageResource()
         Dim i As Integer
-        If m_SetData.Mode = 0 Then
+        If m_SetData.Mode = ClassSetData.enumMODE.Matrix Then
             LabelChSel.Text = message.GetString("Channel")
         Else
             LabelChSel.Text = message.GetString("ChBank")
@@ -348,7 +348,7 @@ Partial Public Class FormCin
         Dim enables As Boolean = False
 
         If m_SetData.EnabledCinCh(idx, True) Then
-            If m_SetData.Mode = 0 Then
+            If m_SetData.Mode = ClassSetData.enumMODE.Matrix Then
                 UpdateUseMatrixItems(idx)
                 SetUseMatrixComboBox(idx, ComboBoxUses(idx))
                 ComboBoxUses(idx).SelectedItem = m_UseMatrixItems(m_SetData.Cins(idx).Use)
@@ -374,7 +374,7 @@ ErrExit:
         Dim enables As Boolean = False
 
         If m_SetData.EnabledCinCh(idx, True) Then
-            If m_SetData.Mode = 0 Then
+            If m_SetData.Mode = ClassSetData.enumMODE.Matrix Then
                 Select Case m_SetData.Cins(idx).Use
                     Case 1, 2, 3
                         ' ChSelection
@@ -412,7 +412,7 @@ ErrExit:
         Dim enables As Boolean = False
 
         If m_SetData.EnabledCinCh(idx, True) Then
-            If m_SetData.Mode = 0 Then
+            If m_SetData.Mode = ClassSetData.enumMODE.Matrix Then
                 Select Case m_SetData.Cins(idx).Use
                     Case 1, 2
                         ' Step
@@ -445,7 +445,7 @@ ErrExit:
         Dim enables As Boolean = False
 
         If m_SetData.EnabledCinCh(idx, True) Then
-            If m_SetData.Mode = 0 Then
+            If m_SetData.Mode = ClassSetData.enumMODE.Matrix Then
                 Select Case m_SetData.Cins(idx).Use
                     Case 3, 5
                         ' SyncOut
@@ -477,7 +477,7 @@ ErrExit:
             .Items.AddRange(m_UseMatrixItems)
             ' BgmEnd is offered only when SubMode is not 0. It is removed by its text, so that
             ' text must stay unique in the list.
-            If m_SetData.SubMode = 0 Then
+            If m_SetData.SubMode = GeneralConst.SubModeOrigin Then
                 .Items.Remove(m_UseMatrixItems(6))
             End If
             .EndUpdate()
@@ -568,7 +568,7 @@ ErrExit:
         For i = 0 To 11
             If m_SetData.EnabledCinCh(i, True) Then
                 Dim cinSel As Integer
-                If m_SetData.Mode = 0 Then
+                If m_SetData.Mode = ClassSetData.enumMODE.Matrix Then
                     ' マトリックス
                     Select Case m_SetData.Cins(i).Use
                         Case 0
@@ -601,7 +601,7 @@ ErrExit:
     ''' function is set. It must run before any lookup by item text.
     ''' </summary>
     Private Sub UpdateUseMatrixItems(ByVal idx As Integer)
-        If m_SetData.Mode <> 0 Then Exit Sub
+        If m_SetData.Mode <> ClassSetData.enumMODE.Matrix Then Exit Sub
         Dim message As System.Resources.ResourceManager = ModuleMain.GetMessageResource()
         Dim tips As String
 
@@ -622,7 +622,7 @@ ErrExit:
     ''' This is the mixer counterpart, where paging reservations show as "PAGE".
     ''' </summary>
     Private Sub UpdateUseMixerItems(ByVal idx As Integer)
-        If m_SetData.Mode <> 1 Then Exit Sub
+        If m_SetData.Mode <> ClassSetData.enumMODE.Mixer Then Exit Sub
         Dim message As System.Resources.ResourceManager = ModuleMain.GetMessageResource()
         Dim tips As String
 

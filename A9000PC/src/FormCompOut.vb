@@ -81,7 +81,7 @@ Public Class FormCompOut
             m_SetData.Outputs(ch).Compressor.Depth = val
 
             '2.09 - Stereo link / Zone link 
-            If (m_SetData.Mode = 1) And (m_SetData.Outputs.StereoLink(ch) = True) Then
+            If (m_SetData.Mode = ClassSetData.enumMODE.Mixer) And (m_SetData.Outputs.StereoLink(ch) = True) Then
                 ' The partner's depth is stored before UpdateRatio sets its selection. When that
                 ' selection change re-enters this handler for ch + 1, the depths already match, so
                 ' no second write happens.
@@ -226,7 +226,7 @@ ErrHandler:
 
             ' An odd 0-based index is the second channel of a pair (Ch2, Ch4 and so on). When
             ' linked in mode 1, it is locked so that it only follows its first channel.
-            If (m_SetData.Mode = 1) And _
+            If (m_SetData.Mode = ClassSetData.enumMODE.Mixer) And _
                ((idx Mod 2) <> 0) And _
                (m_SetData.Outputs.StereoLink(idx) = True) Then
                 enable = False

@@ -168,7 +168,7 @@ Partial Public Class FormConfig
             m_SetData.Mode = sel
             ' A mode change discards all settings: SubMode is reset to 0, the data is cleared, and
             ' slot modules are rebuilt.
-            m_SetData.SubMode = 0
+            m_SetData.SubMode = MatrixSubModeIndex.Normal
             m_SetData.Clear()
             m_SetData.DevelopSlotSetModule()
 

@@ -1341,7 +1341,7 @@ error_handler:
 
 		'モードがステレオでトランジェントのリンクフラグがONの場合，
 		'データをコピーして設定する
-		If (m_SetData.Mode = 1) And _
+		If (m_SetData.Mode = ClassSetData.enumMODE.Mixer) And _
 		(m_SetData.Outputs.StereoLink(m_Index) = True) Then
 
 			' In mode 1 with the stereo link flag set, the next output gets a copy of this

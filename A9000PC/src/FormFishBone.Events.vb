@@ -29,7 +29,7 @@ Partial Public Class FormFishBone
 
         ' VB's And does not short-circuit, so CheckEditing runs even when Mode is not 1. The
         ' unsaved-edits warning is only shown in Mode 1.
-        If (m_SetData.Mode = 1 And CheckEditing()) Then
+        If (m_SetData.Mode = CtpMode.Mixer And CheckEditing()) Then
             ' OK keeps the form open and runs Save/Load instead of closing, so the user has to
             ' close again afterwards. No keeps the form open as it is. Any other result lets the
             ' close go ahead and drops the edits.
@@ -526,9 +526,9 @@ Partial Public Class FormFishBone
         ' In Mode 0 the matrix panel opens the ZP output dialog only when SubMode is nonzero and
         ' SlotSetModuleCount(2) is above 0. In any other case the click is ignored. Every mode
         ' other than 0 opens the crosspoint dialog.
-        If (m_SetData.Mode = 0) Then
+        If (m_SetData.Mode = ModeEnum.Vox) Then
 
-            If (m_SetData.SubMode <> 0) Then
+            If (m_SetData.SubMode <> GeneralConst.SubModeOrigin) Then
                 If (m_SetData.SlotSetModuleCount(ModuleCommon.GeneralConst.ModuleZp001) > 0) Then
 
                     'ダイアログを開く
@@ -705,7 +705,7 @@ Partial Public Class FormFishBone
             UpdateVoxReleaseTime(Index_2)
 
             'データを書き込む入力ch
-            If (m_SetData.Mode = 1 And m_SetData.Inputs.StereoLink(Index_2) = True) Then
+            If (m_SetData.Mode = CtpMode.Mixer And m_SetData.Inputs.StereoLink(Index_2) = True) Then
                 ' This goes to the next channel, so StereoLink may be true only for indexes 0 to
                 ' 6. The partner's data is written before its checkbox is refreshed. If that
                 ' refresh raises the partner's CheckedChanged, the data already matches, so that
@@ -750,7 +750,7 @@ Partial Public Class FormFishBone
             m_SetData.Inputs(Index_2).D001.Vox.Sensitivity = index
 
             'データを書き込む入力ch
-            If (m_SetData.Mode = 1 And m_SetData.Inputs.StereoLink(Index_2) = True) Then
+            If (m_SetData.Mode = CtpMode.Mixer And m_SetData.Inputs.StereoLink(Index_2) = True) Then
                 ' The partner's data is written before its combo is refreshed. A
                 ' SelectedIndexChanged raised by that refresh then compares equal and writes
                 ' nothing.
@@ -863,7 +863,7 @@ Partial Public Class FormFishBone
             UpdateDuckerPriority(Index_2)
 
             'データを書き込む入力ch
-            If (m_SetData.Mode = 1 And m_SetData.Inputs.StereoLink(Index_2) = True) Then
+            If (m_SetData.Mode = CtpMode.Mixer And m_SetData.Inputs.StereoLink(Index_2) = True) Then
                 ' The partner's data is written before UpdateDuckerOnOff. Any CheckedChanged the
                 ' refresh raises then finds the data equal and stops there.
                 m_SetData.Inputs(Index_2 + 1).Ducker.OnOff = CheckBox.Checked
@@ -904,7 +904,7 @@ Partial Public Class FormFishBone
             m_SetData.Inputs(Index_2).Ducker.Depth = index
 
             'データを書き込む入力ch
-            If (m_SetData.Mode = 1 And m_SetData.Inputs.StereoLink(Index_2) = True) Then
+            If (m_SetData.Mode = CtpMode.Mixer And m_SetData.Inputs.StereoLink(Index_2) = True) Then
                 m_SetData.Inputs(Index_2 + 1).Ducker.Depth = index
                 UpdateDuckerDepth(Index_2 + 1)
             End If
@@ -943,7 +943,7 @@ Partial Public Class FormFishBone
             m_SetData.Inputs(Index_2).Ducker.Priority = index
 
             'データを書き込む入力ch
-            If (m_SetData.Mode = 1 And m_SetData.Inputs.StereoLink(Index_2) = True) Then
+            If (m_SetData.Mode = CtpMode.Mixer And m_SetData.Inputs.StereoLink(Index_2) = True) Then
                 ' Writing the partner first makes any event raised by UpdateDuckerPriority a
                 ' no-op.
                 m_SetData.Inputs(Index_2 + 1).Ducker.Priority = index
@@ -993,7 +993,7 @@ Partial Public Class FormFishBone
             UpdateNomAttenuation(Index_2)
 
             'データを書き込む入力ch
-            If (m_SetData.Mode = 1 And m_SetData.Inputs.StereoLink(Index_2) = True) Then
+            If (m_SetData.Mode = CtpMode.Mixer And m_SetData.Inputs.StereoLink(Index_2) = True) Then
                 ' The partner's data, checkbox and attenuation row are touched here. Its data is
                 ' written first, so the compare in its handler stays quiet.
                 m_SetData.Inputs(Index_2 + 1).Nom.OnOff = CheckBox.Checked
@@ -1147,7 +1147,7 @@ Partial Public Class FormFishBone
             Dim i As Integer
             Dim last As Integer = m_CopyFunc.Index
             ' In mixer mode Put also writes the linked partner, so its row is redrawn too.
-            If (m_SetData.Mode = 1 And m_SetData.Inputs.StereoLink(last) = True) Then last = last + 1
+            If (m_SetData.Mode = CtpMode.Mixer And m_SetData.Inputs.StereoLink(last) = True) Then last = last + 1
             For i = m_CopyFunc.Index To last
                 UpdateInPriority(i)
                 'VOX
@@ -1206,7 +1206,7 @@ Partial Public Class FormFishBone
 
         '(全体)-ch/chボタンとダイアログチェックボックスをつなぐ
 
-        If (m_SetData.Mode = 1) Then
+        If (m_SetData.Mode = CtpMode.Mixer) Then
             '＋系の線
             myPen.Dispose()
             ' The outline pen is disposed just above before this reassignment. The single Dispose

@@ -317,7 +317,7 @@ Public Class FormRemote
         '/// Module ZMIN Use(Event) / Remote Ch0 ///
 
         'ZMINのUse番号を取得
-        If m_SetData.Mode = 0 Then
+        If m_SetData.Mode = ClassSetData.enumMODE.Matrix Then
 
             ' Item 0 can read "EVENT" instead of "None". It is refreshed first so that IndexOf
             ' finds the text the combo actually holds. A stale entry 0 would make IndexOf return
@@ -348,7 +348,7 @@ Public Class FormRemote
             'VolStep を初期化
             m_SetData.Remotes.ZmCins(idx2).VolStep = 0
 
-            If m_SetData.Mode = 0 Then
+            If m_SetData.Mode = ClassSetData.enumMODE.Matrix Then
 
                 Select Case m_SetData.Remotes.ZmCins(idx2).Use
 
@@ -415,9 +415,9 @@ Public Class FormRemote
             ' Trigger exclusivity is applied only in matrix mode and only for a row that now has a
             ' function. SubMode 0 uses the event trigger rule and any other SubMode uses the input
             ' trigger rule.
-            If m_SetData.Mode = 0 Then
+            If m_SetData.Mode = ClassSetData.enumMODE.Matrix Then
 
-                If m_SetData.SubMode = 0 Then
+                If m_SetData.SubMode = GeneralConst.SubModeOrigin Then
 
                     If m_SetData.Remotes.ZmCins(idx2).Use <> 0 Then
 
@@ -481,7 +481,7 @@ Public Class FormRemote
         '/// Module ZMIN Channel / Remote Ch0 ///
 
         'チかバンクか
-        If m_SetData.Mode = 1 And m_SetData.Remotes.ZmCins(idx2).Use = 1 Then
+        If m_SetData.Mode = ClassSetData.enumMODE.Mixer And m_SetData.Remotes.ZmCins(idx2).Use = 1 Then
             ' Bank list only for mixer mode with LoadBank. This test must match the one that chose
             ' which list to fill, or IndexOf returns -1.
             idx3 = System.Array.IndexOf(m_ZminBankSelectionItems, ctrl.SelectedItem)
@@ -853,7 +853,7 @@ ErrorHandler:
 
         ' ValidFor is shown only in matrix mode, for a volume type whose target is an output (8 to
         ' 15).
-        If m_SetData.Mode = 0 Then
+        If m_SetData.Mode = ClassSetData.enumMODE.Matrix Then
 
             Select Case m_SetData.Remotes(ridx).Use
 
@@ -1017,7 +1017,7 @@ ErrorHandler:
         'Get set channel item index.
         idx = m_SetData.RemoteSetZminChIndex(ridx) + zidx
 
-        If m_SetData.Mode = 0 Then
+        If m_SetData.Mode = ClassSetData.enumMODE.Matrix Then
 
             Call UpdateZminUseMatrixItems(idx)
             Call SetZminUseMatrixComboBox(ridx, zidx, makeCmbs(ridx, zidx))
@@ -1075,7 +1075,7 @@ ErrorHandler:
         'デフォルトは非表示
         makeState = False
 
-        If m_SetData.Mode = 0 Then
+        If m_SetData.Mode = ClassSetData.enumMODE.Matrix Then
 
             Select Case m_SetData.Remotes.ZmCins(idx).Use
                 Case 1, 2
@@ -1141,7 +1141,7 @@ ErrorHandler:
         'デフォルトは非表示
         makeState = False
 
-        If m_SetData.Mode = 0 Then
+        If m_SetData.Mode = ClassSetData.enumMODE.Matrix Then
 
             Select Case m_SetData.Remotes.ZmCins(idx).Use
                 Case 1, 2
@@ -1339,7 +1339,7 @@ ErrorHandler:
             .Items.Add(m_ZminUseMatrixItems(1))
             .Items.Add(m_ZminUseMatrixItems(2))
 
-            If m_SetData.SubMode <> 0 Then
+            If m_SetData.SubMode <> GeneralConst.SubModeOrigin Then
 
                 .Items.Add(m_ZminUseMatrixItems(6))
 
@@ -1586,7 +1586,7 @@ ErrorHandler:
                 ' The volume codes differ by mode, 1 and 2 in matrix and 2 and 3 in mixer. Mixer
                 ' LoadBank is left out because its Selection is a bank index, and banks 8 to 15
                 ' would otherwise be read as outputs.
-                If m_SetData.Mode = 0 Then
+                If m_SetData.Mode = ClassSetData.enumMODE.Matrix Then
                     If m_SetData.Remotes.ZmCins(idx).Use = 1 Or _
                             m_SetData.Remotes.ZmCins(idx).Use = 2 Then
                         'Api.
@@ -1655,7 +1655,7 @@ ErrorHandler:
         Dim temp As String
 
         '/// Check parameter ///
-        If m_SetData.Mode <> 0 Then Exit Sub
+        If m_SetData.Mode <> ClassSetData.enumMODE.Matrix Then Exit Sub
 
         'Get resource for create message.
         msgres = ModuleMain.GetMessageResource()
@@ -1688,7 +1688,7 @@ ErrorHandler:
         Dim temp As String
 
         '/// Check parameter ///
-        If m_SetData.Mode <> 1 Then Exit Sub
+        If m_SetData.Mode <> ClassSetData.enumMODE.Mixer Then Exit Sub
 
         'Get resource for create message.
         msgres = ModuleMain.GetMessageResource()

@@ -146,7 +146,7 @@ Public Class FormVolumeOut
             m_SetData.Outputs.Item(idx).Tone.Bass = tone
             ' In mode 1, a linked output passes its value on to output idx + 1. And evaluates both
             ' sides, so StereoLink is called even when Mode is not 1.
-            If m_SetData.Mode = 1 And m_SetData.Outputs.StereoLink(idx) Then
+            If m_SetData.Mode = ClassSetData.enumMODE.Mixer And m_SetData.Outputs.StereoLink(idx) Then
                 m_SetData.Outputs.Item(idx + 1).Tone.Bass = tone
                 UpdateToneBass(idx + 1)
             End If
@@ -171,7 +171,7 @@ Public Class FormVolumeOut
         If m_SetData.Outputs.Item(idx).Tone.Treble <> tone Then
             m_SetData.Outputs.Item(idx).Tone.Treble = tone
             ' Same stereo-link rule as for bass.
-            If m_SetData.Mode = 1 And m_SetData.Outputs.StereoLink(idx) Then
+            If m_SetData.Mode = ClassSetData.enumMODE.Mixer And m_SetData.Outputs.StereoLink(idx) Then
                 m_SetData.Outputs.Item(idx + 1).Tone.Treble = tone
                 UpdateToneTreble(idx + 1)
             End If
@@ -190,7 +190,7 @@ Public Class FormVolumeOut
         ' The comparison means that setting Checked from UpdateLoudness writes nothing back.
         If m_SetData.Outputs.Item(idx).Loudness.OnOff <> chk.Checked Then
             m_SetData.Outputs.Item(idx).Loudness.OnOff = chk.Checked
-            If m_SetData.Mode = 1 And m_SetData.Outputs.StereoLink(idx) Then
+            If m_SetData.Mode = ClassSetData.enumMODE.Mixer And m_SetData.Outputs.StereoLink(idx) Then
                 m_SetData.Outputs.Item(idx + 1).Loudness.OnOff = chk.Checked
                 UpdateLoudness(idx + 1)
             End If
@@ -214,7 +214,7 @@ Public Class FormVolumeOut
         ch = ModuleCommon.GetStringNumber(pic.Name)
         idx = ch - 1
         ' The odd output of a linked pair follows its partner, so no drag starts there.
-        If m_SetData.Mode = 1 And Not (idx Mod 2 = 0) And m_SetData.Outputs.StereoLink(idx) Then
+        If m_SetData.Mode = ClassSetData.enumMODE.Mixer And Not (idx Mod 2 = 0) And m_SetData.Outputs.StereoLink(idx) Then
             Exit Sub
         End If
 
@@ -245,14 +245,14 @@ Public Class FormVolumeOut
         idx = ch - 1
         ' In mode 1, the odd output of a linked pair is driven only through its even partner, so
         ' moves on its own tick are ignored.
-        If m_SetData.Mode = 1 And Not (idx Mod 2 = 0) And m_SetData.Outputs.StereoLink(idx) Then
+        If m_SetData.Mode = ClassSetData.enumMODE.Mixer And Not (idx Mod 2 = 0) And m_SetData.Outputs.StereoLink(idx) Then
             Exit Sub
         End If
 
         If m_IsDragging Then
             m_SetData.Outputs.Item(idx).Volume.Level = GetDragVolumeValue(idx, New Point(e.X, e.Y))
             DisplayVolume(idx, m_SetData.Outputs.Item(idx).Volume.Level)
-            If m_SetData.Mode = 1 And m_SetData.Outputs.StereoLink(idx) Then
+            If m_SetData.Mode = ClassSetData.enumMODE.Mixer And m_SetData.Outputs.StereoLink(idx) Then
                 m_SetData.Outputs.Item(idx + 1).Volume.Level = m_SetData.Outputs.Item(idx).Volume.Level
                 DisplayVolume(idx + 1, m_SetData.Outputs.Item(idx + 1).Volume.Level)
             End If
@@ -266,7 +266,7 @@ Public Class FormVolumeOut
 
         ch = ModuleCommon.GetStringNumber(pic.Name)
         idx = ch - 1
-        If m_SetData.Mode = 1 And Not (idx Mod 2 = 0) And m_SetData.Outputs.StereoLink(idx) Then
+        If m_SetData.Mode = ClassSetData.enumMODE.Mixer And Not (idx Mod 2 = 0) And m_SetData.Outputs.StereoLink(idx) Then
             Exit Sub
         End If
 
@@ -286,13 +286,13 @@ Public Class FormVolumeOut
 
         ch = ModuleCommon.GetStringNumber(pnl.Name)
         idx = ch - 1
-        If m_SetData.Mode = 1 And Not (idx Mod 2 = 0) And m_SetData.Outputs.StereoLink(idx) Then
+        If m_SetData.Mode = ClassSetData.enumMODE.Mixer And Not (idx Mod 2 = 0) And m_SetData.Outputs.StereoLink(idx) Then
             Exit Sub
         End If
 
         m_SetData.Outputs.Item(idx).Volume.Level = GetClickVolumeValue(idx, m_SetData.Outputs.Item(idx).Volume.Level)
         DisplayVolume(idx, m_SetData.Outputs.Item(idx).Volume.Level)
-        If m_SetData.Mode = 1 And m_SetData.Outputs.StereoLink(idx) Then
+        If m_SetData.Mode = ClassSetData.enumMODE.Mixer And m_SetData.Outputs.StereoLink(idx) Then
             m_SetData.Outputs.Item(idx + 1).Volume.Level = m_SetData.Outputs.Item(idx).Volume.Level
             DisplayVolume(idx + 1, m_SetData.Outputs.Item(idx + 1).Volume.Level)
         End If
@@ -376,7 +376,7 @@ Public Class FormVolumeOut
             isVisible = True
             ' The odd output of a linked pair stays visible but is disabled, because it follows
             ' its partner.
-            If m_SetData.Mode = 1 And Not (idx Mod 2 = 0) And m_SetData.Outputs.StereoLink(idx) Then
+            If m_SetData.Mode = ClassSetData.enumMODE.Mixer And Not (idx Mod 2 = 0) And m_SetData.Outputs.StereoLink(idx) Then
                 isEnabled = False
             End If
         Else
@@ -409,7 +409,7 @@ ErrorHandler:
             ' ErrorHandler.
             cmbBass(idx).SelectedItem = m_ToneBassTrebleItems(m_SetData.Outputs.Item(idx).Tone.Bass)
             isVisible = True
-            If m_SetData.Mode = 1 And Not (idx Mod 2 = 0) And m_SetData.Outputs.StereoLink(idx) Then
+            If m_SetData.Mode = ClassSetData.enumMODE.Mixer And Not (idx Mod 2 = 0) And m_SetData.Outputs.StereoLink(idx) Then
                 isEnabled = False
             End If
         End If
@@ -435,7 +435,7 @@ ErrorHandler:
             SetToneBassTrebleComboBox(idx, cmbTreble(idx))
             cmbTreble(idx).SelectedItem = m_ToneBassTrebleItems(m_SetData.Outputs.Item(idx).Tone.Treble)
             isVisible = True
-            If m_SetData.Mode = 1 And Not (idx Mod 2 = 0) And m_SetData.Outputs.StereoLink(idx) Then
+            If m_SetData.Mode = ClassSetData.enumMODE.Mixer And Not (idx Mod 2 = 0) And m_SetData.Outputs.StereoLink(idx) Then
                 isEnabled = False
             End If
         End If
@@ -462,7 +462,7 @@ ErrorHandler:
         If m_SetData.EnabledOutputCh(idx, True) Then
             chkLoudness(idx).Checked = m_SetData.Outputs.Item(idx).Loudness.OnOff
             isVisible = True
-            If m_SetData.Mode = 1 And Not (idx Mod 2 = 0) And m_SetData.Outputs.StereoLink(idx) Then
+            If m_SetData.Mode = ClassSetData.enumMODE.Mixer And Not (idx Mod 2 = 0) And m_SetData.Outputs.StereoLink(idx) Then
                 isEnabled = False
             End If
         End If

@@ -100,7 +100,7 @@ Partial Module ModuleSetFile
 				Call ReadModInfo(br, sdat)
 
 				' リモートコントロール
-				sdat.SubMode = 0
+				sdat.SubMode = GeneralConst.SubModeOrigin
 				sdat.DevelopSlotSetModule()
 				For ch = 0 To REMOTE_MAX - 1
 					Call ReadRemoteVol(br, sdat.Remotes(ch))
@@ -815,7 +815,7 @@ Partial Module ModuleSetFile
 
 		With sdat
 			.SubMode = br.ReadByte
-			If (.SubMode <> 0) Then
+			If (.SubMode <> GeneralConst.SubModeOrigin) Then
 				.DevelopSlotSetModule()
 			End If
 		End With

@@ -419,7 +419,7 @@ Partial Module ModuleSetFile
 				Call ReadModInfo(br, sdat)
 
 				' リモートコントロール
-				sdat.SubMode = 0
+				sdat.SubMode = GeneralConst.SubModeOrigin
 				sdat.DevelopSlotSetModule()
 				For ch = 0 To REMOTE_MAX - 1
 					Call ReadRemoteVol(br, sdat.Remotes(ch))
@@ -1699,7 +1699,7 @@ Partial Module ModuleSetFile
 	''' </summary>
 	Private Sub WriteMtxPowerOn(ByRef bw As System.IO.BinaryWriter, ByRef sdat As ClassSetData)
 		With sdat
-			If (.SubMode = 0) Then
+			If (.SubMode = GeneralConst.SubModeOrigin) Then
 				' Output
 				bw.Write(CByte(.Events.PowerOn))
 			Else
