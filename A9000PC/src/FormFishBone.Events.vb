@@ -29,7 +29,7 @@ Partial Public Class FormFishBone
 
         ' VB's And does not short-circuit, so CheckEditing runs even when Mode is not 1. The
         ' unsaved-edits warning is only shown in Mode 1.
-        If (m_SetData.Mode = CtpMode.Mixer And CheckEditing()) Then
+        If (m_SetData.Mode = ModeEnum.Gate And CheckEditing()) Then
             ' OK keeps the form open and runs Save/Load instead of closing, so the user has to
             ' close again afterwards. No keeps the form open as it is. Any other result lets the
             ' close go ahead and drops the edits.
@@ -705,7 +705,7 @@ Partial Public Class FormFishBone
             UpdateVoxReleaseTime(Index_2)
 
             'データを書き込む入力ch
-            If (m_SetData.Mode = CtpMode.Mixer And m_SetData.Inputs.StereoLink(Index_2) = True) Then
+            If (m_SetData.Mode = ModeEnum.Gate And m_SetData.Inputs.StereoLink(Index_2) = True) Then
                 ' This goes to the next channel, so StereoLink may be true only for indexes 0 to
                 ' 6. The partner's data is written before its checkbox is refreshed. If that
                 ' refresh raises the partner's CheckedChanged, the data already matches, so that
@@ -750,7 +750,7 @@ Partial Public Class FormFishBone
             m_SetData.Inputs(Index_2).D001.Vox.Sensitivity = index
 
             'データを書き込む入力ch
-            If (m_SetData.Mode = CtpMode.Mixer And m_SetData.Inputs.StereoLink(Index_2) = True) Then
+            If (m_SetData.Mode = ModeEnum.Gate And m_SetData.Inputs.StereoLink(Index_2) = True) Then
                 ' The partner's data is written before its combo is refreshed. A
                 ' SelectedIndexChanged raised by that refresh then compares equal and writes
                 ' nothing.
@@ -863,7 +863,7 @@ Partial Public Class FormFishBone
             UpdateDuckerPriority(Index_2)
 
             'データを書き込む入力ch
-            If (m_SetData.Mode = CtpMode.Mixer And m_SetData.Inputs.StereoLink(Index_2) = True) Then
+            If (m_SetData.Mode = ModeEnum.Gate And m_SetData.Inputs.StereoLink(Index_2) = True) Then
                 ' The partner's data is written before UpdateDuckerOnOff. Any CheckedChanged the
                 ' refresh raises then finds the data equal and stops there.
                 m_SetData.Inputs(Index_2 + 1).Ducker.OnOff = CheckBox.Checked
@@ -904,7 +904,7 @@ Partial Public Class FormFishBone
             m_SetData.Inputs(Index_2).Ducker.Depth = index
 
             'データを書き込む入力ch
-            If (m_SetData.Mode = CtpMode.Mixer And m_SetData.Inputs.StereoLink(Index_2) = True) Then
+            If (m_SetData.Mode = ModeEnum.Gate And m_SetData.Inputs.StereoLink(Index_2) = True) Then
                 m_SetData.Inputs(Index_2 + 1).Ducker.Depth = index
                 UpdateDuckerDepth(Index_2 + 1)
             End If
@@ -943,7 +943,7 @@ Partial Public Class FormFishBone
             m_SetData.Inputs(Index_2).Ducker.Priority = index
 
             'データを書き込む入力ch
-            If (m_SetData.Mode = CtpMode.Mixer And m_SetData.Inputs.StereoLink(Index_2) = True) Then
+            If (m_SetData.Mode = ModeEnum.Gate And m_SetData.Inputs.StereoLink(Index_2) = True) Then
                 ' Writing the partner first makes any event raised by UpdateDuckerPriority a
                 ' no-op.
                 m_SetData.Inputs(Index_2 + 1).Ducker.Priority = index
@@ -993,7 +993,7 @@ Partial Public Class FormFishBone
             UpdateNomAttenuation(Index_2)
 
             'データを書き込む入力ch
-            If (m_SetData.Mode = CtpMode.Mixer And m_SetData.Inputs.StereoLink(Index_2) = True) Then
+            If (m_SetData.Mode = ModeEnum.Gate And m_SetData.Inputs.StereoLink(Index_2) = True) Then
                 ' The partner's data, checkbox and attenuation row are touched here. Its data is
                 ' written first, so the compare in its handler stays quiet.
                 m_SetData.Inputs(Index_2 + 1).Nom.OnOff = CheckBox.Checked
@@ -1147,7 +1147,7 @@ Partial Public Class FormFishBone
             Dim i As Integer
             Dim last As Integer = m_CopyFunc.Index
             ' In mixer mode Put also writes the linked partner, so its row is redrawn too.
-            If (m_SetData.Mode = CtpMode.Mixer And m_SetData.Inputs.StereoLink(last) = True) Then last = last + 1
+            If (m_SetData.Mode = ModeEnum.Gate And m_SetData.Inputs.StereoLink(last) = True) Then last = last + 1
             For i = m_CopyFunc.Index To last
                 UpdateInPriority(i)
                 'VOX
@@ -1206,7 +1206,7 @@ Partial Public Class FormFishBone
 
         '(全体)-ch/chボタンとダイアログチェックボックスをつなぐ
 
-        If (m_SetData.Mode = CtpMode.Mixer) Then
+        If (m_SetData.Mode = ModeEnum.Gate) Then
             '＋系の線
             myPen.Dispose()
             ' The outline pen is disposed just above before this reassignment. The single Dispose
