@@ -51,7 +51,7 @@ Public Class ClassCinData
         m_Use = 0
         m_Selection = 0
         m_Step = 0
-        m_SyncOut = 12
+        m_SyncOut = GeneralConst.CinSyncOutNotUse
     End Sub
     Public Sub Copy(ByRef from As ClassCinData)
 

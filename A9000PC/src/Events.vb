@@ -113,7 +113,7 @@ Public Class ClassEventData
         m_BusyInput = 0
         ' SyncOut resets to 12, not 0, so a cleared instance is not Equal to a freshly constructed
         ' one.
-        m_SyncOut = 12
+        m_SyncOut = GeneralConst.CinSyncOutNotUse
         For i = LBound(m_Selection) To UBound(m_Selection)
             m_Selection(i) = 0
         Next

@@ -103,7 +103,7 @@ Partial Public Class FormCin
             ' ステップ初期化
             m_SetData.Cins(idx).VolStep = 0
             ' Cout初期化
-            m_SetData.Cins(idx).SyncOut = 12
+            m_SetData.Cins(idx).SyncOut = GeneralConst.CinSyncOutNotUse
             ' 関連チャンネルの設定
             ' チャンネル選択初期化対応
             If m_SetData.Mode = ClassSetData.enumMODE.Matrix Then
