@@ -77,11 +77,14 @@ namespace SerialCommA9KLib {
     };
 
     /// <summary>
-    /// The runtime builds add/remove event accessors from the sink helper, which is why this
-    /// interface declares no members.
+    /// The runtime hands a subscription on to the event provider, which advises a sink helper
+    /// for each handler.
     /// </summary>
-    [ComEventInterface(typeof(_DSerialCommA9KEvents), typeof(_DSerialCommA9KEvents_SinkHelper))]
+    [ComEventInterface(typeof(_DSerialCommA9KEvents), typeof(_DSerialCommA9KEvents_EventProvider))]
     public interface _DSerialCommA9KEvents_Event {
+        event _DSerialCommA9KEvents_BackupEndEventHandler BackupEnd;
+        event _DSerialCommA9KEvents_RestoreEndEventHandler RestoreEnd;
+        event _DSerialCommA9KEvents_ControlEndEventHandler ControlEnd;
     };
 
     /// <summary>

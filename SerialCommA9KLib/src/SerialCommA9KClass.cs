@@ -105,5 +105,11 @@ namespace SerialCommA9KLib
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall, MethodCodeType = MethodCodeType.Runtime)]
         [DispId(6)]
         public virtual extern void Restore([MarshalAs(UnmanagedType.BStr)] string strFilePath, short sMode);
+
+        public virtual extern event _DSerialCommA9KEvents_BackupEndEventHandler BackupEnd;
+
+        public virtual extern event _DSerialCommA9KEvents_RestoreEndEventHandler RestoreEnd;
+
+        public virtual extern event _DSerialCommA9KEvents_ControlEndEventHandler ControlEnd;
     }
 }

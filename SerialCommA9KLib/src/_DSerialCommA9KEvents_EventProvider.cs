@@ -177,6 +177,21 @@ namespace SerialCommA9KLib {
             }
         }
         
+        event _DSerialCommA9KEvents_BackupEndEventHandler _DSerialCommA9KEvents_Event.BackupEnd {
+            add { this.add_BackupEnd(value); }
+            remove { this.remove_BackupEnd(value); }
+        }
+        
+        event _DSerialCommA9KEvents_RestoreEndEventHandler _DSerialCommA9KEvents_Event.RestoreEnd {
+            add { this.add_RestoreEnd(value); }
+            remove { this.remove_RestoreEnd(value); }
+        }
+        
+        event _DSerialCommA9KEvents_ControlEndEventHandler _DSerialCommA9KEvents_Event.ControlEnd {
+            add { this.add_ControlEnd(value); }
+            remove { this.remove_ControlEnd(value); }
+        }
+        
         public _DSerialCommA9KEvents_EventProvider(System.Object pContainer) {
             // The cast throws if the object does not expose IConnectionPointContainer, so a wrong
             // source fails at construction rather than on first subscribe.
