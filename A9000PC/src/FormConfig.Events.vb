@@ -358,6 +358,8 @@ Partial Public Class FormConfig
 
                 '入力部のリンク
                 index = m_SetData.SlotSetInputChIndex(index)
+                ' The module's two channels are each other's link partners.
+                link_index = index + 1
                 If m_SetData.Inputs.StereoLink(index) And m_SetData.Inputs.StereoLink(link_index) Then
                     g.DrawLine(pen, 355, 12, 600, 12)
                 End If
@@ -366,11 +368,11 @@ Partial Public Class FormConfig
 
                 index = m_SetData.SlotSetInputChIndex(index)
                 ' An even channel pairs with the next slot's channel and an odd channel with the
-                ' previous one.
+                ' previous one. This panel's slot index is slot - 1.
                 If index Mod 2 = 0 Then
-                    link_index = m_SetData.SlotSetInputChIndex(slot + 1)
+                    link_index = m_SetData.SlotSetInputChIndex(slot)
                 Else
-                    link_index = m_SetData.SlotSetInputChIndex(slot - 1)
+                    link_index = m_SetData.SlotSetInputChIndex(slot - 2)
                 End If
                 If m_SetData.EnabledInputCh(index, True, False, False, True) And m_SetData.EnabledInputCh(link_index, True, False, False, True) And m_SetData.Inputs.StereoLink(index) And m_SetData.Inputs.StereoLink(link_index) Then
                     g.DrawLine(pen, 355, 12, 402, 12)

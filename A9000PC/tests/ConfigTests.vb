@@ -206,6 +206,29 @@ Public Class ConfigTests
     End Sub
 
     <Fact>
+    Public Sub LinkedInputsShowTheirLinkLineOnTheirSlot()
+        Dim frm As FormConfig = OpenConfig(2, 0)
+        Ctl(Of ComboBox)(frm, "ComboBoxModule1").SelectedItem = Res("D001")
+        Ctl(Of ComboBox)(frm, "ComboBoxModule2").SelectedItem = Res("D001")
+        Ctl(Of ComboBox)(frm, "ComboBoxModule3").SelectedItem = Res("900Module")
+        Ctl(Of ComboBox)(frm, "ComboBoxModule4").SelectedItem = Res("900Module")
+        Ctl(Of ComboBox)(frm, "ComboBoxModule5").SelectedItem = Res("900Module")
+        For i As Integer = 2 To 5
+            SetData(frm).Inputs.StereoLink(i) = True
+        Next
+
+        ' Inputs 3 and 4 on the second D-001 are linked, and so are input 5 on slot 3 and input 6
+        ' on slot 4; each bar draws its link line.
+        For Each name As String In New String() {"PanelSlot2", "PanelSlot3"}
+            Dim bar As Panel = Ctl(Of Panel)(frm, name)
+            Dim bmp As New Bitmap(bar.Width, bar.Height)
+            bar.DrawToBitmap(bmp, New Rectangle(0, 0, bar.Width, bar.Height))
+            Assert.Equal(Color.FromArgb(183, 183, 71).ToArgb(), bmp.GetPixel(380, 12).ToArgb())
+        Next
+        CloseConfig(frm)
+    End Sub
+
+    <Fact>
     Public Sub KeyAllAndKeyInSetKeylock()
         Dim frm As FormConfig = OpenConfig(2, 0)
         Ctl(Of ComboBox)(frm, "ComboBoxModule1").SelectedItem = Res("D001")
