@@ -599,6 +599,13 @@ ExceptionHandler:
             End If
         End If
 
+        ' Stepping down from 0 or up from 160 or 161 is clamped here.
+        If fader < 0 Then
+            fader = 0
+        ElseIf fader > 161 Then
+            fader = 161
+        End If
+
         GetClickSetLevelValue = fader
     End Function
 

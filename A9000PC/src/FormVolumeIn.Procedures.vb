@@ -360,6 +360,9 @@ Partial Public Class FormVolumeIn
         Dim pct As PictureBox
         Dim idx, num As Integer
 
+        If (m_SetData Is Nothing) Then
+            Return
+        End If
         pct = DirectCast(sender, PictureBox)
         num = GetStringNumber(pct.Name)
         idx = num - 1

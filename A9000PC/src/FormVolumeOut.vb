@@ -260,6 +260,10 @@ Public Class FormVolumeOut
     End Sub
 
     Private Sub PictureBoxTick_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBoxTick1.MouseUp, PictureBoxTick2.MouseUp, PictureBoxTick3.MouseUp, PictureBoxTick4.MouseUp, PictureBoxTick5.MouseUp, PictureBoxTick6.MouseUp, PictureBoxTick7.MouseUp, PictureBoxTick8.MouseUp
+        If m_SetData Is Nothing Then
+            Exit Sub
+        End If
+
         Dim idx As Integer
         Dim ch As Integer
         Dim pic As PictureBox = CType(sender, PictureBox)

@@ -88,6 +88,16 @@ Public Class VolumeEqTests
     End Sub
 
     <Fact>
+    Public Sub VolumeFormsWithoutSetupDataIgnoreATickRelease()
+        For Each frm As Form In New Form() {New FormVolumeIn, New FormVolumeOut}
+            frm.Show()
+            Raise(Ctl(Of PictureBox)(frm, "PictureBoxTick1"), "OnMouseUp", Mouse(5, 5))
+            frm.Close()
+            frm.Dispose()
+        Next
+    End Sub
+
+    <Fact>
     Public Sub VolumeOutDragEndsOnMouseUp()
         Dim sd As ClassSetData = NewSetData(ClassSetData.enumMODE.Matrix)
         Dim frm As New FormVolumeOut
@@ -175,6 +185,32 @@ Public Class VolumeEqTests
         Assert.Equal(level + 2, sd.Inputs(1).CrossPoint.Level(0))
         Assert.Equal(level, sd.Inputs(0).CrossPoint.Level(0))
 
+        frm.Close()
+        frm.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub CrosspointClickAtEitherEndKeepsTheGainInRange()
+        Dim sd As ClassSetData = NewSetData(ClassSetData.enumMODE.Mixer)
+        sd.Inputs(0).CrossPoint.Level(0) = 0
+        sd.Inputs(1).CrossPoint.Level(0) = 161
+        Dim frm As New FormCrosspoint
+        frm.SetData = sd
+        frm.Show()
+        Dim panel As Panel = Ctl(Of Panel)(frm, "PanelCrossPointGain")
+        Dim tick As PictureBox = Ctl(Of PictureBox)(frm, "PictureBoxSetTick")
+
+        ' In1 to Out1 is at -INF: a press below its tick's top; In2 to Out1 is at the top: a press
+        ' on its tick's top.
+        Raise(Ctl(Of PictureBox)(frm, "PictureBoxInOut11"), "OnClick", EventArgs.Empty)
+        Raise(panel, "OnMouseDown", Mouse(tick.Left + 2, tick.Top + 2))
+        Raise(panel, "OnClick", EventArgs.Empty)
+        Raise(Ctl(Of PictureBox)(frm, "PictureBoxInOut21"), "OnClick", EventArgs.Empty)
+        Raise(panel, "OnMouseDown", Mouse(tick.Left + 2, tick.Top))
+        Raise(panel, "OnClick", EventArgs.Empty)
+
+        Assert.Equal(0, sd.Inputs(0).CrossPoint.Level(0))
+        Assert.Equal(161, sd.Inputs(1).CrossPoint.Level(0))
         frm.Close()
         frm.Dispose()
     End Sub
