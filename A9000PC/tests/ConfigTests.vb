@@ -213,9 +213,8 @@ Public Class ConfigTests
         Ctl(Of ComboBox)(frm, "ComboBoxModule3").SelectedItem = Res("900Module")
         Ctl(Of ComboBox)(frm, "ComboBoxModule4").SelectedItem = Res("900Module")
         Ctl(Of ComboBox)(frm, "ComboBoxModule5").SelectedItem = Res("900Module")
-        For i As Integer = 2 To 5
-            SetData(frm).Inputs.StereoLink(i) = True
-        Next
+        Ctl(Of CheckBox)(frm, "CheckBoxInLink2").Checked = True
+        Ctl(Of CheckBox)(frm, "CheckBoxInLink3").Checked = True
 
         ' Inputs 3 and 4 on the second D-001 are linked, and so are input 5 on slot 3 and input 6
         ' on slot 4; each bar draws its link line.
